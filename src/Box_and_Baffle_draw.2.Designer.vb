@@ -1,0 +1,56 @@
+Partial Class Box_and_Baffle_draw
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_Width As System.Windows.Forms.Label
+    Friend WithEvents Label_depth As System.Windows.Forms.Label
+    Friend WithEvents Label_height As System.Windows.Forms.Label
+    Friend WithEvents Label_Front As System.Windows.Forms.Label
+    Friend WithEvents Label_Side As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents User_Manual_MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Diffraction_Model_MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Context_Insert_front As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Add_corner As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SPL_Chart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents Roundover_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Driver_point_source_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Calc_thread1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Calc_thread2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Calc_thread3 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Calc_thread4 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Dipole_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Drawing_scale_trackbar As System.Windows.Forms.TrackBar
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Edge_point_checkbox As System.Windows.Forms.CheckBox
+    Friend WithEvents Woofer_Volume_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Meas_dist_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Roundover_radius_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Meas_height_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Amp_Phase_Tab As System.Windows.Forms.TabControl
+    Friend WithEvents Baffle_Amplitude As System.Windows.Forms.TabPage
+    Friend WithEvents Baffle_Phase As System.Windows.Forms.TabPage
+    Friend WithEvents Phase_Chart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents Driver_select_tab As System.Windows.Forms.TabControl
+    Friend WithEvents Woofer As System.Windows.Forms.TabPage
+    Friend WithEvents Midrange As System.Windows.Forms.TabPage
+    Friend WithEvents Tweeter As System.Windows.Forms.TabPage
+    Friend WithEvents Context_Insert_side As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Add_corner_side As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Woofer_Wall_Thickness_textbox As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,66 @@
+Partial Class Box_model
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel9 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Config_image As System.Windows.Forms.PictureBox
+    Friend WithEvents Enclosure_image As System.Windows.Forms.PictureBox
+    Friend WithEvents PR As System.Windows.Forms.TabPage
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents PR_Vol_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Qb_edit_button_PR As System.Windows.Forms.Button
+    Friend WithEvents PR_Volume_Units_Button As System.Windows.Forms.Button
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Spec_PR_Button As System.Windows.Forms.Button
+    Friend WithEvents PR_Qty_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PR_AddedMass_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents PR_Fb_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Vented As System.Windows.Forms.TabPage
+    Friend WithEvents Diameter_Vents_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Vented_Vol_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Qb_edit_button_vented As System.Windows.Forms.Button
+    Friend WithEvents Vented_Vol_units_button As System.Windows.Forms.Button
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Diam_Vents_Units_Button As System.Windows.Forms.Button
+    Friend WithEvents Qty_Vents_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Vented_Fb_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sealed As System.Windows.Forms.TabPage
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Qb_edit_Button As System.Windows.Forms.Button
+    Friend WithEvents Sealed_Vol_units_Button As System.Windows.Forms.Button
+    Friend WithEvents Box_type_TabControl As System.Windows.Forms.TabControl
+    Friend WithEvents Woofer_SPL_Chart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents Woofer_chart_TabControl As System.Windows.Forms.TabControl
+    Friend WithEvents SPL_tab As System.Windows.Forms.TabPage
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class Box_model
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Woofer_Splice_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Mid1_Splice_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Mid1_splice_offset_textbox As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Mid1_splice_freq_textbox As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserManualBoxModelerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents What_if_Fs_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents What_if_Qts_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents What_if_Vas_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents What_if_Re_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents What_if_Xmax_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents What_if_Sd_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents PR_QB_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Vented_QB_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Calc_Vent_Len_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Sealed_Vol_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Sealed_Baffle_Vol_button As System.Windows.Forms.RadioButton
+    Friend WithEvents Sealed_Calc_Vol_button As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Vented_Calc_Diam_button As System.Windows.Forms.CheckBox
+    Friend WithEvents Len_Vents_Units_Button As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Vented_Calc_Fb_button As System.Windows.Forms.CheckBox
+    Friend WithEvents Vented_Baffle_Vol_button As System.Windows.Forms.RadioButton
+    Friend WithEvents Vented_Calc_Vol_button As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents PR_Calc_Fb_button As System.Windows.Forms.CheckBox
+    Friend WithEvents PR_Baffle_Vol_button As System.Windows.Forms.RadioButton
+    Friend WithEvents PR_Calc_Vol_button As System.Windows.Forms.RadioButton
+    Friend WithEvents PR_Calc_Mass_checkbox As System.Windows.Forms.CheckBox
+    Friend WithEvents PrintFormToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveSPLAsImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SPLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExcursionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImpedanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AmplifierPowerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents Driver_database_button As System.Windows.Forms.Button
+    Friend WithEvents Copy_to_woofer_button As System.Windows.Forms.Button
+    Friend WithEvents Vented_Calc_Len_button As System.Windows.Forms.CheckBox
+    Friend WithEvents F10_Label As System.Windows.Forms.Label
+    Friend WithEvents F3_Label As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,2 @@
+Partial Class Driver_dataDataSet
+End Class

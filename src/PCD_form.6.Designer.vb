@@ -1,0 +1,49 @@
+Partial Class PCD_form
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Woofer_Parallel_Filter1_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Public WithEvents Woofer_Series_Filter_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Public WithEvents Woofer_Filter_Order_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Public WithEvents Tweeter_Parallel_Filter2_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Public WithEvents Tweeter_Parallel_Filter1_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Public WithEvents Tweeter_Series_Filter_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Public WithEvents Tweeter_Filter_Order_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents Mid1_LPF_Filter_Order_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Public WithEvents Mid1_Parallel_Filter2_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Public WithEvents Mid1_Parallel_Filter1_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Public WithEvents Mid1_Series_Filter_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Public WithEvents Mid1_HPF_Filter_Order_Combobox As System.Windows.Forms.ComboBox
+    Public WithEvents LP_S1_C_ESR_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BP1_S1_C_ESR_Textbox As System.Windows.Forms.TextBox
+    Public WithEvents HP_S1_C_ESR_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LoadCSPFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CapacitorESRNPEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NPE_Enable_checkbox As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DF_percent_textbox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Public WithEvents Woofer_Series0_Filter_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Mid1_Series0_Filter_Combobox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents Tweeter_Series0_Filter_Combobox As System.Windows.Forms.ComboBox
+    Public WithEvents LP_S0_C_ESR_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents LP_S0_C_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents LP_S0_L_DCR_TextBox As System.Windows.Forms.TextBox
+End Class

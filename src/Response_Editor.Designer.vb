@@ -1,0 +1,55 @@
+Partial Class Response_Editor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Accept_Changes_Button As System.Windows.Forms.Button
+    Friend WithEvents Response_Editor_Chart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsNewDriverToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Driver_name_Label As System.Windows.Forms.Label
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Extract_Phase_Button As System.Windows.Forms.Button
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents F1_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents F3_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents F4_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents F5_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents A1_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents A2_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents A3_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents A4_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents A5_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents P1_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents P2_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents P3_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents P4_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents P5_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Fast_up_Button As System.Windows.Forms.Button
+    Friend WithEvents Slow_up_Button As System.Windows.Forms.Button
+    Friend WithEvents Slow_down_Button As System.Windows.Forms.Button
+    Friend WithEvents Fast_down_Button As System.Windows.Forms.Button
+    Friend WithEvents Cancel_Button As System.Windows.Forms.Button
+    Friend WithEvents RE_ScaleButton0 As System.Windows.Forms.RadioButton
+    Friend WithEvents RE_ScaleButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RE_ScaleButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CepstrumRangeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RE_ScaleButton_Lo As System.Windows.Forms.RadioButton
+    Friend WithEvents RE_ScaleButton_Very_Lo As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Delay_TrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Phase_Units_Button_tab1 As System.Windows.Forms.Button
+    Friend WithEvents Offset_applied_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Offset_Text As System.Windows.Forms.TextBox
+    Friend WithEvents Unwrap_phase_checkbox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Total_added_delay_textbox As System.Windows.Forms.TextBox
+    Friend WithEvents Done_Button As System.Windows.Forms.Button
+End Class

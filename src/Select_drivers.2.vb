@@ -1,0 +1,4 @@
+Partial Public Class Select_drivers
+    Inherits System.Windows.Forms.Form
+
+End Class
