@@ -11,6 +11,17 @@ Partial Public Class Amp_EQ
     Private Q_values() As Double = New Double() {0.1, 0.2, 0.3, 0.4, 0.5, 0.6, 0.7, 0.8, 0.9, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10}
     Private Filter_sum() As Double = New Double(499) {}
 
+    ''' <summary>
+    ''' Amp_Chart's series, in the order the designer adds them.
+    ''' </summary>
+    Public Enum Resp_series_index
+        Rumble = 0
+        Probe = 1
+        HP_Filter = 2
+        LP_Filter = 3
+        EQ_All = 4
+        Amp = 5
+    End Enum
     Public Shared Coefs(7) As Double
     ''' <summary>
     ''' VB upper bounds are inclusive, so each response array holds 500 points; shared arrays are

@@ -542,7 +542,7 @@ Partial Public Class Amp_EQ
         For i = 0 To 499
             ' The product starts at unity, so a disabled stage simply drops out. With every stage
             ' off, the response is flat at 0 dB.
-            Active_Filters(i) = toComplex(1.0)
+            Active_Filters(i) = toComplex(1.0, 0)
 
             If Main.BCD.Amp.Active_Filters.LPF.Enabled Then Active_Filters(i) *= LP_Response(i)
             If Main.BCD.Amp.Active_Filters.HPF.Enabled Then Active_Filters(i) *= HP_Response(i)

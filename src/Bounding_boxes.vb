@@ -1,6 +1,7 @@
 Imports System.Drawing.Drawing2D
 Imports System.Math
 Imports System.Windows.Forms
+Imports PSD_Lite.Box_and_Baffle_draw
 
 Module Bounding_boxes
     ''' <summary>

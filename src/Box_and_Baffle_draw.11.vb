@@ -3,10 +3,6 @@ Imports PSD_Lite.ComplexMath
 Partial Public Class Box_and_Baffle_draw
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' 12 × 1116 = 13392 inches per second.
-    ''' </summary>
-    Public Const speed_of_sound_inches_per_second As Double = 12 * speed_of_sound_feet_per_second
 
     Private Sub Driver_Height_Woofer_units_Button_Click(sender As System.Object, e As System.EventArgs) Handles Driver_Height_Woofer_units_Button.Click, _
                                                                                                                 Driver_Height_Mid_units_Button.Click, _

@@ -181,6 +181,7 @@ Partial Public Class Box_and_Baffle_draw
     ''' </summary>
     Public Shared Update_offset As new_delegate
     Public Shared Update_driver_vol As new_delegate
+    Public Delegate Sub new_delegate()
     Private Woofer_rel_Z_offset As Double
     Private Mid1_rel_Z_offset As Double
     Private Tweeter_rel_Z_offset As Double

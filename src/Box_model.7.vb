@@ -2,6 +2,7 @@ Option Explicit On
 Option Infer On
 
 Imports System.Windows.Forms.DataVisualization.Charting
+Imports PSD_Lite.Derived
 
 Partial Public Class Box_model
     Inherits System.Windows.Forms.Form

@@ -1,3 +1,4 @@
+Imports PSD_Lite.Box_model
 Imports System.IO
 Imports System.Xml
 Imports System.Xml.Serialization
@@ -46,7 +47,7 @@ Public Class Compare_Window
     Public Sub Array_Init()
 
         ' Called once on load. Points are appended to the designer's empty series, 500 per design.
-        For design = 0 To 2
+        For design As Integer = 0 To 2
             For index = 0 To 499
 
                 SPL_Chart.Series(design).Points.AddXY(Frequency(index), SPL_Compare(design, index))
@@ -153,7 +154,7 @@ Public Class Compare_Window
         ' Frequency and each comparison array must have at least 500 entries per design, indexes 0
         ' to 499.
         For index = 0 To 499
-            For design = 0 To 2
+            For design As Integer = 0 To 2
 
                 SPL_Chart.Series(design).Points.AddXY(Frequency(index), SPL_Compare(design, index))
 
@@ -171,7 +172,7 @@ Public Class Compare_Window
         Excursion_Chart.Series(2).Points.Clear()
 
         For index = 0 To 499
-            For design = 0 To 2
+            For design As Integer = 0 To 2
                 Excursion_Chart.Series(design).Points.AddXY(Frequency(index), Excursion_Compare(design, index))
             Next design
         Next index
@@ -187,7 +188,7 @@ Public Class Compare_Window
         Power_Chart.Series(2).Points.Clear()
 
         For index = 0 To 499
-            For design = 0 To 2
+            For design As Integer = 0 To 2
                 Power_Chart.Series(design).Points.AddXY(Frequency(index), Power_Compare(design, index))
             Next design
         Next index

@@ -1,3 +1,4 @@
+Imports PSD_Lite.Derived
 Public Class DCR_calc
 
     Private Sub DCR_calc_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -1,3 +1,5 @@
+Imports PSD_Lite.Derived
+Imports PSD_Lite.Box_model
 Public Class Qb_edit
 
     Private Sub Ql_TrackBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ql_TrackBar.Scroll

@@ -5,7 +5,6 @@ Partial Public Class Response_Editor
 
     'Internal Variables
 
-    Private driver_number
 
 
     Private Sub Response_Editor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -2,7 +2,6 @@ Partial Public Class Response_Editor
     Inherits Form
 
     Private Const Added_steps_at_bottom As Integer = 106
-    Private Const Extended_samples As Integer = 757
 
     Public Sub organize_IFFT()
         Dim i As Object

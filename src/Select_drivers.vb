@@ -173,6 +173,20 @@ Partial Public Class Select_drivers
     ''' The setting then applies to every instance.
     ''' </summary>
     Public Shared Accept_RE_changes As Boolean
+    Public Shared Response_Editor_window_open_flag As Boolean
+    Private Original_form_height, Original_form_width As Integer
+    Private Const number_of_points As Integer = Samples
+    ''' <summary>
+    ''' The driver that the Qts and DCR dialogs edit: one object with Derived.speaker.
+    ''' </summary>
+    Public Shared Property speaker As Woofer_spec
+        Get
+            Return Derived.speaker
+        End Get
+        Set(value As Woofer_spec)
+            Derived.speaker = value
+        End Set
+    End Property
 
     Public calc_offset As ComplexMath.Complex
     ''' <summary>
