@@ -67,6 +67,25 @@ Partial Public Class Box_and_Baffle_draw
     End Sub
 
     Private Sub PictureBox2_mouseclick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseClick
+        ' As on the front view: a right click on a flagged segment offers Add corner, on a flagged
+        ' corner Delete corner.
+        If e.Button = Windows.Forms.MouseButtons.Right Then
+            Right_click_point.X = e.X
+            Right_click_point.Y = e.Y
+            Active_segment = -1
+            For i = 0 To Box.side_view.number_of_corners - 1
+                If Box.side_view.seg_box_flag(i) = True Then Active_segment = i
+            Next
+            If Active_segment <> -1 Then
+                Context_Insert_side.Show(PictureBox2, e.X, e.Y)
+            Else
+                Active_corner = -1
+                For i = 0 To Box.side_view.number_of_corners - 1
+                    If Box.side_view.corner_box_flag(i) = True Then Active_corner = i
+                Next
+                If Active_corner <> -1 Then Context_Delete_side.Show(PictureBox2, e.X, e.Y)
+            End If
+        End If
     End Sub
 
     Public Sub check_for_drivers()

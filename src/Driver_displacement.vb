@@ -355,6 +355,29 @@ Public Class Driver_displacement
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Names the dimension fields of the sketch. Each label sits 15 px above the field that
+    ''' show_textboxes places, in picture box coordinates (sketch position plus the drawing
+    ''' origin), and the baffle is named below its lower end.
+    ''' </summary>
+    Sub Annotate(ByVal e As PaintEventArgs)
+        Dim above As New Point(0, -15)
+        If driver_style = 0 Then
+            e.Graphics.DrawString("Frame dia.", LabelFont, LabelBrush, piston_diameter_textbox_location + offset_point + above)
+            e.Graphics.DrawString("Depth", LabelFont, LabelBrush, depth_textbox_location + offset_point + New Point(-45, 2))
+            e.Graphics.DrawString("Magnet thick.", LabelFont, LabelBrush, magnet_thickness_textbox_location + offset_point + New Point(-85, 2))
+        Else
+            If Box_and_Baffle_draw.driver_number = 2 Then
+                e.Graphics.DrawString("Faceplate", LabelFont, LabelBrush, face_plate_thickness_textbox_location + offset_point + above)
+                e.Graphics.DrawString("Magnet thick.", LabelFont, LabelBrush, magnet_thickness_textbox_location + New Point(6, -20) + offset_point + New Point(-85, 2))
+            Else
+                e.Graphics.DrawString("Magnet thick.", LabelFont, LabelBrush, magnet_thickness_textbox_location + offset_point + New Point(-85, 2))
+            End If
+        End If
+        e.Graphics.DrawString("Magnet dia.", LabelFont, LabelBrush, magnet_diameter_textbox_location + offset_point + above)
+        e.Graphics.DrawString("Baffle", LabelFont, LabelBrush, offset_baffle_points(2) + New Point(-20, 2))
+    End Sub
+
     Sub Hide_textboxes()
         woofer_radiating_diam_textbox.Hide()
         woofer_frame_diam_textbox.Hide()

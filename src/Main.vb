@@ -495,6 +495,7 @@ Public Class Main
         If Not Baffle_window_open_flag Then
 
             Dim Baffle_form1 As New Box_and_Baffle_draw
+            Redraw_Baffle_chart = [Delegate].Combine(New Update_Delegate(AddressOf Baffle_form1.SPL_Chart_init), New Update_Delegate(AddressOf Baffle_form1.Phase_Chart_init))
 
 
             Baffle_window_open_flag = True
