@@ -219,8 +219,8 @@ Partial Public Class Box_and_Baffle_draw
         ' Called after the units buttons above have been set.
         Driver_Heights_and_Offsets()
 
-        DistanceToWall_combobox.SelectedItem = "Disabled"
-        Floor_Reflection_combobox.SelectedItem = "Disabled"
+        DistanceToWall_combobox.SelectedItem = "None"
+        Floor_Reflection_combobox.SelectedItem = "None"
         Edit3D_position_button.Enabled = False
         Label_3D_position.Enabled = False
 

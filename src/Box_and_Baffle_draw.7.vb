@@ -483,7 +483,6 @@ Partial Public Class Box_and_Baffle_draw
         Dim Box_Front_path As New GraphicsPath(FillMode.Alternate)
         Dim Box_Front_region As New Region(Box_Front_path)
         Dim y As Integer
-        Dim bounding_box As Rectangle
         Dim purported_height, purported_width As Integer
         Dim Box_Front_x_min, Box_Front_x_max As Integer
         Dim Box_side_x_min, Box_side_x_max As Integer
@@ -503,9 +502,9 @@ Partial Public Class Box_and_Baffle_draw
             ' FillMode.Alternate applies the even-odd rule, so overlapping parts of a
             ' self-crossing outline count as outside.
             Box_Front_path.AddPolygon(Box_Front_points)
+            ' Only points of row y are tested, so the outline's region is asked directly. (Mono's
+            ' region of a path cut down to a one-pixel-high rectangle holds no points at all.)
             Box_Front_region = New Region(Box_Front_path)
-            bounding_box = New Drawing.Rectangle(x_min, y, x_max, 1)
-            Box_Front_region.Intersect(bounding_box)
             purported_width = 0
 
             Box_Front_x_max = x_max
@@ -531,8 +530,6 @@ Partial Public Class Box_and_Baffle_draw
             Box_Front_path.Reset()
             Box_Front_path.AddPolygon(Box_Side_points)
             Box_Front_region = New Region(Box_Front_path)
-            bounding_box = New Drawing.Rectangle(z_min, y, z_max, 1)
-            Box_Front_region.Intersect(bounding_box)
             purported_height = 0
 
             Box_side_x_max = z_max
