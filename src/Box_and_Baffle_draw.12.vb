@@ -10,10 +10,13 @@ Partial Public Class Box_and_Baffle_draw
     ''' <summary>
     ''' Draw_boxes and the corner insert/delete routines fill P(0..19) first. Only the first
     ''' number_of_corners points belong to the outline, so the polygon gets exactly that many.
+    ''' The outline's hit boxes are rebuilt too, so a corner just inserted or deleted can be
+    ''' picked at once.
     ''' </summary>
     Sub Add_point_to_front_polygon()
         ReDim Front_PolyPoints(Box.front_view.number_of_corners - 1)
         Array.Copy(P, Front_PolyPoints, Box.front_view.number_of_corners)
+        Bounding_boxes.Segment_front_bounding_boxes()
     End Sub
 
     ''' <summary>
@@ -27,6 +30,7 @@ Partial Public Class Box_and_Baffle_draw
     Sub Add_point_to_side_polygon()
         ReDim Side_PolyPoints(Box.side_view.number_of_corners - 1)
         Array.Copy(P, Side_PolyPoints, Box.side_view.number_of_corners)
+        Bounding_boxes.Segment_side_bounding_boxes()
     End Sub
 
     Sub Add_point_to_inner_side_polygon()
