@@ -7,6 +7,9 @@ Partial Public Class Box_and_Baffle_draw
 
 
         Color_Chooser.Color_set(Me)
+        ' Mono gives every TextBox a built-in edit menu that takes the right click before the
+        ' port volume box's ContextMenuStrip (port presets); on Windows this is already Nothing.
+        Woofer_Port_vol_textbox.ContextMenu = Nothing
 
         ' These originals are recorded before any resize is handled. The resize handler returns
         ' while Original_chart_width is still zero, so a Resize raised before this point does
