@@ -339,7 +339,7 @@ Partial Public Class Box_and_Baffle_draw
         ' The three divisions by 12 turn cubic inches into cubic feet, and dividing by 0.035315
         ' turns cubic feet into liters. For example, 1728 cubic inches becomes 1 cubic foot, then
         ' about 28.32 liters. The result is stored in liters and converted only for display.
-        BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume = BCD.Spkr.driver1.Enclosure.Vent.Nv * BCD.Spkr.driver1.Enclosure.Vent.Lv * BCD.Spkr.driver1.Enclosure.Vent.Dv / 4 * PI / 12 / 12 / 12 / 0.035315
+        BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume = BCD.Spkr.driver1.Enclosure.Vent.Nv * BCD.Spkr.driver1.Enclosure.Vent.Lv * BCD.Spkr.driver1.Enclosure.Vent.Dv ^ 2 / 4 * PI / 12 / 12 / 12 / 0.035315
         Woofer_Port_vol_textbox.Text = Units.Liters_to_units(BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume, Internal_vol_Units_Flag)
 
     End Sub
@@ -347,7 +347,7 @@ Partial Public Class Box_and_Baffle_draw
     Private Sub Mid1_Calced_Port_button_Click(sender As System.Object, e As System.EventArgs) Handles Mid1_Calced_Port_button.Click
 
         ' Same conversion as the woofer port: cubic inches to cubic feet, then to liters.
-        BCD.Spkr.driver2.Enclosure.Misc_dimensions.Port_volume = BCD.Spkr.driver2.Enclosure.Vent.Nv * BCD.Spkr.driver2.Enclosure.Vent.Lv * BCD.Spkr.driver2.Enclosure.Vent.Dv / 4 * PI / 12 / 12 / 12 / 0.035315
+        BCD.Spkr.driver2.Enclosure.Misc_dimensions.Port_volume = BCD.Spkr.driver2.Enclosure.Vent.Nv * BCD.Spkr.driver2.Enclosure.Vent.Lv * BCD.Spkr.driver2.Enclosure.Vent.Dv ^ 2 / 4 * PI / 12 / 12 / 12 / 0.035315
         Mid_Port_vol_textbox.Text = Units.Liters_to_units(BCD.Spkr.driver2.Enclosure.Misc_dimensions.Port_volume, Internal_vol_Units_Flag)
 
     End Sub
