@@ -383,20 +383,20 @@ Partial Public Class Box_and_Baffle_draw
     End Sub
 
     Public Sub Driver_select_tab_Click(sender As Object, e As EventArgs) Handles Driver_select_tab.SelectedIndexChanged
-        ' The tab index maps straight to driver_number. Any other index leaves driver_number
-        ' unchanged.
+        ' The tab index maps straight to driver_number, except that a 2-way's second tab is the
+        ' Tweeter page, driver3. Any other index leaves driver_number unchanged.
         Select Case Driver_select_tab.SelectedIndex
             Case 0
                 driver_number = 0
             Case 1
-                driver_number = 1
+                If Driver_select_tab.SelectedTab Is Tweeter Then driver_number = 2 Else driver_number = 1
             Case 2
                 driver_number = 2
         End Select
 
-        ' These tests run in order and the last match wins. Driver 2 is a tweeter in 2-way
-        ' configurations and a midrange in 3-way and larger ones. If no test matches, driver_type
-        ' keeps its previous value. Driver 3 in a 4-way is one such case.
+        ' These tests run in order and the last match wins. Driver 2 is a midrange in 3-way and
+        ' larger configurations; driver 3 is the tweeter in 2-way and 3-way ones. If no test
+        ' matches, driver_type keeps its previous value. Driver 3 in a 4-way is one such case.
         If Is_woofer(driver_number) Then driver_type = driver_type_enum.woofer
         If Is_midrange(driver_number) Then driver_type = driver_type_enum.midrange
         If Is_tweeter(driver_number) Then driver_type = driver_type_enum.tweeter
@@ -472,9 +472,9 @@ Partial Public Class Box_and_Baffle_draw
     End Function
     Public Function Is_tweeter(ByVal drive_num)
         Dim response As Boolean = False
-        ' In 2-way configurations driver 2 is the tweeter, so this returns at once without
-        ' checking driver 3.
-        If drive_num = driver_enum.Driver2 Then
+        ' In 2-way configurations driver 3 is the tweeter (driver 2 is the inactive slot), so
+        ' this returns at once.
+        If drive_num = driver_enum.Driver3 Then
             If BCD.Spkr.Configuration = Sys_config_type.Sys_2_way Or
                BCD.Spkr.Configuration = Sys_config_type.Sys_2_way_2 Or
                BCD.Spkr.Configuration = Sys_config_type.Sys_2_way_2_sub Then

@@ -129,15 +129,12 @@ Partial Public Class Box_and_Baffle_draw
     '*****************************
     ''' <summary>
     ''' Writes the chosen driver's baffle response: frequency, dB and phase in degrees, one line
-    ''' per point, as Box_model writes its spliced response. The tweeter is driver 2 in a 2-way
-    ''' and driver 3 otherwise, as on the tabs.
+    ''' per point, as Box_model writes its spliced response.
     ''' </summary>
     Private Sub SaveFRDResponseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SaveWooferFRDResponseToolStripMenuItem.Click, SaveMidrangeFRDResponseToolStripMenuItem.Click, SaveTweeterFRDResponseToolStripMenuItem.Click
         Dim driver As Integer = driver_enum.Driver1
         If sender Is SaveMidrangeFRDResponseToolStripMenuItem Then driver = driver_enum.Driver2
-        If sender Is SaveTweeterFRDResponseToolStripMenuItem Then
-            If Is_tweeter(driver_enum.Driver2) Then driver = driver_enum.Driver2 Else driver = driver_enum.Driver3
-        End If
+        If sender Is SaveTweeterFRDResponseToolStripMenuItem Then driver = driver_enum.Driver3
 
         Dim SaveFileDialog1 As New SaveFileDialog()
         SaveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments

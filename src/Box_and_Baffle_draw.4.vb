@@ -136,14 +136,14 @@ Partial Public Class Box_and_Baffle_draw
            BCD.Spkr.Configuration = Sys_config_type.Sys_2_way_2 Or _
            BCD.Spkr.Configuration = Sys_config_type.Sys_2_way_2_sub Then
 
-            ' The tab-to-driver mapping depends on the configuration. In this group the Tweeter
-            ' tab shows driver2's name, while in the 3-way-and-up group it shows driver3's.
+            ' A 2-way is driver1 and driver3 (driver2 is the inactive slot), so the Tweeter tab
+            ' shows driver3's name here as in the 3-way-and-up group.
             Driver_select_tab.TabPages.Add(Woofer)
             Driver_select_tab.TabPages(tab_index).Text = BCD.Spkr.driver1.driver_name
 
             tab_index += 1
             Driver_select_tab.TabPages.Add(Tweeter)
-            Driver_select_tab.TabPages(tab_index).Text = BCD.Spkr.driver2.driver_name
+            Driver_select_tab.TabPages(tab_index).Text = BCD.Spkr.driver3.driver_name
 
             FileToolStripMenuItem.DropDownItems(0).Visible = True
             FileToolStripMenuItem.DropDownItems(1).Visible = False
