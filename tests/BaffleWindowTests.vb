@@ -1,0 +1,233 @@
+Imports System.Reflection
+
+''' <summary>
+''' The Design Baffle window (Box_and_Baffle_draw), opened from Main's button as the user opens it.
+''' Mouse work on the two views is raised through the controls' own On* methods, so the designer's
+''' Handles clauses run as they do for the hand; modal dialogs are worked by a timer.
+''' </summary>
+Public Class BaffleWindowTests
+
+    Private Shared ReadOnly Forms As Global.PSD_Lite.My.MyProject.MyForms = Global.PSD_Lite.My.MyProject.Forms
+
+    Private Shared Function Open_baffle(ByVal two_way As Boolean) As Box_and_Baffle_draw
+        Forms.Main.Show()
+        ' The configuration buttons rebuild the default baffle and drivers.
+        Dim other As RadioButton = If(two_way, Forms.Main.Config_3_way_Button, Forms.Main.Config_2_way_Button)
+        other.PerformClick()
+        If two_way Then Forms.Main.Config_2_way_Button.PerformClick() Else Forms.Main.Config_3_way_Button.PerformClick()
+        Forms.Main.Design_Baffle_Button.PerformClick()
+        Dim baffle = Application.OpenForms.OfType(Of Box_and_Baffle_draw)().Single()
+        Settle(baffle)
+        Return baffle
+    End Function
+
+    ' Lets the four response workers finish and their completion handlers plot.
+    Private Shared Sub Settle(ByVal baffle As Box_and_Baffle_draw)
+        Dim until = DateTime.Now.AddSeconds(20)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop While DateTime.Now < until AndAlso (baffle.Calc_thread1.IsBusy Or baffle.Calc_thread2.IsBusy Or baffle.Calc_thread3.IsBusy Or baffle.Calc_thread4.IsBusy)
+        For i = 1 To 10 : Application.DoEvents() : Next
+    End Sub
+
+    Private Shared Sub Close_all()
+        For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) Not TypeOf x Is Main).ToList()
+            f.Close()
+        Next
+        Forms.Main.Close()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Mouse(ByVal button As Windows.Forms.MouseButtons, ByVal p As Point) As MouseEventArgs
+        Return New MouseEventArgs(button, 1, p.X, p.Y, 0)
+    End Function
+
+    ' Hover, press, drag and release on one of the views, as the hand does.
+    Private Shared Sub Drag(ByVal view As PictureBox, ByVal from As Point, ByVal [to] As Point)
+        Raise(view, "OnMouseMove", Mouse(Windows.Forms.MouseButtons.None, from))
+        Raise(view, "OnMouseMove", Mouse(Windows.Forms.MouseButtons.Left, [to]))
+        Raise(view, "OnMouseUp", Mouse(Windows.Forms.MouseButtons.Left, [to]))
+    End Sub
+
+    ' Right click at p, then the context menu's first item, as the hand picks it.
+    Private Shared Sub Right_click_menu(ByVal view As PictureBox, ByVal p As Point, ByVal menu As ContextMenuStrip)
+        Raise(view, "OnMouseMove", Mouse(Windows.Forms.MouseButtons.None, p))
+        Raise(view, "OnMouseClick", Mouse(Windows.Forms.MouseButtons.Right, p))
+        Assert.True(menu.Visible)
+        menu.Items(0).Select()
+        Raise(menu, "OnClick", Mouse(Windows.Forms.MouseButtons.Left, Point.Empty))
+        menu.Close()
+    End Sub
+
+    Private Shared Sub On_dialog(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso match(f))
+                                   If dialog Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   act(dialog)
+                                   If dialog.Visible Then dialog.Close()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    <Fact>
+    Public Sub Opens_with_net_volume_and_baffle_step()
+        Dim baffle = Open_baffle(False)
+        Try
+            ' Default 3-way box: inner outline (0.75" walls) about 85 L, less driver and the
+            ' midrange chamber's outside.
+            Dim net = BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume
+            Assert.InRange(net, 75.0, 82.0)
+            Assert.InRange(BCD.Spkr.driver2.Enclosure.Misc_dimensions.Net_volume, 1.0, 3.0)
+            Assert.Equal(Liters_to_units(net, "F"), baffle.Woofer_Volume_TextBox.Text)
+            ' Baffle step: about -6 dB at 10 Hz, 0 dB at the top; no floor or wall reflection.
+            Dim spl = baffle.SPL_Chart.Series(0).Points
+            Assert.Equal(500, spl.Count)
+            Assert.InRange(spl(0).YValues(0), -6.5, -4.5)
+            Assert.InRange(spl(499).YValues(0), -1.0, 1.0)
+            Assert.Equal(500, baffle.Phase_Chart.Series(0).Points.Count)
+            ' Chart Options redraws both charts; Add Response to Crossover sets Main's flag.
+            BCD.Project.Chart_options.X_Minor_Grid = False
+            Forms.Main.Redraw_Baffle_chart()
+            Assert.False(baffle.SPL_Chart.ChartAreas(0).AxisX.MinorGrid.Enabled)
+            Assert.False(baffle.Phase_Chart.ChartAreas(0).AxisX.MinorGrid.Enabled)
+            baffle.Baffle_enable_checkbox.Checked = True
+            Assert.True(Main.Baffle_response_enabled)
+            baffle.Baffle_enable_checkbox.Checked = False
+        Finally
+            BCD.Project.Chart_options.X_Minor_Grid = True
+            Close_all()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Dragging_a_front_corner_and_the_driver_updates_box_side_view_and_response()
+        Dim baffle = Open_baffle(False)
+        Try
+            Dim volume_before = BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume
+            ' Top right corner (200, 50) up and out to (220, 30): the side view's top follows.
+            Drag(baffle.PictureBox1, New Point(200, 50), New Point(220, 30))
+            Settle(baffle)
+            Assert.Equal(New Point(220, 30), BCD.Cabinet.Box.Front_Dimensions.corners(1))
+            Assert.Equal(30, BCD.Cabinet.Box.Side_Dimensions.corners(0).Y)
+            Assert.True(BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume > volume_before + 2)
+            ' The left side (segment 3) moves out as a whole.
+            Drag(baffle.PictureBox1, New Point(35, 175), New Point(10, 175))
+            Assert.Equal(10, BCD.Cabinet.Box.Front_Dimensions.corners(0).X)
+            Assert.Equal(10, BCD.Cabinet.Box.Front_Dimensions.corners(3).X)
+            ' The woofer (125, 230) moves up by 20 and its response is worked again.
+            Dim low_before = baffle.SPL_Chart.Series(0).Points(300).YValues(0)
+            Drag(baffle.PictureBox1, New Point(125, 230), New Point(125, 210))
+            Settle(baffle)
+            Assert.Equal(New Point(125, 210), BCD.Cabinet.Baffle.Driver1.center)
+            Assert.NotEqual(low_before, baffle.SPL_Chart.Series(0).Points(300).YValues(0))
+        Finally
+            Close_all()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Right_click_adds_and_deletes_corners_on_both_views()
+        Dim baffle = Open_baffle(False)
+        Try
+            ' Front: a corner added on the top segment can be picked and dragged at once.
+            Right_click_menu(baffle.PictureBox1, New Point(125, 50), baffle.Context_Insert_front)
+            Assert.Equal(5, BCD.Cabinet.Box.Front_Dimensions.number_of_corners)
+            Drag(baffle.PictureBox1, New Point(125, 50), New Point(125, 35))
+            Assert.Equal(New Point(125, 35), BCD.Cabinet.Box.Front_Dimensions.corners(1))
+            Assert.Equal(New Point(50, 50), BCD.Cabinet.Box.Front_Dimensions.corners(0))
+            ' Side: add on the back (segment 1), drag it out, then delete it again.
+            Right_click_menu(baffle.PictureBox2, New Point(200, 175), baffle.Context_Insert_side)
+            Assert.Equal(5, BCD.Cabinet.Box.Side_Dimensions.number_of_corners)
+            Dim box_only = BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume
+            Drag(baffle.PictureBox2, New Point(200, 175), New Point(240, 175))
+            Assert.Equal(New Point(240, 175), BCD.Cabinet.Box.Side_Dimensions.corners(2))
+            Assert.True(BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume > box_only + 2)
+            Right_click_menu(baffle.PictureBox2, New Point(240, 175), baffle.Context_Delete_side)
+            Assert.Equal(4, BCD.Cabinet.Box.Side_Dimensions.number_of_corners)
+            Assert.Equal(New Point(200, 300), Box_and_Baffle_draw.Box.side_view.corner(2))
+            ' The last four corners stay: deleting one of them does nothing.
+            Right_click_menu(baffle.PictureBox2, New Point(200, 300), baffle.Context_Delete_side)
+            Assert.Equal(4, BCD.Cabinet.Box.Side_Dimensions.number_of_corners)
+        Finally
+            Close_all()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Port_presets_and_calculated_port_come_off_the_net_volume()
+        Dim baffle = Open_baffle(False)
+        Try
+            Dim net = BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume
+            ' 2" by 4" port: pi * 1^2 * 4 = 12.57 in^3 = 0.206 L.
+            baffle.Port_2x4.PerformClick()
+            Assert.Equal(0.206, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume, 3)
+            Assert.Equal(net - BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume, 6)
+            ' The slot is 3" by 8" by 1/2": 12 in^3 = 0.197 L.
+            baffle.Slot_3x8.PerformClick()
+            Assert.Equal(0.197, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume, 3)
+            ' Calc'd: the box model's vent, 3" across and 7" long, pi * 1.5^2 * 7 = 49.5 in^3.
+            baffle.Woofer_Calced_Port_button.PerformClick()
+            Assert.Equal(0.811, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume, 3)
+        Finally
+            BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume = 0
+            Close_all()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Edit_opens_driver_displacement_with_volume_offset_and_labels()
+        Dim baffle = Open_baffle(False)
+        Try
+            Dim shown As String = Nothing, labelled As Boolean
+            On_dialog(Function(f) TypeOf f Is Driver_displacement,
+                      Sub(f)
+                          Dim d = DirectCast(f, Driver_displacement)
+                          shown = d.Total_Volume_TextBox.Text.Trim() & "|" & d.Acoustic_Offset_TextBox.Text.Trim()
+                          Dim sketch As New Bitmap(d.Driver_PictureBox.Width, d.Driver_PictureBox.Height)
+                          d.Driver_PictureBox.DrawToBitmap(sketch, New Rectangle(Point.Empty, sketch.Size))
+                          For x = 0 To sketch.Width - 1 Step 1
+                              For y = 0 To sketch.Height - 1
+                                  If sketch.GetPixel(x, y).ToArgb() = Color.DarkRed.ToArgb() AndAlso x < 100 Then labelled = True
+                              Next
+                          Next
+                      End Sub)
+            baffle.Edit_woofer_disp_button.PerformClick()
+            ' Default woofer: magnet 4" x 1" and frame, 0.03 cuft; acoustic centre -(7 - 1) = -6".
+            Assert.Equal(".03|-6", shown)
+            Assert.True(labelled, "the magnet labels left of the sketch")
+            Assert.Equal(-6.0, BCD.Spkr.driver1.acoustic_center)
+            Assert.Equal(BCD.Cabinet.Baffle.Driver1.relative_z_offset_to_meas_pt, -5.3, 1)
+        Finally
+            Close_all()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Two_way_tweeter_tab_is_driver3_with_its_own_response()
+        Dim baffle = Open_baffle(True)
+        Try
+            Assert.Equal(BCD.Spkr.driver3.driver_name, baffle.Driver_select_tab.TabPages(1).Text)
+            Dim woofer_1k = baffle.SPL_Chart.Series(0).Points(350).YValues(0)
+            baffle.Driver_select_tab.Focus()
+            baffle.Driver_select_tab.SelectedIndex = 1
+            Assert.Equal(2, Box_and_Baffle_draw.driver_number)
+            Settle(baffle)
+            ' The tweeter's curve (series 2) and the driver3 row of the responses the crossover reads.
+            Dim tweeter = baffle.SPL_Chart.Series(2).Points
+            Assert.Equal(500, tweeter.Count)
+            Assert.NotEqual(woofer_1k, tweeter(350).YValues(0))
+            Assert.Equal(tweeter(350).YValues(0), 20 * Math.Log10(Mag(Arrays.Baffle.Baffle_Response(2, 350))), 6)
+        Finally
+            Close_all()
+        End Try
+    End Sub
+
+End Class
