@@ -148,11 +148,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             YValues = New Double() {0.0}
         End Sub
 
-        Public Sub New(xValue As Double, yValue As Double)
-            Me.XValue = xValue
-            YValues = New Double() {yValue}
-        End Sub
-
     End Class
 
     Public Class DataPointCollection
@@ -232,11 +227,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         Public Sub New()
             Points = New DataPointCollection(Me)
-        End Sub
-
-        Public Sub New(name As String)
-            Me.New()
-            Me.Name = name
         End Sub
 
         ''' <summary>Name of the chart area the series is drawn in.</summary>
@@ -573,11 +563,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             CursorY = New Cursor() With {.Owner = Me}
         End Sub
 
-        Public Sub New(name As String)
-            Me.New()
-            Me.Name = name
-        End Sub
-
         ''' <summary>Fill of the plot area; Color.Empty leaves the chart background.</summary>
         Public Property BackColor As Color
             Get
@@ -650,13 +635,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         Private _docking As Docking = Docking.Right
         Private _alignment As StringAlignment = StringAlignment.Near
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(name As String)
-            Me.Name = name
-        End Sub
 
         Public Property Docking As Docking
             Get
