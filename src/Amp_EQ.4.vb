@@ -44,6 +44,12 @@ Partial Public Class Amp_EQ
         Qp_Textbox.Text = Str(BCD.Amp.Active_Filters.LT.Qp)
         LT_C2_TextBox.Text = Str(BCD.Amp.Active_Filters.LT.C2)
 
+        'MFBP filter, also shown when its check box is already ticked (the optimizer's result)
+        MFBP_C1_textbox.Text = Str(BCD.Amp.Active_Filters.MFBP.C)
+        R1_MFBP_textbox.Text = Str(BCD.Amp.Active_Filters.MFBP.R1)
+        R2_MFBP_textbox.Text = Str(BCD.Amp.Active_Filters.MFBP.R2)
+        R3_MFBP_textbox.Text = Str(BCD.Amp.Active_Filters.MFBP.R3)
+
         'filters
         Rumble_CheckBox.Checked = BCD.Amp.Active_Filters.Rumble.Enabled
         LT_CheckBox.Checked = BCD.Amp.Active_Filters.LT.Enabled
