@@ -6,6 +6,10 @@ Partial Public Class Box_model
         mid1 = 1
         what_if = 2
     End Enum
+    ' The row of driver_data that holds the measured SPL
+    Private Enum measure_type
+        spl = driver_FRDdata.Ampl
+    End Enum
     Public Delegate Sub Update_Delegate()
 
 

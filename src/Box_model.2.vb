@@ -52,7 +52,8 @@ Partial Public Class Box_model
     Public Diam_Len_Vents_Units_Flag As String = "I"        'Diameter of vents units M, C, I
     Public Len_Vents_Units_Flag As String = "I"              'Vent length units M, C, I
     Public PR_Mms_Units_Flag As String = "G"                'PR Mms units K, G
-    Public Shared PR_form As PR_spec = New PR_spec
+    ' The default instance, the one PR_dataview and PR_close_del reach as PR_spec.
+    Public Shared PR_form As PR_spec = My.Forms.PR_spec
     Public Shared Driver1_calculated_offset As Double = 0.0
     Public Shared Driver2_calculated_offset As Double = 0.0
     Public Derived_param_chart_active As Boolean = False

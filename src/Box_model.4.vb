@@ -192,7 +192,8 @@ Partial Public Class Box_model
     End Sub
 
     Private Sub DerivedParametersToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DerivedParametersToolStripMenuItem.Click
-        Dim frm As Derived = New Derived
+        ' The default instance, the one that Calc_derived (called as Derived.Calc_derived) fills.
+        Dim frm As Derived = My.Forms.Derived
         frm.Show()
     End Sub
 
@@ -337,7 +338,9 @@ Partial Public Class Box_model
     Private Sub Qts_edit_Button_Click(sender As System.Object, e As System.EventArgs) Handles What_if_Qts_edit_Button.Click
         Dim Qts_calc As Qts_calc_Whatif = New PSD_Lite.Qts_calc_Whatif
         Qts_calc.ShowDialog()
-        ' Str puts a leading space before a non-negative number. Val still reads it.
+        ' Str puts a leading space before a non-negative number. Val still reads it. The box is
+        ' focused first so its TextChanged handler stores the new Qts in the what-if woofer.
+        What_if_Qts_TextBox.Focus()
         What_if_Qts_TextBox.Text = Str(Math.Round(Derived.Qts, 2))
         Derived.Calc_derived()
     End Sub
@@ -382,7 +385,8 @@ Partial Public Class Box_model
     End Sub
 
     Private Sub Re_edit_Button_Click(sender As System.Object, e As System.EventArgs) Handles What_if_Re_edit_Button.Click
-        Dim Dcr_form As DCR_calc = New DCR_calc
+        ' The default instance, whose Series_res Calc_derived reads back as Rs.
+        Dim Dcr_form As DCR_calc = My.Forms.DCR_calc
         ' The dialog edits Derived.speaker. The woofer is copied in before ShowDialog and read
         ' back after it closes.
         Derived.speaker = BCD.Cabinet.Woofer

@@ -505,7 +505,8 @@ Public Class Main
     Private Sub Design_Woofer_Box_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Design_Woofer_Box_Button.Click
         If Not Woofer_box_window_open_flag Then
 
-            Dim BenLine_form1 As New Box_model
+            ' The default instance: Derived, Benson, PR_spec and PR_dataview reach this window as Box_model.
+            Dim BenLine_form1 As Box_model = My.Forms.Box_model
 
             Redraw_Woofer_SPL_chart = AddressOf BenLine_form1.SPL_chart_init
             Update_Benson_delegate = AddressOf BenLine_form1.Update_Benson_delegated
