@@ -491,6 +491,9 @@ Partial Class Box_model
         Me.Sealed_Vol_units_Button.Location = New System.Drawing.Point(195, 10)
         Me.Sealed_Vol_units_Button.Size = New System.Drawing.Size(60, 24)
         Me.Sealed_Vol_units_Button.Name = "Sealed_Vol_units_Button"
+        'The volume choices act only on a focused click. Mono checks an AutoCheck radio button as
+        'focus enters it, before it is focused, which would skip the click; without AutoCheck Mono
+        'checks it on the click itself.
         Me.GroupBox1.Controls.AddRange(New System.Windows.Forms.Control() {Me.Sealed_Calc_Vol_button, Me.Sealed_Baffle_Vol_button})
         Me.GroupBox1.Location = New System.Drawing.Point(270, 4)
         Me.GroupBox1.Size = New System.Drawing.Size(200, 70)
@@ -498,10 +501,12 @@ Partial Class Box_model
         Me.Sealed_Calc_Vol_button.Location = New System.Drawing.Point(10, 18)
         Me.Sealed_Calc_Vol_button.Size = New System.Drawing.Size(180, 20)
         Me.Sealed_Calc_Vol_button.Name = "Sealed_Calc_Vol_button"
+        Me.Sealed_Calc_Vol_button.AutoCheck = False
         Me.Sealed_Calc_Vol_button.Text = "Calculated volume"
         Me.Sealed_Baffle_Vol_button.Location = New System.Drawing.Point(10, 42)
         Me.Sealed_Baffle_Vol_button.Size = New System.Drawing.Size(180, 20)
         Me.Sealed_Baffle_Vol_button.Name = "Sealed_Baffle_Vol_button"
+        Me.Sealed_Baffle_Vol_button.AutoCheck = False
         Me.Sealed_Baffle_Vol_button.Text = "Baffle net volume"
         Me.Label28.Location = New System.Drawing.Point(8, 85)
         Me.Label28.Size = New System.Drawing.Size(110, 18)
@@ -536,10 +541,12 @@ Partial Class Box_model
         Me.Vented_Calc_Vol_button.Location = New System.Drawing.Point(10, 18)
         Me.Vented_Calc_Vol_button.Size = New System.Drawing.Size(180, 20)
         Me.Vented_Calc_Vol_button.Name = "Vented_Calc_Vol_button"
+        Me.Vented_Calc_Vol_button.AutoCheck = False
         Me.Vented_Calc_Vol_button.Text = "Calculated volume"
         Me.Vented_Baffle_Vol_button.Location = New System.Drawing.Point(10, 42)
         Me.Vented_Baffle_Vol_button.Size = New System.Drawing.Size(180, 20)
         Me.Vented_Baffle_Vol_button.Name = "Vented_Baffle_Vol_button"
+        Me.Vented_Baffle_Vol_button.AutoCheck = False
         Me.Vented_Baffle_Vol_button.Text = "Baffle net volume"
         Me.Label74.Location = New System.Drawing.Point(8, 85)
         Me.Label74.Size = New System.Drawing.Size(110, 18)
@@ -617,10 +624,12 @@ Partial Class Box_model
         Me.PR_Calc_Vol_button.Location = New System.Drawing.Point(10, 18)
         Me.PR_Calc_Vol_button.Size = New System.Drawing.Size(180, 20)
         Me.PR_Calc_Vol_button.Name = "PR_Calc_Vol_button"
+        Me.PR_Calc_Vol_button.AutoCheck = False
         Me.PR_Calc_Vol_button.Text = "Calculated volume"
         Me.PR_Baffle_Vol_button.Location = New System.Drawing.Point(10, 42)
         Me.PR_Baffle_Vol_button.Size = New System.Drawing.Size(180, 20)
         Me.PR_Baffle_Vol_button.Name = "PR_Baffle_Vol_button"
+        Me.PR_Baffle_Vol_button.AutoCheck = False
         Me.PR_Baffle_Vol_button.Text = "Baffle net volume"
         Me.Label50.Location = New System.Drawing.Point(8, 85)
         Me.Label50.Size = New System.Drawing.Size(110, 18)
