@@ -28,6 +28,7 @@ Partial Class Driver_dataview
         Me.DriversTableAdapter = New PSD_Lite.Driver_dataDataSetTableAdapters.DriversTableAdapter()
         Me.DriversBindingNavigator = New System.Windows.Forms.BindingNavigator(True)
         Me.DriversBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
+        Me.Use_driver_Button = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
         Me.DriversDataGridView = New System.Windows.Forms.DataGridView()
         CType(Me.Driver_dataDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -54,7 +55,7 @@ Partial Class Driver_dataview
         'DriversBindingNavigator
         '
         Me.DriversBindingNavigator.BindingSource = Me.DriversBindingSource
-        Me.DriversBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DriversBindingNavigatorSaveItem, Me.ToolStripButton1})
+        Me.DriversBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DriversBindingNavigatorSaveItem, Me.Use_driver_Button, Me.ToolStripButton1})
         Me.DriversBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.DriversBindingNavigator.Name = "DriversBindingNavigator"
         Me.DriversBindingNavigator.Size = New System.Drawing.Size(912, 25)
@@ -69,6 +70,14 @@ Partial Class Driver_dataview
         Me.DriversBindingNavigatorSaveItem.Text = "Save"
         Me.DriversBindingNavigatorSaveItem.ToolTipText = "Save Data"
         '
+        'Use_driver_Button
+        '
+        Me.Use_driver_Button.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.Use_driver_Button.Name = "Use_driver_Button"
+        Me.Use_driver_Button.Size = New System.Drawing.Size(70, 22)
+        Me.Use_driver_Button.Text = "Use driver"
+        Me.Use_driver_Button.ToolTipText = "Use the current row's driver"
+        '
         'ToolStripButton1
         '
         Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
@@ -80,6 +89,7 @@ Partial Class Driver_dataview
         '
         'DriversDataGridView
         '
+        Me.DriversDataGridView.AllowUserToAddRows = False
         Me.DriversDataGridView.AutoGenerateColumns = True
         Me.DriversDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DriversDataGridView.DataSource = Me.DriversBindingSource
@@ -97,7 +107,7 @@ Partial Class Driver_dataview
         Me.Controls.Add(Me.DriversDataGridView)
         Me.Controls.Add(Me.DriversBindingNavigator)
         Me.Name = "Driver_dataview"
-        Me.Text = "Driver database - click a row header to use that driver"
+        Me.Text = "Driver database"
         CType(Me.Driver_dataDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DriversBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DriversBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
@@ -113,6 +123,7 @@ Partial Class Driver_dataview
     Friend WithEvents DriversTableAdapter As PSD_Lite.Driver_dataDataSetTableAdapters.DriversTableAdapter
     Friend WithEvents DriversBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents DriversBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Use_driver_Button As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents DriversDataGridView As System.Windows.Forms.DataGridView
 End Class

@@ -7,8 +7,7 @@ Public Class Driver_dataview
 
     Private Sub DriversBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DriversBindingNavigatorSaveItem.Click
         ' Commit the cell being edited first, otherwise Update misses the pending change.
-        Me.Validate()
-        Me.DriversBindingSource.EndEdit()
+        If Not Commit_edit() Then Exit Sub
         Me.DriversTableAdapter.Update(Me.Driver_dataDataSet.Drivers)
 
     End Sub
@@ -25,16 +24,44 @@ Public Class Driver_dataview
         For i As Integer = 0 To Math.Min(shown.Length, DriversDataGridView.Columns.Count) - 1
             DriversDataGridView.Columns(i).Visible = shown(i)
         Next
+        If DriversDataGridView.Columns.Count > 1 Then
+            DriversDataGridView.Columns(0).HeaderText = "Size"
+            DriversDataGridView.Columns(1).HeaderText = "Name"
+        End If
 
     End Sub
 
     Private Sub DriversDataGridView_RowHeaderMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DriversDataGridView.RowHeaderMouseClick
-        ' The empty new-entry row holds no driver, so clicking its header does nothing.
-        If e.RowIndex < 0 OrElse DriversDataGridView.Rows(e.RowIndex).IsNewRow Then Exit Sub
-        Me.DriversBindingSource.EndEdit()
-        Pick_driver(CType(DriversDataGridView.Rows(e.RowIndex).DataBoundItem, DataRowView).Row)
+        If e.RowIndex < 0 Then Exit Sub
+        Me.DriversBindingSource.Position = e.RowIndex
+        Use_driver_Button_Click(sender, e)
 
     End Sub
+
+    ''' <summary>
+    ''' Picks the current row. Mono's grid raises no RowHeaderMouseClick, so this button is the way
+    ''' to pick there.
+    ''' </summary>
+    Private Sub Use_driver_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Use_driver_Button.Click
+        If Me.DriversBindingSource.Current Is Nothing OrElse Not Commit_edit() Then Exit Sub
+        Pick_driver(CType(Me.DriversBindingSource.Current, DataRowView).Row)
+
+    End Sub
+
+    ''' <summary>
+    ''' Ends the edit of the current row. A row without a name, Fs, Vas or Qts cannot be kept, and
+    ''' the user is told why.
+    ''' </summary>
+    Private Function Commit_edit() As Boolean
+        Try
+            Me.Validate()
+            Me.DriversBindingSource.EndEdit()
+            Return True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text)
+            Return False
+        End Try
+    End Function
 
     ''' <summary>
     ''' Copies the driver's name, maker, part number and T/S parameters to whichever driver
