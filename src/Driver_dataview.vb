@@ -54,7 +54,9 @@ Public Class Driver_dataview
     ''' </summary>
     Private Function Commit_edit() As Boolean
         Try
+            ' Mono's Validate does nothing, so the grid ends its own edit as well.
             Me.Validate()
+            Me.DriversDataGridView.EndEdit()
             Me.DriversBindingSource.EndEdit()
             Return True
         Catch ex As Exception

@@ -54,6 +54,7 @@ Partial Class PR_dataview
         Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.Use_PR_Button = New System.Windows.Forms.ToolStripButton()
         CType(Me.PR_dataDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Passive_RadiatorsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Passive_RadiatorsBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -87,7 +88,7 @@ Partial Class PR_dataview
         Me.Passive_RadiatorsBindingNavigator.BindingSource = Me.Passive_RadiatorsBindingSource
         Me.Passive_RadiatorsBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.Passive_RadiatorsBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
-        Me.Passive_RadiatorsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.Passive_RadiatorsBindingNavigatorSaveItem, Me.ToolStripButton1})
+        Me.Passive_RadiatorsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.Passive_RadiatorsBindingNavigatorSaveItem, Me.Use_PR_Button, Me.ToolStripButton1})
         Me.Passive_RadiatorsBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.Passive_RadiatorsBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.Passive_RadiatorsBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -194,6 +195,7 @@ Partial Class PR_dataview
         '
         'Passive_RadiatorsDataGridView
         '
+        Me.Passive_RadiatorsDataGridView.AllowUserToAddRows = False
         Me.Passive_RadiatorsDataGridView.AutoGenerateColumns = False
         Me.Passive_RadiatorsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Passive_RadiatorsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
@@ -292,6 +294,14 @@ Partial Class PR_dataview
         Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
         Me.DataGridViewTextBoxColumn11.Width = 58
         '
+        'Use_PR_Button
+        '
+        Me.Use_PR_Button.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.Use_PR_Button.Name = "Use_PR_Button"
+        Me.Use_PR_Button.Size = New System.Drawing.Size(50, 22)
+        Me.Use_PR_Button.Text = "Use PR"
+        Me.Use_PR_Button.ToolTipText = "Use the current row's passive radiator"
+        '
         'ToolStripButton1
         '
         Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
@@ -352,4 +362,5 @@ Partial Class PR_dataview
     Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Use_PR_Button As System.Windows.Forms.ToolStripButton
 End Class

@@ -2,7 +2,9 @@ Public Class PR_dataview
 
     Private Sub Passive_RadiatorsBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Passive_RadiatorsBindingNavigatorSaveItem.Click
         ' Commit the cell being edited first, otherwise UpdateAll misses the pending change.
+        ' Mono's Validate does nothing, so the grid ends its own edit as well.
         Me.Validate()
+        Me.Passive_RadiatorsDataGridView.EndEdit()
         Me.Passive_RadiatorsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PR_dataDataSet)
 
@@ -14,9 +16,9 @@ Public Class PR_dataview
     End Sub
 
     Private Sub Passive_RadiatorsDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles Passive_RadiatorsDataGridView.RowHeaderMouseClick
-        ' The last grid row is the empty new-entry row and holds no part, so clicking its header
-        ' does nothing.
-        If Passive_RadiatorsDataGridView.SelectedRows(0).Index = Passive_RadiatorsDataGridView.Rows.Count - 1 Then Exit Sub
+        ' Rows are added through the navigator only (Mono's grid fails on its new-entry row), so
+        ' every grid row holds a part.
+        If Passive_RadiatorsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim spec_area As New Box_spec
 
         'Identify which box we're working on
@@ -81,6 +83,20 @@ Public Class PR_dataview
 
     End Function
 
+
+    ''' <summary>
+    ''' Picks the current row as clicking its row header does. Mono's grid raises no
+    ''' RowHeaderMouseClick, so this button is the way to pick there.
+    ''' </summary>
+    Private Sub Use_PR_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Use_PR_Button.Click
+        If Passive_RadiatorsDataGridView.CurrentRow Is Nothing Then Exit Sub
+        Me.Validate()
+        Me.Passive_RadiatorsDataGridView.EndEdit()
+        Me.Passive_RadiatorsBindingSource.EndEdit()
+        Passive_RadiatorsDataGridView.ClearSelection()
+        Passive_RadiatorsDataGridView.CurrentRow.Selected = True
+        Passive_RadiatorsDataGridView_CellContentClick(sender, Nothing)
+    End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Me.Close()
