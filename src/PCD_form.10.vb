@@ -8,7 +8,7 @@ Partial Public Class PCD_form
   ''' partway, earlier fields hold the file's values and later ones keep what they had before.
   ''' </summary>
   Public Sub parse_CSP(ByVal CSP_stream)
-    Dim Xover As Object ' issue 8: Crossover.Crossover names no type
+    Dim Xover As Crossover_spec
     Dim i As Integer
 
     Dim configuration As String = ""

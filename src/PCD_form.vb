@@ -34,18 +34,18 @@ Partial Public Class PCD_form
     ''' </summary>
     Public Shared validated_flag As Boolean
     '===============BOM Variables======================
-    Dim inductor_values() As Double
     ''' <summary>
-    ''' Dim at class level makes these Private; declared without bounds, each array is Nothing until
-    ''' sized or assigned, so reading its Length or an element first throws a
-    ''' NullReferenceException.
+    ''' The stepping tables of Get_next_value, Shared like it: inductors in mH, capacitors in µF,
+    ''' resistors, DCR and ESR in ohms (E12 steps), capacitor dissipation factors, frequencies in Hz
+    ''' (third octaves) and offsets in inches (0.1 inch steps).
     ''' </summary>
-    Dim capacitor_values() As Double
-    Dim resistor_values() As Double
-    Dim DCR_values() As Double
-    Dim DF_values() As Double
-    Dim frequency_values() As Double
-    Dim Offset_values() As Double
+    Shared inductor_values() As Double = E12_values(0.1, 100)
+    Shared capacitor_values() As Double = E12_values(0.1, 1000)
+    Shared resistor_values() As Double = E12_values(0.1, 1000)
+    Shared DCR_values() As Double = E12_values(0.01, 10)
+    Shared DF_values() As Double = {0.001, 0.002, 0.005, 0.01, 0.02, 0.05, 0.1}
+    Shared frequency_values() As Double = {20, 25, 31.5, 40, 50, 63, 80, 100, 125, 160, 200, 250, 315, 400, 500, 630, 800, 1000, 1250, 1600, 2000, 2500, 3150, 4000, 5000, 6300, 8000, 10000, 12500, 16000, 20000}
+    Shared Offset_values() As Double = Step_values(-24, 24, 0.1)
     '=======XO filter variables========================
 
     Public Shared driver_number As Integer

@@ -4,37 +4,10 @@ Partial Public Class PCD_form
     Public Shared Target_type As String
     Public Shared Target_HP_enabled, Target_BP1_LP_enabled, Target_BP1_HP_enabled As Boolean
     Public Shared Target_magnitude(3, Samples - 1) As Double
-    Public Shared Function Get_next_value(ByVal delta As Integer, ByVal kind As String, ByVal value As Double) As Double
-        Throw New NotImplementedException("issue 8")
-    End Function
     Sub Update_Passive_Response(ByVal driver As Integer)
         Throw New NotImplementedException("issue 8")
     End Sub
     Sub Load_XML()
-        Throw New NotImplementedException("issue 8")
-    End Sub
-    Sub Load_HP_Textbook(ByVal driver, ByVal Textbook_HP_Freq, ByVal Textbook_HP_type)
-        Throw New NotImplementedException("issue 8")
-    End Sub
-    Sub Load_BP1_HP_Textbook(ByVal driver, ByVal Textbook_BP1_HP_Freq, ByVal Textbook_BP1_HP_type)
-        Throw New NotImplementedException("issue 8")
-    End Sub
-    Function get_impedance(ByVal driver, ByVal freq) As Double
-        Throw New NotImplementedException("issue 8")
-    End Function
-    Function impedance(ByVal driver, ByVal freq) As Double
-        Throw New NotImplementedException("issue 8")
-    End Function
-    Sub Textbox_Changed(ByVal box As TextBox, ByVal part As Object, ByVal kind As String)
-        Throw New NotImplementedException("issue 8")
-    End Sub
-    Sub Textbox_Mousewheel(ByVal box As TextBox, ByVal part As Object, ByVal kind As String, ByVal e As MouseEventArgs)
-        Throw New NotImplementedException("issue 8")
-    End Sub
-    Sub Textbox_validate(ByVal box As TextBox, ByVal part As Object, ByVal kind As String)
-        Throw New NotImplementedException("issue 8")
-    End Sub
-    Sub Textbox_Mousehover(ByVal box As TextBox, ByVal kind As String, ByVal component As Component_enum)
         Throw New NotImplementedException("issue 8")
     End Sub
     Sub Draw_Short_wire(ByVal e As PaintEventArgs, ByVal offset_point As Point, ByVal horizontal As Boolean)
