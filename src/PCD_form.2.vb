@@ -18,7 +18,7 @@ Partial Public Class PCD_form
     Public Shared PCD_form_loaded_flag As Boolean
 
 
-    Private Sub PCD_form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PCD_form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Color_Chooser.Color_set(Me)
 
@@ -60,7 +60,7 @@ Partial Public Class PCD_form
         End Select
     End Sub
 
-    Private Sub PCD_form_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PCD_form_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         Dim crossover_tab_size_diff As Integer
 
         Dim chart_tab_size_diff As Integer
@@ -106,7 +106,7 @@ Partial Public Class PCD_form
         End If
     End Sub
 
-    Private Sub PCD_form_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PCD_form_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
         PCD_window_open_flag = False
     End Sub
 

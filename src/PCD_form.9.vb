@@ -393,8 +393,8 @@ Partial Public Class PCD_form
     ''' The first index selects a response row and the second is the frequency point 0 to 499,
     ''' matching Main.Frequency.
     ''' </summary>
-    Public Shared Crossover_magnitude(,) As Double
-    Public Shared Crossover_phase(,) As Double
+    Public Shared Crossover_magnitude(3, Samples - 1) As Double
+    Public Shared Crossover_phase(3, Samples - 1) As Double
 
     Private Sub SaveSPLAsFRDToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveSPLAsFRDToolStripMenuItem.Click
         ' Displays a SaveFileDialog so the user can save
