@@ -249,16 +249,13 @@ Partial Public Class PCD_form
 
 #Region "Charts"
     ''' <summary>
-    ''' Clears every curve and names the driver curves after the drivers of the configuration.
+    ''' Clears every curve of the four charts.
     ''' </summary>
     Sub chart_init()
         For Each chart As Chart In New Chart() {Crossover_Chart, Crossover_Phase_Chart, Impedance_chart, Impedance_Phase_Chart}
             For i As Integer = 0 To chart.Series.Count - 1
                 chart.Series(i).Points.Clear()
             Next
-            chart.Series(0).LegendText = BCD.Spkr.driver1.driver_name
-            chart.Series(1).LegendText = BCD.Spkr.driver2.driver_name
-            chart.Series(2).LegendText = BCD.Spkr.driver3.driver_name
         Next
     End Sub
 
@@ -363,7 +360,6 @@ Partial Public Class PCD_form
         End If
         Crossover_Phase_Chart.ChartAreas(0).AxisY.Maximum = 180
         Crossover_Phase_Chart.ChartAreas(0).AxisY.Minimum = -180
-        Crossover_Phase_Chart.ChartAreas(0).AxisY.Interval = 45
 
         max_value = 0
         For d As Integer = 0 To 3
@@ -416,7 +412,6 @@ Partial Public Class PCD_form
         End If
         Impedance_Phase_Chart.ChartAreas(0).AxisY.Maximum = 90
         Impedance_Phase_Chart.ChartAreas(0).AxisY.Minimum = -90
-        Impedance_Phase_Chart.ChartAreas(0).AxisY.Interval = 30
     End Sub
 #End Region
 
