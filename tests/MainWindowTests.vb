@@ -13,6 +13,8 @@ Public Class MainWindowTests
                                     Global.PSD_Lite.My.MyProject.Forms.Main.Close()
                                 End Sub
         closer.Start()
+        ' Other tests may have shown Main already: the start builds it anew
+        Global.PSD_Lite.My.MyProject.Forms.Main = Nothing
         Global.PSD_Lite.My.MyProject.Application.Run(New String() {})
         Assert.Equal(CInt(Sys_config_type.Sys_3_way), shown_config)
     End Sub
