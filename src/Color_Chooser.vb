@@ -6,6 +6,7 @@
 Public Class Color_Chooser
 
     Private Sub Color_Chooser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Color_set(Me)
         For Each field In GetType(Color_scheme).GetFields()
             Dim Swatch As New Button With {.Width = 60, .Tag = field, .FlatStyle = FlatStyle.Flat,
                                            .BackColor = get_color_from_XML(field.GetValue(Main.BCD.Project.Color_options))}
@@ -14,7 +15,6 @@ Public Class Color_Chooser
                                                                .Text = field.Name.Replace("_HTML", "").Replace("_", " ")})
             Color_TableLayoutPanel.Controls.Add(Swatch)
         Next
-        Color_set(Me)
     End Sub
 
     Private Sub Swatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
