@@ -3,6 +3,25 @@
 ''' </summary>
 Public Class MainWindowTests
 
+    Private ReadOnly main_form As PSD_Lite.Main = Global.PSD_Lite.My.MyProject.Forms.Main
+
+    ''' <summary>
+    ''' Closes the first open window of type T once it shows, which ends its ShowDialog.
+    ''' </summary>
+    Private Shared Sub Close_when_shown(Of T As Form)()
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    For Each window As Form In Application.OpenForms
+                                        If TypeOf window Is T Then
+                                            closer.Stop()
+                                            window.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+    End Sub
+
     <Fact>
     Public Sub Start_opens_the_3_way_default()
         Dim shown_config As Integer = -1
@@ -17,6 +36,64 @@ Public Class MainWindowTests
         Global.PSD_Lite.My.MyProject.Forms.Main = Nothing
         Global.PSD_Lite.My.MyProject.Application.Run(New String() {})
         Assert.Equal(CInt(Sys_config_type.Sys_3_way), shown_config)
+    End Sub
+
+    <Fact>
+    Public Sub Configuration_buttons_set_the_drivers_and_crossover_defaults()
+        main_form.Show()
+        main_form.Config_single_driver_Button.Checked = True
+        Assert.Equal(Sys_config_type.Sys_other, BCD.Spkr.Configuration)
+        Assert.False(BCD.Spkr.driver3.active)
+        Assert.Equal(1000.0, BCD.Crossover.Woofer.Init_LP.Textbook_freq)
+
+        main_form.Config_2_way_Button.Checked = True
+        Assert.Equal(Sys_config_type.Sys_2_way, BCD.Spkr.Configuration)
+        Assert.False(BCD.Spkr.driver2.active)
+        Assert.True(BCD.Spkr.driver3.active)
+        Assert.Equal(2000.0, BCD.Crossover.Tweeter.Init_HP.Textbook_freq)
+
+        main_form.Config_3_way_Button.Checked = True
+        Assert.Equal(3, BCD.Spkr.number_of_drivers)
+        Assert.True(BCD.Spkr.driver2.active)
+        Assert.Equal(300.0, BCD.Crossover.Mid1.Init_HP.Textbook_freq)
+    End Sub
+
+    <Fact>
+    Public Sub A_design_saved_in_2_way_loads_into_a_3_way_window()
+        main_form.Show()
+        main_form.Config_2_way_Button.Checked = True
+        BCD.Project.Project_name = "saved 2-way"
+        Dim serializer As New System.Xml.Serialization.XmlSerializer(GetType(Project_XML))
+        Dim saved As New StringWriter()
+        serializer.Serialize(saved, BCD)
+
+        main_form.Config_3_way_Button.Checked = True
+        BCD = CType(serializer.Deserialize(New StringReader(saved.ToString())), Project_XML)
+        main_form.XML_Load()
+
+        Assert.True(main_form.Config_2_way_Button.Checked)
+        Assert.Equal(Sys_config_type.Sys_2_way, BCD.Spkr.Configuration)
+        Assert.Equal("saved 2-way", BCD.Project.Project_name)
+    End Sub
+
+    <Fact>
+    Public Sub Color_scheme_applies_to_the_main_window()
+        main_form.Show()
+        BCD.Project.Color_options.group_color_back_HTML = Color_Chooser.set_color_to_HTML(Color.Khaki)
+        Close_when_shown(Of Color_Chooser)()
+        main_form.ColorSchemeToolStripMenuItem.PerformClick()
+        Assert.Equal(Color.Khaki.ToArgb(), main_form.Configuration_group.BackColor.ToArgb())
+        BCD.Project.Color_options = New Color_scheme
+    End Sub
+
+    <Fact>
+    Public Sub Default_units_switch_between_english_and_metric()
+        main_form.Metric_units_MenuItem.PerformClick()
+        Assert.Equal("M", BCD.Project.Units_default)
+        Assert.False(main_form.English_units_MenuItem.Checked)
+        main_form.English_units_MenuItem.PerformClick()
+        Assert.Equal("E", BCD.Project.Units_default)
+        Assert.False(main_form.Metric_units_MenuItem.Checked)
     End Sub
 
 End Class
