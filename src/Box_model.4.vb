@@ -338,7 +338,9 @@ Partial Public Class Box_model
     Private Sub Qts_edit_Button_Click(sender As System.Object, e As System.EventArgs) Handles What_if_Qts_edit_Button.Click
         Dim Qts_calc As Qts_calc_Whatif = New PSD_Lite.Qts_calc_Whatif
         Qts_calc.ShowDialog()
-        ' Str puts a leading space before a non-negative number. Val still reads it.
+        ' Str puts a leading space before a non-negative number. Val still reads it. The box is
+        ' focused first so its TextChanged handler stores the new Qts in the what-if woofer.
+        What_if_Qts_TextBox.Focus()
         What_if_Qts_TextBox.Text = Str(Math.Round(Derived.Qts, 2))
         Derived.Calc_derived()
     End Sub

@@ -11,6 +11,7 @@ Public Class BoxModelTests
     Private Shared ReadOnly Forms As Global.PSD_Lite.My.MyProject.MyForms = Global.PSD_Lite.My.MyProject.Forms
 
     Private Shared Function Open_box() As Box_model
+        BCD.Project.Units_default = "D"                 ' volumes in litres, as the tests type them
         Forms.Main.Show()
         Forms.Main.Design_Woofer_Box_Button.PerformClick()
         Application.DoEvents()
