@@ -16,7 +16,9 @@ Public Class PR_spec
         Me.Hide()
     End Sub
     Public Sub Close_me()
-        Me.Hide()
+        ' Called while PR_dataview's dialog still runs: ending this dialog through its result leaves
+        ' the windows under it enabled under Mono, where hiding it doesn't
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     ''' <summary>
