@@ -96,4 +96,64 @@ Public Class MainWindowTests
         Assert.False(main_form.Metric_units_MenuItem.Checked)
     End Sub
 
+    Private Shared Function Open_windows(Of T As Form)() As List(Of T)
+        Return Application.OpenForms.OfType(Of T)().Where(Function(window) window.Visible).ToList()
+    End Function
+
+    Private Shared Sub Opens_one_at_a_time(Of T As Form)(ByVal button As Button)
+        button.PerformClick()
+        button.PerformClick()
+        Application.DoEvents()
+        Dim first = Open_windows(Of T)()
+        Assert.Equal(1, first.Count)
+        first(0).Close()
+        Application.DoEvents()
+        Assert.Empty(Open_windows(Of T)())
+        button.PerformClick()
+        Application.DoEvents()
+        Dim again = Open_windows(Of T)()
+        Assert.Equal(1, again.Count)
+        again(0).Close()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Each_design_window_opens_once_and_again_after_closing()
+        main_form.Show()
+        main_form.Config_3_way_Button.Checked = True
+        Opens_one_at_a_time(Of Select_drivers)(main_form.Specify_Drivers_Button)
+        Opens_one_at_a_time(Of PCD_form)(main_form.Crossover_design_button)
+        Opens_one_at_a_time(Of Amp_EQ)(main_form.Specify_Amp_Button)
+        Opens_one_at_a_time(Of Box_and_Baffle_draw)(main_form.Design_Baffle_Button)
+        Opens_one_at_a_time(Of Box_model)(main_form.Design_Woofer_Box_Button)
+    End Sub
+
+    <Fact>
+    Public Sub Chart_options_redraw_the_open_windows()
+        main_form.Show()
+        main_form.Crossover_design_button.PerformClick()
+        main_form.Design_Baffle_Button.PerformClick()
+        Application.DoEvents()
+        Dim crossover = Open_windows(Of PCD_form)().Single()
+        Dim baffle = Open_windows(Of Box_and_Baffle_draw)().Single()
+        BCD.Project.Chart_options.Background_color_HTML = Color_Chooser.set_color_to_HTML(Color.Khaki)
+        Close_when_shown(Of chart_options)()
+        main_form.ChartDefaultsToolStripMenuItem.PerformClick()
+        For Each window As Form In {crossover, baffle}
+            Dim charts = Controls_of(Of DataVisualization.Charting.Chart)(window)
+            Assert.Contains(charts, Function(chart) chart.BackColor.ToArgb() = Color.Khaki.ToArgb())
+            window.Close()
+        Next
+        BCD.Project.Chart_options = New chart_spec
+    End Sub
+
+    Private Shared Function Controls_of(Of T As Control)(ByVal parent As Control) As List(Of T)
+        Dim found As New List(Of T)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is T Then found.Add(child)
+            found.AddRange(Controls_of(Of T)(child))
+        Next
+        Return found
+    End Function
+
 End Class
