@@ -23,6 +23,10 @@ Partial Public Class Select_drivers
 
         Call Color_Chooser.Color_set(Me)
 
+        ' The designed size is the smallest the Resize handler lets the window take.
+        Original_form_height = Me.Height
+        Original_form_width = Me.Width
+
         Call Tab_init()
 
         Call Arrays_init()

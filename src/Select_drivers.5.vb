@@ -141,6 +141,8 @@ Partial Public Class Select_drivers
         Dim nextstate(121) As Integer
         Dim line As Integer
 
+        ' Columns 0 to 2 take frequency, level and phase; Unwrap_FRD fills column 3.
+        ReDim FRD_data(maxFRDsamples, 3)
         'initialize data array so log-log interpolator won't die
         For line = 0 To maxFRDsamples
             FRD_data(line, 0) = 0

@@ -241,12 +241,13 @@ Partial Public Class Select_drivers
 
 
     ''' <summary>
-    ''' FRD_page must already exist, since it is used without a check. The shared readers and
-    ''' filenames it leaves behind are what get parsed after the modal dialog closes.
+    ''' A new FRD_page is made for each use. The shared readers and filenames it leaves behind are
+    ''' what get parsed after the modal dialog closes.
     ''' </summary>
     Private Sub Open_from_URL_menuitem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open_from_URL_menuitem.Click
         Dim CLIENT As New Net.WebClient
 
+        FRD_page = New Open_from_Web
 
         FRD_page.FRD_WebBrowser.Navigate("http://www.frd-library.example/Reference/FRD_data/FRD.php")
         FRD_page.ShowDialog()

@@ -1,5 +1,6 @@
 Option Strict On
 Imports System.Windows.Forms.DataVisualization.Charting
+Imports FRDRow = PSD_Lite.Select_drivers.FRDRow
 
 Public Class ZMA_view
     Private ZMA_driver_index As Integer
@@ -47,14 +48,14 @@ Public Class ZMA_view
     Sub Arrays_init()
         Dim F_index As Integer
         For F_index = 0 To 499
-            ZMA1_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
-            ZMA1_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
+            ZMA1_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
+            ZMA1_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
 
-            ZMA2_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
-            ZMA2_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
+            ZMA2_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
+            ZMA2_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
 
-            ZMA3_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
-            ZMA3_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
+            ZMA3_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
+            ZMA3_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
 
 
         Next
