@@ -214,7 +214,7 @@ Partial Class Cepstrum_dialogue
         '
         'OK_Button
         '
-        Me.OK_Button.Location = New System.Drawing.Point(124, 250)
+        Me.OK_Button.Location = New System.Drawing.Point(172, 250)
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.Size = New System.Drawing.Size(75, 23)
         Me.OK_Button.TabIndex = 18
@@ -223,7 +223,7 @@ Partial Class Cepstrum_dialogue
         '
         'Cancel_Button
         '
-        Me.Cancel_Button.Location = New System.Drawing.Point(205, 250)
+        Me.Cancel_Button.Location = New System.Drawing.Point(253, 250)
         Me.Cancel_Button.Name = "Cancel_Button"
         Me.Cancel_Button.Size = New System.Drawing.Size(75, 23)
         Me.Cancel_Button.TabIndex = 19
@@ -236,7 +236,7 @@ Partial Class Cepstrum_dialogue
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel_Button
-        Me.ClientSize = New System.Drawing.Size(292, 285)
+        Me.ClientSize = New System.Drawing.Size(340, 285)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Low_extension_TextBox)
         Me.Controls.Add(Me.Label2)
