@@ -9,8 +9,8 @@ Public Class ZMA_view
     ''' tabs must exist before Plot_ZMA fills a chart.
     ''' </summary>
     Private Sub Select_drivers_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ZMA_driver_index = Select_drivers.driver_index 'local variable
         Tab_init()
+        ZMA_driver_index = Select_drivers.driver_index 'local variable
         Arrays_init()
         Plot_ZMA()
     End Sub
@@ -36,9 +36,9 @@ Public Class ZMA_view
             index += 1
             ZMA_TabControl.TabPages.Add(Tweeter) : ZMA_TabControl.TabPages(index).Text = BCD.Spkr.driver3.driver_name
         End If
-        ' This raises SelectedIndexChanged, but the handler ignores it because the tab control is
-        ' not focused while the form loads.
-        ZMA_TabControl.SelectedIndex = ZMA_driver_index
+        ' This raises SelectedIndexChanged. Under Mono the tab control may already have focus
+        ' here, so the handler can change ZMA_driver_index; Load sets it after Tab_init.
+        ZMA_TabControl.SelectedIndex = Select_drivers.driver_index
     End Sub
 
     ''' <summary>
