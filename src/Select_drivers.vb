@@ -155,11 +155,11 @@ Partial Public Class Select_drivers
     ''' </summary>
     Public FRD_page As Open_from_Web
     ''' <summary>
-    ''' Nothing until assigned. VB string "=" treats Nothing as equal to "", so an unset flag
-    ''' compares equal to an empty string rather than failing.
+    ''' Start in the units the designer shows on the unit buttons, Liters and cm^2, the units Vas
+    ''' and Sd are stored in.
     ''' </summary>
-    Public Vas_Units_Flag As String
-    Public SD_Units_Flag As String
+    Public Vas_Units_Flag As String = "L"
+    Public SD_Units_Flag As String = "C"
     Public max_value As Double
     Public max1db As Double
     Public min1db As Double
