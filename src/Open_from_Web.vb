@@ -54,6 +54,7 @@ Public Class Open_from_Web
         Using W As StreamWriter = New StreamWriter(Home_Dir + "\ZMA_from_URL")
 
             W.Write(content) ' write file here 
+            Select_drivers.URL_file_written = True
         End Using
 
         Select_drivers.ZMA_streamreader = File.OpenText(Home_Dir + "\ZMA_from_URL")
