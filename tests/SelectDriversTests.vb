@@ -38,7 +38,7 @@ Public Class SelectDriversTests
 
     Shared Function Find(Of T As Form)() As T
         For Each f As Form In Application.OpenForms
-            If TypeOf f Is T Then Return CType(f, T)
+            If TypeOf f Is T AndAlso f.Visible Then Return CType(f, T)
         Next
         Return Nothing
     End Function
@@ -89,6 +89,8 @@ Public Class SelectDriversTests
                                      Global.PSD_Lite.My.MyProject.Forms.Main.Close()
                                  End Sub
         starter.Start()
+        Global.PSD_Lite.My.MyProject.Forms.Main = Nothing
+        Sel_Drivers_window_open_flag = False
         Global.PSD_Lite.My.MyProject.Application.Run(New String() {})
         If failure IsNot Nothing Then Throw New Exception("in the program", failure)
     End Sub
@@ -134,6 +136,7 @@ Public Class SelectDriversTests
     <Fact>
     Public Sub Sd_unit_button_steps_from_cm2_and_typed_values_are_stored_in_cm2()
         From_start(Sub(sd)
+                       Select_tab(sd, 0)
                        BCD.Spkr.driver1.TS_Parameters.Sd = 100
                        sd.Sd_units_Button_tab1.PerformClick()
                        Assert.Equal("In^2", sd.Sd_units_Button_tab1.Text)
@@ -147,6 +150,7 @@ Public Class SelectDriversTests
     <Fact>
     Public Sub Qts_and_DCR_dialogs_write_back_into_the_driver()
         From_start(Sub(sd)
+                       Select_tab(sd, 0)
                        BCD.Spkr.driver1.TS_Parameters.Re = 5.8
                        BCD.Spkr.driver1.TS_Parameters.Rs = 0
                        Answer("Qts_calc", Sub(f)
