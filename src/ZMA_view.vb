@@ -1,5 +1,6 @@
 Option Strict On
 Imports System.Windows.Forms.DataVisualization.Charting
+Imports FRDRow = PSD_Lite.Select_drivers.FRDRow
 
 Public Class ZMA_view
     Private ZMA_driver_index As Integer
@@ -8,8 +9,8 @@ Public Class ZMA_view
     ''' tabs must exist before Plot_ZMA fills a chart.
     ''' </summary>
     Private Sub Select_drivers_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ZMA_driver_index = Select_drivers.driver_index 'local variable
         Tab_init()
+        ZMA_driver_index = Select_drivers.driver_index 'local variable
         Arrays_init()
         Plot_ZMA()
     End Sub
@@ -35,9 +36,9 @@ Public Class ZMA_view
             index += 1
             ZMA_TabControl.TabPages.Add(Tweeter) : ZMA_TabControl.TabPages(index).Text = BCD.Spkr.driver3.driver_name
         End If
-        ' This raises SelectedIndexChanged, but the handler ignores it because the tab control is
-        ' not focused while the form loads.
-        ZMA_TabControl.SelectedIndex = ZMA_driver_index
+        ' This raises SelectedIndexChanged. Under Mono the tab control may already have focus
+        ' here, so the handler can change ZMA_driver_index; Load sets it after Tab_init.
+        ZMA_TabControl.SelectedIndex = Select_drivers.driver_index
     End Sub
 
     ''' <summary>
@@ -47,14 +48,14 @@ Public Class ZMA_view
     Sub Arrays_init()
         Dim F_index As Integer
         For F_index = 0 To 499
-            ZMA1_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
-            ZMA1_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
+            ZMA1_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
+            ZMA1_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
 
-            ZMA2_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
-            ZMA2_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
+            ZMA2_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
+            ZMA2_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
 
-            ZMA3_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
-            ZMA3_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(CInt(TabControl_drivers.Ztrace), CInt(FRDRow.Phase), F_index))
+            ZMA3_Chart.Series(0).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
+            ZMA3_Chart.Series(1).Points.AddXY(Frequency(F_index), driver_data(ZMA_driver_index, CInt(FRDRow.Phase), F_index))
 
 
         Next
