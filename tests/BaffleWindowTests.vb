@@ -174,6 +174,7 @@ Public Class BaffleWindowTests
             baffle.Slot_3x8.PerformClick()
             Assert.Equal(0.197, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume, 3)
             ' Calc'd: the box model's vent, 3" across and 7" long, pi * 1.5^2 * 7 = 49.5 in^3.
+            BCD.Spkr.driver1.Enclosure.Vent = New Vent_properties With {.Nv = 1, .Dv = 3, .Lv = 7}
             baffle.Woofer_Calced_Port_button.PerformClick()
             Assert.Equal(0.811, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume, 3)
         Finally
