@@ -380,7 +380,7 @@ Partial Public Class Select_drivers
     End Sub
 
     Private Sub Re_edit_Button_tab1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Re_edit_Button_tab1.Click
-        Dim Re_calc As New DCR_calc
+        Dim Re_calc As DCR_calc = My.Forms.DCR_calc ' the one whose Series_res Derived.Calc_derived reads back as Rs
 
 
         ' Same hand-off as the Qts calculator: `speaker` carries driver 1's parameters into
@@ -503,7 +503,7 @@ Partial Public Class Select_drivers
     End Sub
 
     Private Sub Re_edit_Button_tab2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Re_edit_Button_tab2.Click
-        Dim Re_calc As New DCR_calc
+        Dim Re_calc As DCR_calc = My.Forms.DCR_calc ' the one whose Series_res Derived.Calc_derived reads back as Rs
         ' Driver 2's parameters travel through the shared `speaker` value into DCR_calc and back.
         speaker = BCD.Spkr.driver2.TS_Parameters
 

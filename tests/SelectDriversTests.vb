@@ -173,6 +173,9 @@ Public Class SelectDriversTests
                        Assert.Equal(5.8, Val(shown))
                        Assert.Equal(6.2, Val(total))
                        Assert.Equal(0.4, BCD.Spkr.driver1.TS_Parameters.Rs)
+                       ' The woofer box's recalculation reads Rs back from the same dialog
+                       Global.PSD_Lite.My.MyProject.Forms.Derived.Calc_derived()
+                       Assert.Equal(0.4, BCD.Spkr.driver1.TS_Parameters.Rs)
                    End Sub)
     End Sub
 
