@@ -96,6 +96,17 @@ Public Class MainWindowTests
         Assert.False(main_form.Metric_units_MenuItem.Checked)
     End Sub
 
+    ''' <summary>
+    ''' Closes what other tests left open, so each window's one-at-a-time flag starts clear.
+    ''' </summary>
+    Private Sub Close_other_windows()
+        main_form.Show()
+        For Each window In Application.OpenForms.OfType(Of Form)().Where(Function(open) open.Visible AndAlso open IsNot main_form).ToList()
+            window.Close()
+        Next
+        Application.DoEvents()
+    End Sub
+
     Private Shared Function Open_windows(Of T As Form)() As List(Of T)
         Return Application.OpenForms.OfType(Of T)().Where(Function(window) window.Visible).ToList()
     End Function
@@ -119,7 +130,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub Each_design_window_opens_once_and_again_after_closing()
-        main_form.Show()
+        Close_other_windows()
         main_form.Config_3_way_Button.Checked = True
         Opens_one_at_a_time(Of Select_drivers)(main_form.Specify_Drivers_Button)
         Opens_one_at_a_time(Of PCD_form)(main_form.Crossover_design_button)
@@ -130,7 +141,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub Chart_options_redraw_the_open_windows()
-        main_form.Show()
+        Close_other_windows()
         main_form.Crossover_design_button.PerformClick()
         main_form.Design_Baffle_Button.PerformClick()
         Application.DoEvents()

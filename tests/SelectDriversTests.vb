@@ -82,7 +82,9 @@ Public Class SelectDriversTests
                                      starter.Stop()
                                      Try
                                          Global.PSD_Lite.My.MyProject.Forms.Main.Specify_Drivers_Button.PerformClick()
-                                         steps(Find(Of Select_drivers)())
+                                         Dim window = Find(Of Select_drivers)()
+                                         steps(window)
+                                         window.Close()
                                      Catch ex As Exception
                                          failure = ex
                                      End Try
