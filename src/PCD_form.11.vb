@@ -356,14 +356,7 @@ Partial Public Class PCD_form
             Loop
             Return Mag(Main.Arrays.Driver_response.Impedance(driver, index))
         End If
-        Select Case driver
-            Case Main.driver_enum.Driver1
-                Return Main.BCD.Spkr.driver1.TS_Parameters.Re
-            Case Main.driver_enum.Driver2
-                Return Main.BCD.Spkr.driver2.TS_Parameters.Re
-            Case Else
-                Return Main.BCD.Spkr.driver3.TS_Parameters.Re
-        End Select
+        Return Driver_of(driver).TS_Parameters.Re
     End Function
 
     Function impedance(ByVal driver, ByVal freq) As Double

@@ -52,7 +52,7 @@ Partial Public Class PCD_form
             Crossover_impedance(driver, i) = Z
 
             SPL = Main.Arrays.Driver_response.With_AC_offset_and_splice(driver, i) * H
-            If Not Measured_on_baffle(driver) Then SPL = SPL * Main.Arrays.Baffle.Baffle_Response(driver, i)
+            If Not Driver_of(driver).measured_on_baffle Then SPL = SPL * Main.Arrays.Baffle.Baffle_Response(driver, i)
             Crossover_magnitude(driver, i) = complex_to_vector_mag(SPL)
             Crossover_phase(driver, i) = complex_to_vector_phase(SPL)
         Next
@@ -63,7 +63,7 @@ Partial Public Class PCD_form
             H = toComplex(0, 0)
             Z = toComplex(0, 0)
             For d As Integer = 0 To 2
-                If Driver_active(d) Then
+                If Driver_of(d).active Then
                     total = total + Vector_to_Complex(Crossover_magnitude(d, i), Crossover_phase(d, i))
                     H = H + Main.Arrays.Crossover_response.PCD(d, i)
                     Z = Z + toComplex(1, 0) / Crossover_impedance(d, i)
@@ -226,24 +226,17 @@ Partial Public Class PCD_form
         Return True
     End Function
 
-    Function Measured_on_baffle(ByVal driver As Integer) As Boolean
+    ''' <summary>
+    ''' The design's driver for a driver_enum value: Driver1, Driver2, else Driver3.
+    ''' </summary>
+    Function Driver_of(ByVal driver As Integer) As Driver_spec
         Select Case driver
             Case Main.driver_enum.Driver1
-                Return BCD.Spkr.driver1.measured_on_baffle
+                Return BCD.Spkr.driver1
             Case Main.driver_enum.Driver2
-                Return BCD.Spkr.driver2.measured_on_baffle
+                Return BCD.Spkr.driver2
         End Select
-        Return BCD.Spkr.driver3.measured_on_baffle
-    End Function
-
-    Function Driver_active(ByVal driver As Integer) As Boolean
-        Select Case driver
-            Case Main.driver_enum.Driver1
-                Return BCD.Spkr.driver1.active
-            Case Main.driver_enum.Driver2
-                Return BCD.Spkr.driver2.active
-        End Select
-        Return BCD.Spkr.driver3.active
+        Return BCD.Spkr.driver3
     End Function
 #End Region
 
@@ -330,7 +323,7 @@ Partial Public Class PCD_form
         For d As Integer = 0 To 3
             Crossover_Chart.Series(d).Points.Clear()
             Crossover_Phase_Chart.Series(d).Points.Clear()
-            If d = 3 OrElse Driver_active(d) Then
+            If d = 3 OrElse Driver_of(d).active Then
                 If d < 3 Then drivers.Add(d)
                 For i As Integer = 0 To Samples - 1
                     Crossover_Chart.Series(d).Points.AddXY(Main.Frequency(i), Crossover_magnitude(d, i))
@@ -363,7 +356,7 @@ Partial Public Class PCD_form
 
         max_value = 0
         For d As Integer = 0 To 3
-            If d = 3 OrElse Driver_active(d) Then
+            If d = 3 OrElse Driver_of(d).active Then
                 For i As Integer = 0 To Samples - 1
                     If Crossover_magnitude(d, i) > max_value Then max_value = Crossover_magnitude(d, i)
                 Next
@@ -391,7 +384,7 @@ Partial Public Class PCD_form
         For d As Integer = 0 To 3
             Impedance_chart.Series(d).Points.Clear()
             Impedance_Phase_Chart.Series(d).Points.Clear()
-            If d = 3 OrElse Driver_active(d) Then
+            If d = 3 OrElse Driver_of(d).active Then
                 For i As Integer = 0 To Samples - 1
                     Impedance_chart.Series(d).Points.AddXY(Main.Frequency(i), Mag(Crossover_impedance(d, i)))
                     Impedance_Phase_Chart.Series(d).Points.AddXY(Main.Frequency(i), complex_to_vector_phase(Crossover_impedance(d, i)))

@@ -99,7 +99,7 @@ Partial Public Class PCD_form
     ''' </summary>
     Public Sub Update_response_using_delegate()
         For driver As Integer = 0 To 2
-            If Driver_active(driver) Then Update_Passive_Response(driver)
+            If Driver_of(driver).active Then Update_Passive_Response(driver)
         Next
     End Sub
 
