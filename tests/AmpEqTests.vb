@@ -1,5 +1,5 @@
 Imports System.Reflection
-Imports ComplexMath
+Imports PSD_Lite.ComplexMath
 
 ''' <summary>
 ''' The Specify Amp window (Amp_EQ), opened from Main's button as the user opens it. Text is typed

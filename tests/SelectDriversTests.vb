@@ -163,7 +163,7 @@ Public Class SelectDriversTests
                        sd.Qts_edit_Button_tab1.PerformClick()
                        Assert.Equal(0.455, BCD.Spkr.driver1.TS_Parameters.Qts)
                        Assert.Equal(5.0, BCD.Spkr.driver1.TS_Parameters.Qms)
-                       Dim shown, total As String
+                       Dim shown As String = Nothing, total As String = Nothing
                        Answer("DCR_calc", Sub(f)
                                               Dim d = CType(f, DCR_calc)
                                               shown = d.Driver_res.Text
