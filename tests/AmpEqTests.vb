@@ -18,20 +18,6 @@ Public Class AmpEqTests
         Return Application.OpenForms.OfType(Of Amp_EQ)().Single()
     End Function
 
-    Private Shared Sub Close_all()
-        For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) Not TypeOf x Is Main).ToList()
-            f.Close()
-        Next
-        Forms.Main.Close()
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Type(ByVal box As Control, ByVal text As String)
-        box.Focus()
-        box.Text = text
-        Application.DoEvents()
-    End Sub
-
     Private Shared Sub Tick(ByVal box As CheckBox)
         box.Focus()
         box.Checked = True
@@ -48,19 +34,6 @@ Public Class AmpEqTests
     Private Shared Function Wheel(ByVal delta As Integer) As MouseEventArgs
         Return New MouseEventArgs(Windows.Forms.MouseButtons.None, 0, 0, 0, delta)
     End Function
-
-    ' Runs act on the first open form that matches once it is shown, then closes it.
-    Private Shared Sub On_dialog(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso match(f))
-                                   If dialog Is Nothing Then Exit Sub
-                                   timer.Stop()
-                                   act(dialog)
-                                   If dialog.Visible Then dialog.Close()
-                               End Sub
-        timer.Start()
-    End Sub
 
     ' Closes the next message box and hands back its text.
     Private Shared Function On_message() As Func(Of String)

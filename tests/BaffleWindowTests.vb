@@ -31,14 +31,6 @@ Public Class BaffleWindowTests
         For i = 1 To 10 : Application.DoEvents() : Next
     End Sub
 
-    Private Shared Sub Close_all()
-        For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) Not TypeOf x Is Main).ToList()
-            f.Close()
-        Next
-        Forms.Main.Close()
-        Application.DoEvents()
-    End Sub
-
     Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
         Application.DoEvents()
@@ -63,18 +55,6 @@ Public Class BaffleWindowTests
         menu.Items(0).Select()
         Raise(menu, "OnClick", Mouse(Windows.Forms.MouseButtons.Left, Point.Empty))
         menu.Close()
-    End Sub
-
-    Private Shared Sub On_dialog(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso match(f))
-                                   If dialog Is Nothing Then Exit Sub
-                                   timer.Stop()
-                                   act(dialog)
-                                   If dialog.Visible Then dialog.Close()
-                               End Sub
-        timer.Start()
     End Sub
 
     <Fact>

@@ -20,17 +20,7 @@ Public Class BoxModelTests
 
     Private Shared Sub Close_all()
         If Main.Compare_window_open_flag Then Application.OpenForms.OfType(Of Compare_Window)().First().Close()
-        For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) Not TypeOf x Is Main).ToList()
-            f.Close()
-        Next
-        Forms.Main.Close()
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Type(ByVal box As Control, ByVal text As String)
-        box.Focus()
-        box.Text = text
-        Application.DoEvents()
+        WindowActions.Close_all()
     End Sub
 
     Private Shared Sub Pick(ByVal button As ButtonBase)
@@ -41,15 +31,7 @@ Public Class BoxModelTests
 
     ' Runs act on the modal dialog of type T once it is shown, then closes it.
     Private Shared Sub On_dialog(Of T As Form)(ByVal act As Action(Of T))
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                   If dialog Is Nothing OrElse Not dialog.Visible Then Exit Sub
-                                   timer.Stop()
-                                   act(dialog)
-                                   dialog.Close()
-                               End Sub
-        timer.Start()
+        WindowActions.On_dialog(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
     End Sub
 
     Private Shared Sub Mouse(ByVal target As Control, ByVal button As MouseButtons, ByVal x As Integer, ByVal y As Integer)

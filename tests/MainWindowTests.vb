@@ -9,17 +9,7 @@ Public Class MainWindowTests
     ''' Closes the first open window of type T once it shows, which ends its ShowDialog.
     ''' </summary>
     Private Shared Sub Close_when_shown(Of T As Form)()
-        Dim closer As New Timer With {.Interval = 300}
-        AddHandler closer.Tick, Sub()
-                                    For Each window As Form In Application.OpenForms
-                                        If TypeOf window Is T Then
-                                            closer.Stop()
-                                            window.Close()
-                                            Exit For
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
+        On_dialog(Function(window) TypeOf window Is T, Sub(window) window.Close())
     End Sub
 
     <Fact>

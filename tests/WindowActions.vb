@@ -1,0 +1,36 @@
+''' <summary>
+''' What the window tests do as the user's hand: type into a box, answer a modal dialog, and close
+''' every window when done.
+''' </summary>
+Module WindowActions
+
+    Sub Close_all()
+        For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) Not TypeOf x Is Main).ToList()
+            f.Close()
+        Next
+        Global.PSD_Lite.My.MyProject.Forms.Main.Close()
+        Application.DoEvents()
+    End Sub
+
+    ' The handlers take only focused edits.
+    Sub Type(ByVal box As Control, ByVal text As String)
+        box.Focus()
+        box.Text = text
+        Application.DoEvents()
+    End Sub
+
+    ' Runs act on the first open form that matches once it is shown, then closes it; the timer runs
+    ' inside the dialog's own message loop.
+    Sub On_dialog(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso match(f))
+                                   If dialog Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   act(dialog)
+                                   If dialog.Visible Then dialog.Close()
+                               End Sub
+        timer.Start()
+    End Sub
+
+End Module
