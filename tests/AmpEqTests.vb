@@ -290,8 +290,4 @@ Public Class AmpEqTests
         End Try
     End Sub
 
-    Private Shared Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
-    End Function
-
 End Class

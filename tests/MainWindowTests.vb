@@ -141,20 +141,11 @@ Public Class MainWindowTests
         Close_when_shown(Of chart_options)()
         main_form.ChartDefaultsToolStripMenuItem.PerformClick()
         For Each window As Form In {crossover, baffle}
-            Dim charts = Controls_of(Of DataVisualization.Charting.Chart)(window)
+            Dim charts = Descendants(window).OfType(Of DataVisualization.Charting.Chart)()
             Assert.Contains(charts, Function(chart) chart.BackColor.ToArgb() = Color.Khaki.ToArgb())
             window.Close()
         Next
         BCD.Project.Chart_options = New chart_spec
     End Sub
-
-    Private Shared Function Controls_of(Of T As Control)(ByVal parent As Control) As List(Of T)
-        Dim found As New List(Of T)
-        For Each child As Control In parent.Controls
-            If TypeOf child Is T Then found.Add(child)
-            found.AddRange(Controls_of(Of T)(child))
-        Next
-        Return found
-    End Function
 
 End Class

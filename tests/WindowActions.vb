@@ -33,4 +33,9 @@ Module WindowActions
         timer.Start()
     End Sub
 
+    ' Every control inside c, at any depth.
+    Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
 End Module
