@@ -422,9 +422,6 @@ Public Class Main
             Case Sys_config_type.Sys_3_way
                 Config_3_way_Button.Checked = True
         End Select
-        ' Units_default is set to "E" here, so after this runs the English item is the checked
-        ' one.
-        BCD.Project.Units_default = "E"
         Select Case BCD.Project.Units_default
             Case "E"
                 Metric_units_MenuItem.Checked = False
@@ -649,6 +646,7 @@ Public Class Main
         BCD.Spkr.driver1.active = True
         BCD.Spkr.driver2.active = False
         BCD.Spkr.driver3.active = True
+        BCD.Spkr.driver3.driver_name = "Tweeter"
         Drivers_PictureBox.Image = My.Resources.Spkr_2_way
         Array_init()
         Baffle_Defaults()
@@ -659,8 +657,10 @@ Public Class Main
         BCD.Spkr.Configuration = Sys_config_type.Sys_3_way
         BCD.Spkr.number_of_drivers = 3
         BCD.Spkr.driver1.active = True
+        BCD.Spkr.driver2.driver_name = "Midrange"
         BCD.Spkr.driver2.active = True
         BCD.Spkr.driver3.active = True
+        BCD.Spkr.driver3.driver_name = "Tweeter"
         Drivers_PictureBox.Image = My.Resources.Spkr_3_way_alt
         Array_init()
         Baffle_Defaults()

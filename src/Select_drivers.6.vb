@@ -248,6 +248,7 @@ Partial Public Class Select_drivers
         Dim CLIENT As New Net.WebClient
 
         FRD_page = New Open_from_Web
+        URL_file_written = False
 
         FRD_page.FRD_WebBrowser.Navigate("http://www.frd-library.example/Reference/FRD_data/FRD.php")
         FRD_page.ShowDialog()

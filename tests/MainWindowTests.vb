@@ -40,11 +40,13 @@ Public Class MainWindowTests
         Assert.Equal(Sys_config_type.Sys_2_way, BCD.Spkr.Configuration)
         Assert.False(BCD.Spkr.driver2.active)
         Assert.True(BCD.Spkr.driver3.active)
+        Assert.Equal("Tweeter", BCD.Spkr.driver3.driver_name)
         Assert.Equal(2000.0, BCD.Crossover.Tweeter.Init_HP.Textbook_freq)
 
         main_form.Config_3_way_Button.Checked = True
         Assert.Equal(3, BCD.Spkr.number_of_drivers)
         Assert.True(BCD.Spkr.driver2.active)
+        Assert.Equal("Midrange", BCD.Spkr.driver2.driver_name)
         Assert.Equal(300.0, BCD.Crossover.Mid1.Init_HP.Textbook_freq)
     End Sub
 
@@ -53,6 +55,7 @@ Public Class MainWindowTests
         main_form.Show()
         main_form.Config_2_way_Button.Checked = True
         BCD.Project.Project_name = "saved 2-way"
+        BCD.Project.Units_default = "M"
         Dim serializer As New System.Xml.Serialization.XmlSerializer(GetType(Project_XML))
         Dim saved As New StringWriter()
         serializer.Serialize(saved, BCD)
@@ -64,6 +67,8 @@ Public Class MainWindowTests
         Assert.True(main_form.Config_2_way_Button.Checked)
         Assert.Equal(Sys_config_type.Sys_2_way, BCD.Spkr.Configuration)
         Assert.Equal("saved 2-way", BCD.Project.Project_name)
+        Assert.True(main_form.Metric_units_MenuItem.Checked)
+        main_form.English_units_MenuItem.PerformClick()
     End Sub
 
     <Fact>

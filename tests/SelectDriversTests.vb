@@ -185,7 +185,6 @@ Public Class SelectDriversTests
     Public Sub Open_from_URL_loads_a_downloaded_ZMA()
         From_start(Sub(sd)
                        Select_tab(sd, 1)
-                       Select_drivers.URL_file_written = False
                        impedance_data(1, 0, 0) = 0
                        Answer("Open_from_Web", Sub(f)
                                                    Dim w = CType(f, Open_from_Web)
@@ -194,6 +193,9 @@ Public Class SelectDriversTests
                                                End Sub)
                        sd.Open_from_URL_menuitem.PerformClick()
                        Assert.InRange(impedance_data(1, 0, 0), 5.19, 5.21)
+                       ' Closed without Get, the dialog loads nothing
+                       Answer("Open_from_Web", Sub(f) f.Close())
+                       sd.Open_from_URL_menuitem.PerformClick()
                    End Sub)
     End Sub
 
