@@ -304,7 +304,7 @@ Partial Public Class Box_model
     Private Sub Calc_Vent_Len_TextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles Calc_Vent_Len_TextBox.TextChanged
         If Me.Calc_Vent_Len_TextBox.Focused Then
             Dim s, f As Double
-            s = Val(Me.Calc_Vent_Len_TextBox.Text)
+            s = Convert_to_inches(Val(Me.Calc_Vent_Len_TextBox.Text), Diam_Len_Vents_Units_Flag)
 
             If Update_Fb_from_Lv_flag Then
                 ' L vent is changing, so update Fb, instead
@@ -316,7 +316,6 @@ Partial Public Class Box_model
             ' Updates L for both L and Fb calculations.
             Select Case Selected_Driver
                 Case Selected_Woofer_box.woofer
-                    ' Lv is stored as typed, with no unit conversion.
                     Main.BCD.Spkr.driver1.Enclosure.Vent.Lv = s
                 Case Selected_Woofer_box.mid1
                     Main.BCD.Spkr.driver2.Enclosure.Vent.Lv = s

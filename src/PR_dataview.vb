@@ -51,9 +51,9 @@ Public Class PR_dataview
         End If
 
         If spec_area.PR.Cms = 0 Then
-            ' Example: Fs 30, Mms 100 gives Cms about 0.00028.
+            ' Cms in mm/N from Mms in grams. Example: Fs 30, Mms 100 gives Cms about 0.28.
             If spec_area.PR.Fs <> 0 And spec_area.PR.Mms <> 0 Then _
-            spec_area.PR.Cms = 1000 / ((2 * Math.PI * spec_area.PR.Fs) ^ 2 * spec_area.PR.Mms)
+            spec_area.PR.Cms = 1000000 / ((2 * Math.PI * spec_area.PR.Fs) ^ 2 * spec_area.PR.Mms)
         End If
 
         If spec_area.PR.Qms = 0 Then

@@ -13,7 +13,7 @@ Public Class PR_spec
     End Sub
 
     Private Sub PR_close_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PR_close_button.Click
-        Me.Hide()
+        Close_me()
     End Sub
     Public Sub Close_me()
         ' Called while PR_dataview's dialog still runs: ending this dialog through its result leaves
@@ -22,7 +22,7 @@ Public Class PR_spec
     End Sub
 
     ''' <summary>
-    ''' Load fires only once per instance, and Done only hides the form. Showing it again keeps old
+    ''' Load fires only once per instance, and Done only ends its dialog. Showing it again keeps old
     ''' values unless this is called.
     ''' </summary>
     Public Sub Form_init()

@@ -102,6 +102,12 @@ Public Class BoxModelTests
             Assert.False(box.Calc_Vent_Len_TextBox.ReadOnly)
             Type(box.Calc_Vent_Len_TextBox, "20")
             Assert.True(BCD.Spkr.driver1.Enclosure.Target_Fb < 35, "a longer vent lowers Fb")
+            Dim fb_20_inches = BCD.Spkr.driver1.Enclosure.Target_Fb
+            box.Len_Vents_Units_Button.PerformClick()                   ' inches -> m -> cm
+            box.Len_Vents_Units_Button.PerformClick()
+            Type(box.Calc_Vent_Len_TextBox, "50.8")
+            Assert.Equal(20.0, BCD.Spkr.driver1.Enclosure.Vent.Lv, 3)
+            Assert.Equal(fb_20_inches, BCD.Spkr.driver1.Enclosure.Target_Fb, 3)
         Finally
             Close_all()
         End Try
@@ -122,13 +128,28 @@ Public Class BoxModelTests
             Assert.Equal("Peak PR Exc = " & Str(Math.Round(Peak_PR_excursion, 1)), box.Peak_PR_Excursion_Label.Text)
 
             Dim shown As PR_spec = Nothing
+            Dim done_result As DialogResult
             On_dialog(Of PR_spec)(Sub(d)
                                       shown = d
                                       Type(d.Fs_TextBox, "20")
+                                      d.PR_close_button.PerformClick()
+                                      done_result = d.DialogResult
+                                      d.Close()
                                   End Sub)
             box.Spec_PR_Button.PerformClick()
             Assert.Same(Forms.PR_spec, shown)                               ' the one PR_dataview updates
             Assert.Equal(20.0, BCD.Spkr.driver1.Enclosure.PR.Fs)
+            Assert.NotEqual(DialogResult.None, done_result)                 ' Done ends the dialog
+
+            ' A PR picked from the database without Cms gets it in mm/N, as the mass calculation reads it
+            Using view As New PR_dataview
+                view.Show()
+                view.PR_dataDataSet.Passive_Radiators.Rows.Add("No Cms", "Test maker", "P-12", 19.5, 80.0, 480.0, DBNull.Value, DBNull.Value, 6.0, 120.0, 14.0)
+                view.Passive_RadiatorsDataGridView.CurrentCell = view.Passive_RadiatorsDataGridView.Rows(0).Cells(0)
+                view.Use_PR_Button.PerformClick()
+            End Using
+            Assert.Equal(1000000 / ((2 * Math.PI * 19.5) ^ 2 * 120), BCD.Spkr.driver1.Enclosure.PR.Cms, 6)
+            Assert.InRange(BCD.Spkr.driver1.Enclosure.PR.Mass_added, 0, 1000)
         Finally
             Close_all()
         End Try
