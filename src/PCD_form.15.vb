@@ -225,31 +225,31 @@ Partial Public Class PCD_form
         Topology_changed(Main.driver_enum.Driver3, Tweeter_schematic)
     End Sub
 
-    ' Only a button the user clicked (so focused) changes the polarity, as the offset boxes take
-    ' only focused edits: Checked set by the designer or by Load_XML leaves the design as it is.
+    ' Only a button on a built window (Created) changes the polarity, so Checked set by the designer
+    ' leaves the design as it is; under Mono a clicked button often has no focus to test for.
     Private Sub Mid1_polarity_plus_Button_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mid1_polarity_plus_Button.CheckedChanged
-        If Mid1_polarity_plus_Button.Checked And Mid1_polarity_plus_Button.Focused Then
+        If Mid1_polarity_plus_Button.Checked And Mid1_polarity_plus_Button.Created Then
             BCD.Spkr.driver2.normal_polarity = True
             Update_Passive_Response(Main.driver_enum.Driver2)
         End If
     End Sub
 
     Private Sub Mid1_polarity_minus_Button_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mid1_polarity_minus_Button.CheckedChanged
-        If Mid1_polarity_minus_Button.Checked And Mid1_polarity_minus_Button.Focused Then
+        If Mid1_polarity_minus_Button.Checked And Mid1_polarity_minus_Button.Created Then
             BCD.Spkr.driver2.normal_polarity = False
             Update_Passive_Response(Main.driver_enum.Driver2)
         End If
     End Sub
 
     Private Sub Tweeter_polarity_plus_Button_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tweeter_polarity_plus_Button.CheckedChanged
-        If Tweeter_polarity_plus_Button.Checked And Tweeter_polarity_plus_Button.Focused Then
+        If Tweeter_polarity_plus_Button.Checked And Tweeter_polarity_plus_Button.Created Then
             BCD.Spkr.driver3.normal_polarity = True
             Update_Passive_Response(Main.driver_enum.Driver3)
         End If
     End Sub
 
     Private Sub Tweeter_polarity_minus_Button_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tweeter_polarity_minus_Button.CheckedChanged
-        If Tweeter_polarity_minus_Button.Checked And Tweeter_polarity_minus_Button.Focused Then
+        If Tweeter_polarity_minus_Button.Checked And Tweeter_polarity_minus_Button.Created Then
             BCD.Spkr.driver3.normal_polarity = False
             Update_Passive_Response(Main.driver_enum.Driver3)
         End If

@@ -84,7 +84,6 @@ Public Class CrossoverWindowTests
             ' Inverting the tweeter turns the cancellation into a +3 dB sum.
             window.Show()
             window.Crossover_Tab_Control.SelectedTab = window.Tweeter
-            window.Tweeter_polarity_minus_Button.Focus()
             window.Tweeter_polarity_minus_Button.Checked = True
             Assert.False(BCD.Spkr.driver3.normal_polarity)
             Assert.InRange(PCD_form.Crossover_magnitude(3, i), 92, 94)
