@@ -578,9 +578,9 @@ Public Class Target
 
             Case "Fourth Order Linkwitz-Riley"
                 m = 4
-                a(0) = 2.28284
+                a(0) = 2.82843
                 a(1) = 4
-                a(2) = 2.28284
+                a(2) = 2.82843
                 a(3) = 1
                 a(4) = 0
                 a(5) = 0

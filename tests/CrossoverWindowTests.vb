@@ -152,6 +152,15 @@ Public Class CrossoverWindowTests
     End Sub
 
     <Fact>
+    Public Sub Fourth_order_Linkwitz_Riley_target_never_rises_above_the_passband()
+        ' A second order Butterworth squared: flat, then down 6 dB at the crossover, with no bump.
+        Using dialog As New Target
+            dialog.al("Fourth Order Linkwitz-Riley", 2000, "LP", 0, 0)
+        End Using
+        Assert.InRange(Enumerable.Range(0, Samples).Max(Function(n) PCD_form.Target_magnitude(0, n)), -0.01, 0.01)
+    End Sub
+
+    <Fact>
     Public Sub Textbook_from_the_target_dialog_reloads_the_shown_window()
         Dim window = Open_window(False)
         Try
