@@ -459,7 +459,7 @@ Partial Public Class PCD_form
 
     End Sub
     Private Sub Targets_menu_item_Click(sender As Object, e As EventArgs) Handles Targets_menu_item.Click
-        Dim target_form As New Target
+        Dim target_form As Target = Target
         ' Opens modally, 100 pixels to the right of this window and level with it.
         target_form.Location = New Point(Me.Location.X + 100, Me.Location.Y)
         target_form.ShowDialog()

@@ -161,6 +161,26 @@ Public Class CrossoverWindowTests
     End Sub
 
     <Fact>
+    Public Sub Target_dialog_opens_with_the_ZMA_choice_in_use()
+        Dim window = Open_window(False)
+        Try
+            ' Tick (then untick) the box, and open the dialog again: it shows the choice in use.
+            For Each tick In {True, False}
+                Dim shown As Boolean = Not tick
+                On_dialog(Function(f) TypeOf f Is Target, Sub(f) CType(f, Target).Use_ZMA_CheckBox.Checked = tick)
+                window.Targets_menu_item.PerformClick()
+                On_dialog(Function(f) TypeOf f Is Target, Sub(f) shown = CType(f, Target).Use_ZMA_CheckBox.Checked)
+                window.Targets_menu_item.PerformClick()
+                Assert.Equal(tick, PCD_form.Driver_impedance_useZMA_flag)
+                Assert.Equal(tick, shown)
+            Next
+        Finally
+            PCD_form.Driver_impedance_useZMA_flag = False
+            Close(window)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Textbook_from_the_target_dialog_reloads_the_shown_window()
         Dim window = Open_window(False)
         Try
