@@ -259,8 +259,9 @@ Partial Public Class PCD_form
             Update_Passive_Response(driver_number)
             ' NPE_DF is set before this line so that CheckedChanged, where the RC resistances are
             ' derived, sees the new value. Setting Checked raises CheckedChanged only if the box
-            ' was unchecked.
+            ' was unchecked, so the handler is called as well for a box already ticked.
             NPE_Enable_checkbox.Checked = True
+            NPE_Enable_checkbox_CheckedChanged(NPE_Enable_checkbox, EventArgs.Empty)
             DF_percent_textbox.Focus()
         End If
 

@@ -142,6 +142,23 @@ Public Class CrossoverWindowTests
     End Sub
 
     <Fact>
+    Public Sub DF_percent_sets_the_filter_capacitors_R_while_ESR_is_on()
+        Dim window = Open_window(False)
+        Try
+            ' The first DF typed turns ESR on; a second one, with ESR on, scales R with it.
+            window.CapacitorESRNPEToolStripMenuItem.ShowDropDown()
+            Type(window.DF_percent_textbox.TextBox, "5")
+            Dim R_at_5 As Double = BCD.Crossover.Woofer.RC1.R
+            Type(window.DF_percent_textbox.TextBox, "10")
+            Assert.True(window.NPE_Enable_checkbox.Checked)
+            Assert.Equal(2 * R_at_5, BCD.Crossover.Woofer.RC1.R, 6)
+        Finally
+            window.NPE_Enable_checkbox.Checked = False
+            Close(window)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Next_value_steps_through_the_tables_and_stops_at_their_ends()
         Assert.Equal(2500.0, PCD_form.Get_next_value(120, "F", 2000))
         Assert.Equal(1600.0, PCD_form.Get_next_value(-120, "F", 2000))
