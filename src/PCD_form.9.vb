@@ -471,7 +471,6 @@ Partial Public Class PCD_form
     '       Load_csp_file
     '
     '**************************************************************************************************************
-    Public Shared loaded_from_CSP_file As Boolean
     Private Sub LoadCSPFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadCSPFileToolStripMenuItem.Click
 
         Dim openFileDialog1 As New OpenFileDialog()

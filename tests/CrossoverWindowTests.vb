@@ -159,6 +159,30 @@ Public Class CrossoverWindowTests
     End Sub
 
     <Fact>
+    Public Sub A_loaded_CSP_keeps_its_textbook_frequencies_when_the_layout_changes()
+        Dim window = Open_window(False)
+        Dim csp = Path.Combine(Path.GetTempPath(), "crossover_" & Guid.NewGuid().ToString("N") & ".csp")
+        Try
+            ' The 140 lines parse_CSP reads: the woofer's textbook frequency, then mid1's HP and LP.
+            Dim lines = Enumerable.Repeat("0", 140).ToArray()
+            lines(35) = "1500" : lines(53) = "400" : lines(54) = "4000"
+            File.WriteAllLines(csp, lines)
+            On_dialog(Function(f) f.Text = "Open",
+                      Sub(f)
+                          Descendants(f).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) And c.Text = "").Text = csp
+                          Descendants(f).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                      End Sub)
+            window.LoadCSPFileToolStripMenuItem.PerformClick()
+            main_form.Config_3_way_Button.Checked = True
+            Assert.Equal(0.2251 * 8 / 1500 * 1000, BCD.Crossover.Woofer.LR1.L, 6)
+        Finally
+            loaded_from_CSP_file = False
+            Close(window)
+            File.Delete(csp)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Next_value_steps_through_the_tables_and_stops_at_their_ends()
         Assert.Equal(2500.0, PCD_form.Get_next_value(120, "F", 2000))
         Assert.Equal(1600.0, PCD_form.Get_next_value(-120, "F", 2000))
