@@ -155,6 +155,8 @@ Public Class CrossoverWindowTests
         Finally
             window.NPE_Enable_checkbox.Checked = False
             Close(window)
+            ' Mono's form disposal leaves the shown menu's text box to the finalizer, which fails.
+            window.DF_percent_textbox.Dispose()
         End Try
     End Sub
 
