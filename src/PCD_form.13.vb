@@ -21,7 +21,7 @@ Partial Public Class PCD_form
     ''' RC2, LR2; band-pass the high-pass then the low-pass LR3, RC3, LR4, RC4), Series 1,
     ''' Parallel 1 and Parallel 2, into the driver impedance. LR parts are an inductor (mH) with R
     ''' in series; RC parts a capacitor (µF) with R in series. The acoustic output is the driver
-    ''' response with offset (and baffle response unless measured on the baffle) times the
+    ''' response with offset (and baffle response if it is added, unless measured on it) times the
     ''' voltage transfer, inverted when the driver's polarity is not normal.
     ''' </summary>
     Sub Update_Passive_Response(ByVal driver As Integer)
@@ -52,7 +52,7 @@ Partial Public Class PCD_form
             Crossover_impedance(driver, i) = Z
 
             SPL = Main.Arrays.Driver_response.With_AC_offset_and_splice(driver, i) * H
-            If Not Driver_of(driver).measured_on_baffle Then SPL = SPL * Main.Arrays.Baffle.Baffle_Response(driver, i)
+            If Main.Baffle_response_enabled And Not Driver_of(driver).measured_on_baffle Then SPL = SPL * Main.Arrays.Baffle.Baffle_Response(driver, i)
             Crossover_magnitude(driver, i) = complex_to_vector_mag(SPL)
             Crossover_phase(driver, i) = complex_to_vector_phase(SPL)
         Next

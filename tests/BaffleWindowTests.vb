@@ -73,14 +73,19 @@ Public Class BaffleWindowTests
             Assert.InRange(spl(0).YValues(0), -6.5, -4.5)
             Assert.InRange(spl(499).YValues(0), -1.0, 1.0)
             Assert.Equal(500, baffle.Phase_Chart.Series(0).Points.Count)
-            ' Chart Options redraws both charts; Add Response to Crossover sets Main's flag.
+            ' Chart Options redraws both charts; Add Response to Crossover sets Main's flag, and the
+            ' open crossover's woofer takes the baffle step only while it is ticked.
             BCD.Project.Chart_options.X_Minor_Grid = False
             Forms.Main.Redraw_Baffle_chart()
             Assert.False(baffle.SPL_Chart.ChartAreas(0).AxisX.MinorGrid.Enabled)
             Assert.False(baffle.Phase_Chart.ChartAreas(0).AxisX.MinorGrid.Enabled)
+            Forms.Main.Crossover_design_button.PerformClick()
+            Dim plain = PCD_form.Crossover_magnitude(0, 0)
             baffle.Baffle_enable_checkbox.Checked = True
             Assert.True(Main.Baffle_response_enabled)
+            Assert.Equal(plain + spl(0).YValues(0), PCD_form.Crossover_magnitude(0, 0), 6)
             baffle.Baffle_enable_checkbox.Checked = False
+            Assert.Equal(plain, PCD_form.Crossover_magnitude(0, 0), 6)
         Finally
             BCD.Project.Chart_options.X_Minor_Grid = True
             Close_all()
