@@ -172,11 +172,14 @@ Public Class BaffleWindowTests
     Public Sub Edit_opens_driver_displacement_with_volume_offset_and_labels()
         Dim baffle = Open_baffle(False)
         Try
-            Dim shown As String = Nothing, labelled As Boolean
+            Dim shown As String = Nothing, labelled As Boolean, toggles As Integer
             On_dialog(Function(f) TypeOf f Is Driver_displacement,
                       Sub(f)
                           Dim d = DirectCast(f, Driver_displacement)
                           shown = d.Total_Volume_TextBox.Text.Trim() & "|" & d.Acoustic_Offset_TextBox.Text.Trim()
+                          ' A paint leaves the fields as they are (hiding them queued paint after paint).
+                          AddHandler d.woofer_magnet_diameter_textbox.VisibleChanged, Sub() toggles += 1
+                          d.Driver_PictureBox.Refresh()
                           Dim sketch As New Bitmap(d.Driver_PictureBox.Width, d.Driver_PictureBox.Height)
                           d.Driver_PictureBox.DrawToBitmap(sketch, New Rectangle(Point.Empty, sketch.Size))
                           For x = 0 To sketch.Width - 1 Step 1
@@ -189,6 +192,7 @@ Public Class BaffleWindowTests
             ' Default woofer: magnet 4" x 1" and frame, 0.03 cuft; acoustic centre -(7 - 1) = -6".
             Assert.Equal(".03|-6", shown)
             Assert.True(labelled, "the magnet labels left of the sketch")
+            Assert.Equal(0, toggles)
             Assert.Equal(-6.0, BCD.Spkr.driver1.acoustic_center)
             Assert.Equal(BCD.Cabinet.Baffle.Driver1.relative_z_offset_to_meas_pt, -5.3, 1)
         Finally
