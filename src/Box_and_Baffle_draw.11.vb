@@ -513,7 +513,9 @@ Partial Public Class Box_and_Baffle_draw
             For i = 0 To 19
                 P(i) = Box.front_view.corner(i)
             Next
-            Add_point_to_front_polygon()
+            ' As a drag ends: both outlines, labels, volume and response, then repaint.
+            Draw_boxes() : update_labels() : PictureBox1_mouseup(Nothing, Nothing)
+            PictureBox1.Refresh() : PictureBox2.Refresh()
         End If
 
     End Sub

@@ -83,7 +83,9 @@ Partial Public Class Box_and_Baffle_draw
             For i = 0 To 19
                 P(i) = Box.side_view.corner(i)
             Next
-            Add_point_to_side_polygon()
+            ' As a drag ends: both outlines, labels, volume and response, then repaint.
+            Draw_boxes() : update_labels() : PictureBox2_mouseup(Nothing, Nothing)
+            PictureBox1.Refresh() : PictureBox2.Refresh()
         End If
 
     End Sub

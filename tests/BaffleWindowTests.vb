@@ -122,6 +122,7 @@ Public Class BaffleWindowTests
     Public Sub Right_click_adds_and_deletes_corners_on_both_views()
         Dim baffle = Open_baffle(False)
         Try
+            Dim start = BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume
             ' Front: a corner added on the top segment can be picked and dragged at once.
             Right_click_menu(baffle.PictureBox1, New Point(125, 50), baffle.Context_Insert_front)
             Assert.Equal(5, BCD.Cabinet.Box.Front_Dimensions.number_of_corners)
@@ -138,9 +139,13 @@ Public Class BaffleWindowTests
             Right_click_menu(baffle.PictureBox2, New Point(240, 175), baffle.Context_Delete_side)
             Assert.Equal(4, BCD.Cabinet.Box.Side_Dimensions.number_of_corners)
             Assert.Equal(New Point(200, 300), Box_and_Baffle_draw.Box.side_view.corner(2))
+            Assert.Equal(box_only, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume, 6)
             ' The last four corners stay: deleting one of them does nothing.
             Right_click_menu(baffle.PictureBox2, New Point(200, 300), baffle.Context_Delete_side)
             Assert.Equal(4, BCD.Cabinet.Box.Side_Dimensions.number_of_corners)
+            ' Deleting the front corner gives back the first outline's volume at once.
+            Right_click_menu(baffle.PictureBox1, New Point(125, 35), baffle.Context_delete_front)
+            Assert.Equal(start, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume, 6)
         Finally
             Close_all()
         End Try
