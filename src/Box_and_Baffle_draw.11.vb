@@ -328,7 +328,7 @@ Partial Public Class Box_and_Baffle_draw
                 path_length_px = path_length_px - BCD.Cabinet.Baffle.Roundover_radius
                 cos_weight_rolled = 0
                 sin_weight_rolled = 0
-                For r = 0 To 3
+                For r As Integer = 0 To 3
                     ' Four taps are spread over the roundover, at path offsets of -1, -0.75, -0.5
                     ' and -0.25 radii, so roundover_weight needs at least four entries. With a
                     ' 0.75 in radius and a 6 in path, the taps sit at 5.25, 5.44, 5.63 and 5.81

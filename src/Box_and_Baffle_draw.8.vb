@@ -185,12 +185,14 @@ Partial Public Class Box_and_Baffle_draw
     End Sub
 
     ''' <summary>
-    ''' Each worker is started only after the one before it was started. If a worker is busy it is
-    ''' only asked to cancel, and the workers after it are neither started nor cancelled. So a call
-    ''' made while worker 1 runs just cancels worker 1. CancelAsync requires
-    ''' WorkerSupportsCancellation, and the worker has to check CancellationPending itself.
+    ''' A run still going is waited for first: the workers read the settings as they go and never
+    ''' check CancellationPending, so a change made mid-run (a typed radius or distance) would leave
+    ''' the four slices, split near 65 Hz, 440 Hz and 3 kHz, worked out with different settings.
     ''' </summary>
     Public Sub calculate_response()
+        Do While Calc_thread1.IsBusy Or Calc_thread2.IsBusy Or Calc_thread3.IsBusy Or Calc_thread4.IsBusy
+            Application.DoEvents()
+        Loop
         If Calc_thread1.IsBusy Then
             Calc_thread1.CancelAsync()
         Else
