@@ -169,7 +169,13 @@ Partial Public Class Box_and_Baffle_draw
         If Meas_dist_TextBox.Focused Then
             ' Stored in inches whatever the display unit. Empty text stores a distance of 0.
             Main.BCD.Cabinet.Baffle.Measurement_distance = Units.Convert_to_inches(Val(Meas_dist_TextBox.Text), Meas_Pt_Distance_Units_Flag)
-            Driver_Heights_and_Offsets()
+            measurement_distance = Main.BCD.Cabinet.Baffle.Measurement_distance / 12
+            PictureBox1_mouseup(Nothing, Nothing)
+            ' The plot at the run's end selects the chart, so the box takes the focus back after it.
+            Do While Calc_thread1.IsBusy Or Calc_thread2.IsBusy Or Calc_thread3.IsBusy Or Calc_thread4.IsBusy
+                Application.DoEvents()
+            Loop
+            Meas_dist_TextBox.Focus()
         End If
     End Sub
 
