@@ -248,9 +248,9 @@ Partial Public Class Box_and_Baffle_draw
         Else
             Floor_Bounce_flag = False
         End If
-        ' Flag and distance are set even for programmatic selection. Only a user selection
-        ' triggers the recalculation.
-        If Floor_Reflection_combobox.Focused Then
+        ' Flag and distance are set even for the designer's selection. Only a selection after
+        ' the window's set-up triggers the recalculation.
+        If tab_init_complete Then
             PictureBox1_mouseup(Nothing, Nothing)
         End If
     End Sub
@@ -272,7 +272,7 @@ Partial Public Class Box_and_Baffle_draw
         Else
             Wall_Bounce_flag = False
         End If
-        If DistanceToWall_combobox.Focused Then
+        If tab_init_complete Then
             PictureBox1_mouseup(Nothing, Nothing)
         End If
     End Sub

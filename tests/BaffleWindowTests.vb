@@ -206,6 +206,37 @@ Public Class BaffleWindowTests
     End Sub
 
     <Fact>
+    Public Sub Distance_reflection_and_typed_roundover_reach_the_response()
+        Dim baffle = Open_baffle(False)
+        Dim spl = baffle.SPL_Chart.Series(0).Points
+        Try
+            ' A floor 2 ft down, picked from the menu (which takes no focus), fills the step in.
+            baffle.Floor_Reflection_combobox.SelectedItem = "2 ft"
+            Settle(baffle)
+            Assert.InRange(spl(0).YValues(0), -1.0, 1.0)
+            ' 12" instead of 48": the edge wave weighs less at the nearer point.
+            baffle.Floor_Reflection_combobox.SelectedItem = "None"
+            Type(baffle.Meas_dist_TextBox, "12")
+            Settle(baffle)
+            Assert.InRange(spl(0).YValues(0), -3.2, -2.2)
+            ' A radius typed while the roundover's run still works gives the curve of a run with the
+            ' last settings, with no steps where the four workers' slices meet.
+            baffle.Roundover_CheckBox.Focus()
+            baffle.Roundover_CheckBox.Checked = True
+            Type(baffle.Roundover_radius_TextBox, "1")
+            Settle(baffle)
+            Dim typed = spl.Select(Function(p) p.YValues(0)).ToArray()
+            baffle.calculate_response()
+            Settle(baffle)
+            Assert.Equal(typed, spl.Select(Function(p) p.YValues(0)).ToArray())
+        Finally
+            BCD.Cabinet.Baffle.Roundover = False
+            BCD.Cabinet.Baffle.Roundover_radius = 0.5
+            Close_all()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Two_way_tweeter_tab_is_driver3_with_its_own_response()
         Dim baffle = Open_baffle(True)
         Try
