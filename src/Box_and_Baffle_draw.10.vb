@@ -341,6 +341,7 @@ Partial Public Class Box_and_Baffle_draw
         ' about 28.32 liters. The result is stored in liters and converted only for display.
         BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume = BCD.Spkr.driver1.Enclosure.Vent.Nv * BCD.Spkr.driver1.Enclosure.Vent.Lv * BCD.Spkr.driver1.Enclosure.Vent.Dv ^ 2 / 4 * PI / 12 / 12 / 12 / 0.035315
         Woofer_Port_vol_textbox.Text = Units.Liters_to_units(BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume, Internal_vol_Units_Flag)
+        Calculate_volume(driver_number)
 
     End Sub
 
@@ -349,6 +350,7 @@ Partial Public Class Box_and_Baffle_draw
         ' Same conversion as the woofer port: cubic inches to cubic feet, then to liters.
         BCD.Spkr.driver2.Enclosure.Misc_dimensions.Port_volume = BCD.Spkr.driver2.Enclosure.Vent.Nv * BCD.Spkr.driver2.Enclosure.Vent.Lv * BCD.Spkr.driver2.Enclosure.Vent.Dv ^ 2 / 4 * PI / 12 / 12 / 12 / 0.035315
         Mid_Port_vol_textbox.Text = Units.Liters_to_units(BCD.Spkr.driver2.Enclosure.Misc_dimensions.Port_volume, Internal_vol_Units_Flag)
+        Calculate_volume(driver_number)
 
     End Sub
 

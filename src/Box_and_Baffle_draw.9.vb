@@ -423,7 +423,7 @@ Partial Public Class Box_and_Baffle_draw
         If Mid_Driver_Vol_textbox.Focused Then
             ' Limited to half of Mid_inner_volume, with the error color over the limit.
             If Val(Mid_Driver_Vol_textbox.Text) <= (Mid_inner_volume / 2.0) Then
-                Main.BCD.Spkr.driver2.Driver_Volume = Val(Mid_Driver_Vol_textbox.Text)
+                Main.BCD.Spkr.driver2.Driver_Volume = Units.Convert_to_Liters(Val(Mid_Driver_Vol_textbox.Text), Internal_vol_Units_Flag)
                 Mid_Driver_Vol_textbox.BackColor = Color_Chooser.get_color_from_XML(Main.BCD.Project.Color_options.textbox_color_back_HTML)
             Else
                 Mid_Driver_Vol_textbox.BackColor = Color_Chooser.get_color_from_XML(Main.BCD.Project.Color_options.error_color_HTML)

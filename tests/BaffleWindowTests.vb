@@ -167,6 +167,11 @@ Public Class BaffleWindowTests
             BCD.Spkr.driver1.Enclosure.Vent = New Vent_properties With {.Nv = 1, .Dv = 3, .Lv = 7}
             baffle.Woofer_Calced_Port_button.PerformClick()
             Assert.Equal(0.811, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume, 3)
+            Assert.Equal(net - 0.811, BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume, 3)
+            ' The midrange's driver volume is typed in cuft like the woofer's: 0.05 cuft = 1.416 L.
+            baffle.Driver_select_tab.SelectedIndex = 1
+            Type(baffle.Mid_Driver_Vol_textbox, ".05")
+            Assert.Equal(1.416, BCD.Spkr.driver2.Driver_Volume, 3)
         Finally
             BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume = 0
             Close_all()
