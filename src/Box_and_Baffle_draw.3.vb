@@ -7,6 +7,8 @@ Partial Public Class Box_and_Baffle_draw
 
 
         Color_Chooser.Color_set(Me)
+        ' Add Response to Crossover shows the setting kept from an earlier opening.
+        Baffle_enable_checkbox.Checked = Main.Baffle_response_enabled
         ' Mono gives every TextBox a built-in edit menu that takes the right click before the
         ' port volume box's ContextMenuStrip (port presets); on Windows this is already Nothing.
         Woofer_Port_vol_textbox.ContextMenu = Nothing

@@ -84,6 +84,11 @@ Public Class BaffleWindowTests
             baffle.Baffle_enable_checkbox.Checked = True
             Assert.True(Main.Baffle_response_enabled)
             Assert.Equal(plain + spl(0).YValues(0), PCD_form.Crossover_magnitude(0, 0), 6)
+            baffle.Close()
+            Forms.Main.Design_Baffle_Button.PerformClick()
+            baffle = Application.OpenForms.OfType(Of Box_and_Baffle_draw)().Single()
+            Settle(baffle)
+            Assert.True(baffle.Baffle_enable_checkbox.Checked)                  ' reopened, it shows the setting
             baffle.Baffle_enable_checkbox.Checked = False
             Assert.Equal(plain, PCD_form.Crossover_magnitude(0, 0), 6)
         Finally
