@@ -190,39 +190,25 @@ Partial Public Class Box_and_Baffle_draw
     ''' the four slices, split near 65 Hz, 440 Hz and 3 kHz, worked out with different settings.
     ''' </summary>
     Public Sub calculate_response()
+        Wait_for_response()
+        ' The done flags are cleared before the start so a flag from an earlier run is not read
+        ' as finished.
+        Thread1_done_flag = False
+        Thread2_done_flag = False
+        Thread3_done_flag = False
+        Thread4_done_flag = False
+        Calculations_in_progress = True
+        Calc_thread1.RunWorkerAsync()
+        Calc_thread2.RunWorkerAsync()
+        Calc_thread3.RunWorkerAsync()
+        Calc_thread4.RunWorkerAsync()
+    End Sub
+
+    ' Keeps the window responsive until no response worker is running.
+    Public Sub Wait_for_response()
         Do While Calc_thread1.IsBusy Or Calc_thread2.IsBusy Or Calc_thread3.IsBusy Or Calc_thread4.IsBusy
             Application.DoEvents()
         Loop
-        If Calc_thread1.IsBusy Then
-            Calc_thread1.CancelAsync()
-        Else
-            ' The done flag is cleared before the start so the flag from an earlier run is not
-            ' read as finished.
-            Thread1_done_flag = False
-            Calculations_in_progress = True
-            Calc_thread1.RunWorkerAsync()
-            If Calc_thread2.IsBusy Then
-                Calc_thread2.CancelAsync()
-            Else
-                Thread2_done_flag = False
-                Calculations_in_progress = True
-                Calc_thread2.RunWorkerAsync()
-                If Calc_thread3.IsBusy Then
-                    Calc_thread3.CancelAsync()
-                Else
-                    Thread3_done_flag = False
-                    Calculations_in_progress = True
-                    Calc_thread3.RunWorkerAsync()
-                    If Calc_thread4.IsBusy Then
-                        Calc_thread4.CancelAsync()
-                    Else
-                        Thread4_done_flag = False
-                        Calculations_in_progress = True
-                        Calc_thread4.RunWorkerAsync()
-                    End If
-                End If
-            End If
-        End If
     End Sub
 
     Private Sub PictureBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint

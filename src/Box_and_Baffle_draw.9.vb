@@ -172,9 +172,7 @@ Partial Public Class Box_and_Baffle_draw
             measurement_distance = Main.BCD.Cabinet.Baffle.Measurement_distance / 12
             PictureBox1_mouseup(Nothing, Nothing)
             ' The plot at the run's end selects the chart, so the box takes the focus back after it.
-            Do While Calc_thread1.IsBusy Or Calc_thread2.IsBusy Or Calc_thread3.IsBusy Or Calc_thread4.IsBusy
-                Application.DoEvents()
-            Loop
+            Wait_for_response()
             Meas_dist_TextBox.Focus()
         End If
     End Sub
