@@ -110,7 +110,6 @@ Public Class Driver_displacement
     Private Sub PCD_form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         My.Forms.Color_Chooser.Color_set(Me)
         load_XML()
-        Hide_textboxes()
         Determine_driver_style()
         Calc_driver_volume()
         Calc_AC_offset()
@@ -165,9 +164,10 @@ Public Class Driver_displacement
     End Sub
 
     Private Sub Driver_PictureBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Driver_PictureBox.Paint
-        ' Load and a style change hide all fields, so no stale boxes show; hiding them here
-        ' again would queue another paint after every paint. draw_speaker must run before
-        ' show_textboxes because it sets the cone textbox locations that show_textboxes uses.
+        ' Determine_driver_style (Load, a style change) hides all fields, so no stale boxes show;
+        ' hiding them here again would queue another paint after every paint. draw_speaker must
+        ' run before show_textboxes because it sets the cone textbox locations that show_textboxes
+        ' uses.
         e.Graphics.Clear(Color.White)
         draw_speaker(e)
         draw_baffle(e)
@@ -180,6 +180,8 @@ Public Class Driver_displacement
     ''' a new form.
     ''' </summary>
     Sub Determine_driver_style()
+        ' A style's fields are shown by the next paint; the other style's stay hidden.
+        Hide_textboxes()
         Select Case Box_and_Baffle_draw.driver_number
             Case 0
                 driver_style = Main.BCD.Cabinet.Baffle.Driver1.driver_shape
@@ -966,7 +968,6 @@ Public Class Driver_displacement
         ' the two exclusive. Determine_driver_style must run before the calculations and the
         ' repaint, which both read driver_style.
         Cone.Checked = False
-        Hide_textboxes()
         Determine_driver_style()
         Calc_driver_volume()
         Calc_AC_offset()
@@ -976,7 +977,6 @@ Public Class Driver_displacement
     Private Sub ConeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Cone.Click
         Main.BCD.Cabinet.Baffle.Driver1.driver_shape = Driver_Shape_enum.Cone
         Dome.Checked = False
-        Hide_textboxes()
         Determine_driver_style()
         Calc_driver_volume()
         Calc_AC_offset()
