@@ -427,14 +427,14 @@ Partial Public Class Box_and_Baffle_draw
             If Driver_select_tab.Focused Then ' this is to keep this even handler from activating when updating the fields with code instead of with user input
 
                 ' These steps run in this order, and both pictures are refreshed only after all of
-                ' them finish.
-                driver_resize()
+                ' them finish. The driver keeps its size and place; update_labels sets the box depth
+                ' that the response workers read, so it runs before they start.
                 get_angles_to_corners()
                 find_slice_coordinates()
                 get_edge_points()
                 get_driver_points()
-                calculate_response()
                 update_labels()
+                calculate_response()
 
                 PictureBox1.Refresh()
                 PictureBox2.Refresh()

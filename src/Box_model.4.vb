@@ -265,8 +265,8 @@ Partial Public Class Box_model
         If PR_Spec_Window_open_flag = True Then
         End If
 
-        ' The forms are initialised before the Benson update and the recalculation run.
-        Derived.Update_Benson()
+        ' The forms are initialised before the recalculation; Calc_derived ends with the Benson update.
+        Derived.Calc_derived()
         Update_Calculated_Values()
     End Sub
 

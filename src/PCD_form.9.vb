@@ -214,7 +214,10 @@ Partial Public Class PCD_form
         BP1_RC2_R_TextBox.Text = Str(Math.Round(Main.BCD.Crossover.Mid1.RC2.R, 1))
         BP1_RC3_R_TextBox.Text = Str(Math.Round(Main.BCD.Crossover.Mid1.RC3.R, 1))
         BP1_RC4_R_TextBox.Text = Str(Math.Round(Main.BCD.Crossover.Mid1.RC4.R, 1))
-        Update_Passive_Response(driver_number)
+        ' Every active driver's resistances changed, so each one's response is recalculated.
+        If Main.BCD.Spkr.driver1.active Then Update_Passive_Response(0)
+        If Main.BCD.Spkr.driver2.active Then Update_Passive_Response(1)
+        If Main.BCD.Spkr.driver3.active Then Update_Passive_Response(2)
         NPE_Enable_checkbox.Select()
 
     End Sub

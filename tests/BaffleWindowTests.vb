@@ -247,6 +247,35 @@ Public Class BaffleWindowTests
     End Sub
 
     <Fact>
+    Public Sub Tab_changes_keep_the_drivers_and_the_mid_sees_its_own_box_depth()
+        Dim baffle = Open_baffle(False)
+        Dim mid = baffle.SPL_Chart.Series(1).Points
+        Try
+            baffle.DistanceToWall_combobox.SelectedItem = "2 ft"
+            Settle(baffle)
+            ' The pointer last rested beside the woofer, where a click on it would resize it.
+            Dim woofer = BCD.Cabinet.Baffle.Driver1
+            Raise(baffle.PictureBox1, "OnMouseMove", Mouse(Windows.Forms.MouseButtons.None, New Point(woofer.center.X, woofer.center.Y + woofer.height * 3 \ 4)))
+            Dim sizes = {woofer.height, BCD.Cabinet.Baffle.Driver2.height}
+            Dim center = woofer.center
+            For Each index In {1, 0, 1}
+                baffle.Driver_select_tab.Focus()
+                baffle.Driver_select_tab.SelectedIndex = index
+                Settle(baffle)
+            Next
+            Assert.Equal(sizes, {BCD.Cabinet.Baffle.Driver1.height, BCD.Cabinet.Baffle.Driver2.height})
+            Assert.Equal(center, BCD.Cabinet.Baffle.Driver1.center)
+            ' The mid's back-wall term read the mid box's depth in all four workers.
+            Dim shown = mid.Select(Function(p) p.YValues(0)).ToArray()
+            baffle.calculate_response()
+            Settle(baffle)
+            Assert.Equal(shown, mid.Select(Function(p) p.YValues(0)).ToArray())
+        Finally
+            Close_all()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Two_way_tweeter_tab_is_driver3_with_its_own_response()
         Dim baffle = Open_baffle(True)
         Try

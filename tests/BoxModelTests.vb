@@ -150,6 +150,12 @@ Public Class BoxModelTests
             End Using
             Assert.Equal(1000000 / ((2 * Math.PI * 19.5) ^ 2 * 120), BCD.Spkr.driver1.Enclosure.PR.Cms, 6)
             Assert.InRange(BCD.Spkr.driver1.Enclosure.PR.Mass_added, 0, 1000)
+            ' Ticked after the pick, Calculated mass is the picked radiator's, as a retyped Fb gives it.
+            box.PR_Calc_Mass_checkbox.Checked = False
+            Pick(box.PR_Calc_Mass_checkbox)
+            Dim ticked = BCD.Spkr.driver1.Enclosure.PR.Mass_added
+            Forms.Derived.Calc_derived()
+            Assert.Equal(Math.Round(Mass_to_add, 1), ticked, 3)
         Finally
             Close_all()
         End Try

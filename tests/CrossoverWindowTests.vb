@@ -152,6 +152,10 @@ Public Class CrossoverWindowTests
             Type(window.DF_percent_textbox.TextBox, "10")
             Assert.True(window.NPE_Enable_checkbox.Checked)
             Assert.Equal(2 * R_at_5, BCD.Crossover.Woofer.RC1.R, 6)
+            ' The sum already holds the tweeter's new R, though its tab is not in view.
+            Dim sum = PCD_form.Crossover_magnitude(3, Index_of(13500))
+            window.Update_Passive_Response(2)
+            Assert.Equal(sum, PCD_form.Crossover_magnitude(3, Index_of(13500)), 6)
         Finally
             window.NPE_Enable_checkbox.Checked = False
             Close(window)
