@@ -215,9 +215,7 @@ Partial Public Class PCD_form
         BP1_RC3_R_TextBox.Text = Str(Math.Round(Main.BCD.Crossover.Mid1.RC3.R, 1))
         BP1_RC4_R_TextBox.Text = Str(Math.Round(Main.BCD.Crossover.Mid1.RC4.R, 1))
         ' Every active driver's resistances changed, so each one's response is recalculated.
-        If Main.BCD.Spkr.driver1.active Then Update_Passive_Response(0)
-        If Main.BCD.Spkr.driver2.active Then Update_Passive_Response(1)
-        If Main.BCD.Spkr.driver3.active Then Update_Passive_Response(2)
+        Update_response_using_delegate()
         NPE_Enable_checkbox.Select()
 
     End Sub
@@ -511,15 +509,7 @@ Partial Public Class PCD_form
                 Main.Update_Config_delegate.Invoke()
                 Tab_init()
 
-                If (Main.BCD.Spkr.driver1.active) Then
-                    Update_Passive_Response(0)
-                End If
-                If (Main.BCD.Spkr.driver2.active) Then
-                    Update_Passive_Response(1)
-                End If
-                If (Main.BCD.Spkr.driver3.active) Then
-                    Update_Passive_Response(2)
-                End If
+                Update_response_using_delegate()
 
             End If
 
