@@ -265,11 +265,7 @@ Public Class AmpEqTests
         Dim amp = Open_amp()
         Dim jpg = Path.Combine(Path.GetTempPath(), "amp_" & Guid.NewGuid().ToString("N") & ".jpg")
         Try
-            On_dialog(Function(f) f.Text = "Save As",
-                      Sub(f)
-                          Descendants(f).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) And c.Text = "").Text = jpg
-                          Descendants(f).OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
-                      End Sub)
+            Answer_file_dialog(jpg)
             amp.Save_as_JPEG_MenuItem.PerformClick()
             Using saved As Image = Image.FromFile(jpg)
                 Assert.Equal(amp.Amp_Chart.Size, saved.Size)

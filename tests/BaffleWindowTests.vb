@@ -31,6 +31,14 @@ Public Class BaffleWindowTests
         For i = 1 To 10 : Application.DoEvents() : Next
     End Sub
 
+    ' The shown curve is the one a fresh run with the same settings draws: no worker read another's.
+    Private Shared Sub Assert_as_recalculated(ByVal baffle As Box_and_Baffle_draw, ByVal curve As DataVisualization.Charting.DataPointCollection)
+        Dim shown = curve.Select(Function(p) p.YValues(0)).ToArray()
+        baffle.calculate_response()
+        Settle(baffle)
+        Assert.Equal(shown, curve.Select(Function(p) p.YValues(0)).ToArray())
+    End Sub
+
     Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
         Application.DoEvents()
@@ -235,10 +243,7 @@ Public Class BaffleWindowTests
             baffle.Roundover_CheckBox.Checked = True
             Type(baffle.Roundover_radius_TextBox, "1")
             Settle(baffle)
-            Dim typed = spl.Select(Function(p) p.YValues(0)).ToArray()
-            baffle.calculate_response()
-            Settle(baffle)
-            Assert.Equal(typed, spl.Select(Function(p) p.YValues(0)).ToArray())
+            Assert_as_recalculated(baffle, spl)
         Finally
             BCD.Cabinet.Baffle.Roundover = False
             BCD.Cabinet.Baffle.Roundover_radius = 0.5
@@ -266,10 +271,7 @@ Public Class BaffleWindowTests
             Assert.Equal(sizes, {BCD.Cabinet.Baffle.Driver1.height, BCD.Cabinet.Baffle.Driver2.height})
             Assert.Equal(center, BCD.Cabinet.Baffle.Driver1.center)
             ' The mid's back-wall term read the mid box's depth in all four workers.
-            Dim shown = mid.Select(Function(p) p.YValues(0)).ToArray()
-            baffle.calculate_response()
-            Settle(baffle)
-            Assert.Equal(shown, mid.Select(Function(p) p.YValues(0)).ToArray())
+            Assert_as_recalculated(baffle, mid)
         Finally
             Close_all()
         End Try

@@ -173,11 +173,7 @@ Public Class CrossoverWindowTests
             Dim lines = Enumerable.Repeat("0", 140).ToArray()
             lines(35) = "1500" : lines(53) = "400" : lines(54) = "4000"
             File.WriteAllLines(csp, lines)
-            On_dialog(Function(f) f.Text = "Open",
-                      Sub(f)
-                          Descendants(f).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) And c.Text = "").Text = csp
-                          Descendants(f).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-                      End Sub)
+            Answer_file_dialog(csp)
             window.LoadCSPFileToolStripMenuItem.PerformClick()
             main_form.Config_3_way_Button.Checked = True
             Assert.Equal(0.2251 * 8 / 1500 * 1000, BCD.Crossover.Woofer.LR1.L, 6)

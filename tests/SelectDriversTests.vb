@@ -60,17 +60,7 @@ Public Class SelectDriversTests
 
     ''' <summary>Answers Mono's file dialog: the file name box gets the name, then Open/Save.</summary>
     Shared Sub Answer_file(name As String)
-        Answer("DialogForm", Sub(f)
-                                 Dim todo As New Stack(Of Control)({f})
-                                 Dim ok As Button = Nothing
-                                 Do While todo.Count > 0
-                                     Dim c = todo.Pop()
-                                     For Each x As Control In c.Controls : todo.Push(x) : Next
-                                     If c.GetType() Is GetType(ComboBox) AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = IO.Path.Combine(Dir, name)
-                                     If TypeOf c Is Button AndAlso (c.Text.Contains("Open") OrElse c.Text.Contains("Save")) Then ok = CType(c, Button)
-                                 Loop
-                                 ok.PerformClick()
-                             End Sub)
+        Answer_file_dialog(IO.Path.Combine(Dir, name))
     End Sub
 
     ''' <summary>Starts the program, opens Specify Drivers with Main's button and runs steps.</summary>

@@ -33,6 +33,15 @@ Module WindowActions
         timer.Start()
     End Sub
 
+    ' Answers Mono's file dialog once it is shown: the file name box gets path, then Open or Save.
+    Sub Answer_file_dialog(ByVal path As String)
+        On_dialog(Function(f) f.GetType().FullName.Contains("DialogForm"),
+                  Sub(f)
+                      Descendants(f).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                      Descendants(f).OfType(Of Button).First(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save")).PerformClick()
+                  End Sub)
+    End Sub
+
     ' Every control inside c, at any depth.
     Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
