@@ -427,13 +427,15 @@ Partial Public Class Box_and_Baffle_draw
             If Driver_select_tab.Focused Then ' this is to keep this even handler from activating when updating the fields with code instead of with user input
 
                 ' These steps run in this order, and both pictures are refreshed only after all of
-                ' them finish. The driver keeps its size and place; update_labels sets the box depth
-                ' that the response workers read, so it runs before they start.
+                ' them finish. The driver keeps its size and place. update_labels shows the selected
+                ' driver's box, but the response workers read the whole cabinet's depth, as on every
+                ' other path, so it is set again before they start and not changed while they run.
                 get_angles_to_corners()
                 find_slice_coordinates()
                 get_edge_points()
                 get_driver_points()
                 update_labels()
+                Max_Height_Width_Depth(Box.front_view, Box.side_view)
                 calculate_response()
 
                 PictureBox1.Refresh()

@@ -141,6 +141,8 @@ Partial Public Class Box_and_Baffle_draw
     ''' </summary>
     Public Sub get_driver_points()
         'pixels.
+        'need to move each point to center include negative radii as well if radius point is less than center of driver
+        driver_radius = Math.Round(driver_height / 2)
         driver_step_size = driver_radius / driver_resolution_in_pixels
         Dim half_step_size = driver_step_size / 2
         driver_point_count = 0
@@ -148,8 +150,6 @@ Partial Public Class Box_and_Baffle_draw
         'center of drive may be offset from center of polygon inside of baffle.
 
         Dim i, j As Double
-        'need to move each point to center include negative radii as well if radius point is less than center of driver
-        driver_radius = Math.Round(driver_height / 2)
 
 
         ' Offsetting by half a step centers the samples within the circle. With radius 10, offsets

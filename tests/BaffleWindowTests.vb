@@ -252,7 +252,7 @@ Public Class BaffleWindowTests
     End Sub
 
     <Fact>
-    Public Sub Tab_changes_keep_the_drivers_and_the_mid_sees_its_own_box_depth()
+    Public Sub Tab_changes_keep_the_drivers_and_give_the_mid_the_curve_a_click_on_the_view_gives()
         Dim baffle = Open_baffle(False)
         Dim mid = baffle.SPL_Chart.Series(1).Points
         Try
@@ -263,15 +263,25 @@ Public Class BaffleWindowTests
             Raise(baffle.PictureBox1, "OnMouseMove", Mouse(Windows.Forms.MouseButtons.None, New Point(woofer.center.X, woofer.center.Y + woofer.height * 3 \ 4)))
             Dim sizes = {woofer.height, BCD.Cabinet.Baffle.Driver2.height}
             Dim center = woofer.center
-            For Each index In {1, 0, 1}
-                baffle.Driver_select_tab.Focus()
-                baffle.Driver_select_tab.SelectedIndex = index
-                Settle(baffle)
-            Next
+            Dim Click_tabs = Function(indexes As Integer()) As Double()
+                                 For Each index In indexes
+                                     baffle.Driver_select_tab.Focus()
+                                     baffle.Driver_select_tab.SelectedIndex = index
+                                     Settle(baffle)
+                                 Next
+                                 Return mid.Select(Function(p) p.YValues(0)).ToArray()
+                             End Function
+            Dim after_woofer = Click_tabs({1, 0, 1})
             Assert.Equal(sizes, {BCD.Cabinet.Baffle.Driver1.height, BCD.Cabinet.Baffle.Driver2.height})
             Assert.Equal(center, BCD.Cabinet.Baffle.Driver1.center)
-            ' The mid's back-wall term read the mid box's depth in all four workers.
-            Assert_as_recalculated(baffle, mid)
+            ' The mid's point grid is its own whichever tab came before.
+            Assert.Equal(after_woofer, Click_tabs({2, 1}))
+            ' A plain click on an empty spot of the front view: the back wall is reached round the
+            ' whole cabinet, as after the tab clicks.
+            Raise(baffle.PictureBox1, "OnMouseMove", Mouse(Windows.Forms.MouseButtons.None, New Point(10, 10)))
+            Raise(baffle.PictureBox1, "OnMouseUp", Mouse(Windows.Forms.MouseButtons.Left, New Point(10, 10)))
+            Settle(baffle)
+            Assert.Equal(after_woofer, mid.Select(Function(p) p.YValues(0)).ToArray())
         Finally
             Close_all()
         End Try
