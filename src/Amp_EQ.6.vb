@@ -41,23 +41,23 @@ Partial Public Class Amp_EQ
         Next
         If BCD.Amp.Active_Filters.EQ.Enabled Then
             For Fx = 0 To 499
-                If Mag(EQ_Combined(Fx)) > max_value Then
-                    max_value = Mag(EQ_Combined(Fx))
+                If 20 * Log10(Mag(EQ_Combined(Fx))) > max_value Then
+                    max_value = 20 * Log10(Mag(EQ_Combined(Fx)))
                 End If
             Next
         End If
         If BCD.Amp.Active_Filters.Rumble.Enabled Then
             For Fx = 0 To 499
-                If Mag(Rumble_Response(Fx)) > max_value Then
-                    max_value = Mag(Rumble_Response(Fx))
+                If 20 * Log10(Mag(Rumble_Response(Fx))) > max_value Then
+                    max_value = 20 * Log10(Mag(Rumble_Response(Fx)))
                 End If
             Next
         End If
         ' LT and MFBP both use LT_Response.
         If BCD.Amp.Active_Filters.LT.Enabled Or BCD.Amp.Active_Filters.MFBP.Enabled Then
             For Fx = 0 To 499
-                If Mag(LT_Response(Fx)) > max_value Then
-                    max_value = Mag(LT_Response(Fx))
+                If 20 * Log10(Mag(LT_Response(Fx))) > max_value Then
+                    max_value = 20 * Log10(Mag(LT_Response(Fx)))
                 End If
             Next
         End If
@@ -188,6 +188,8 @@ Partial Public Class Amp_EQ
         e.Graphics.DrawString("Fc = ", normalFont, drawBrush, New PointF(x, y))
         x = 29
         e.Graphics.DrawString(Str(Fc), normalFont, drawBrush, New PointF(x, y))
+        normalFont.Dispose()
+        drawBrush.Dispose()
 
     End Sub
 
@@ -221,6 +223,8 @@ Partial Public Class Amp_EQ
             str_disp = "Q = " + Str(Math.Round(BCD.Amp.Active_Filters.MFBP.Q, 1)) : e.Graphics.DrawString(str_disp, normalFont, drawBrush, pnt9)
             str_disp = "Gain = " + Str(Math.Round(BCD.Amp.Active_Filters.MFBP.gain, 1)) : e.Graphics.DrawString(str_disp, normalFont, drawBrush, pnt10)
         End If
+        normalFont.Dispose()
+        drawBrush.Dispose()
     End Sub
 
     Function get_Res_rounded(ByVal R) As Object
@@ -249,11 +253,14 @@ Partial Public Class Amp_EQ
         Dim myGraphics As Graphics = Me.CreateGraphics
         Dim s As Size = Me.Size
 
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         ' Copies whatever is on screen over the form's bounds, title bar and borders included, so
         ' a window lying on top is captured too.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
 
     End Sub
 
