@@ -378,22 +378,22 @@ Partial Public Class Amp_main
         Next
         If Main.BCD.Amp.Active_Filters.EQ.Enabled Then
             For i = 0 To 499
-                If Mag(EQ_Combined(i)) > max_value Then
-                    max_value = Mag(EQ_Combined(i))
+                If 20 * Math.Log10(Mag(EQ_Combined(i))) > max_value Then
+                    max_value = 20 * Math.Log10(Mag(EQ_Combined(i)))
                 End If
             Next
         End If
         If Main.BCD.Amp.Active_Filters.Rumble.Enabled Then
             For i = 0 To 499
-                If Mag(Rumble_Response(i)) > max_value Then
-                    max_value = Mag(Rumble_Response(i))
+                If 20 * Math.Log10(Mag(Rumble_Response(i))) > max_value Then
+                    max_value = 20 * Math.Log10(Mag(Rumble_Response(i)))
                 End If
             Next
         End If
         If Main.BCD.Amp.Active_Filters.LT.Enabled Then
             For i = 0 To 499
-                If Mag(LT_Response(i)) > max_value Then
-                    max_value = Mag(LT_Response(i))
+                If 20 * Math.Log10(Mag(LT_Response(i))) > max_value Then
+                    max_value = 20 * Math.Log10(Mag(LT_Response(i)))
                 End If
             Next
         End If
