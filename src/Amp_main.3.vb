@@ -62,6 +62,8 @@ Partial Public Class Amp_main
         e.Graphics.DrawString("Fc = ", Results_font, Results_brush, New PointF(X, Y))
         X = 29
         e.Graphics.DrawString(Str(Fc), Results_font, Results_brush, New PointF(X, Y))
+        Results_brush.Dispose()
+        Results_font.Dispose()
 
     End Sub
     Private Sub PictureBox2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox2.Paint
@@ -83,6 +85,8 @@ Partial Public Class Amp_main
 
         e.Graphics.DrawString(Str(Cap_rounded(LT_C1)), Results_font, Results_brush, Result_location4)
         e.Graphics.DrawString(Str(Cap_rounded(LT_C3)), Results_font, Results_brush, Result_location5)
+        Results_brush.Dispose()
+        Results_font.Dispose()
     End Sub
 
     Public ReadOnly Property Res_rounded(ByVal R)
