@@ -23,6 +23,14 @@ Partial Public Class Amp_main
         Fc_text_LPF.Text = Str((Main.BCD.Amp.Active_Filters.LPF.freq))
         Fc_text_HPF.Text = Str((Main.BCD.Amp.Active_Filters.HPF.freq))
 
+        ' Emptying the Q boxes first makes each band's check fail until its Q box is filled
+        ' last, so the band is stored once with the new gain, frequency and Q together.
+        QText1.Text = ""
+        QText2.Text = ""
+        QText3.Text = ""
+        QText4.Text = ""
+        QText5.Text = ""
+
         GainText1.Text = Str((Main.BCD.Amp.Active_Filters.EQ.F1.gain))
         GainText2.Text = Str((Main.BCD.Amp.Active_Filters.EQ.F2.gain))
         GainText3.Text = Str((Main.BCD.Amp.Active_Filters.EQ.F3.gain))
