@@ -129,7 +129,7 @@ Public Class Benson
 
         Vbpa = Derived.Vb * Gammapa * 0.001
         apa = Derived.Vas / Vbpa
-        deltapa = Vasp / Vbpa
+        deltapa = Vasp / 1000 / Vbpa
         Map = Mmp / Sdp ^ 2
         'set to match closed enclosure air stiffness
         Catp = 1 / (1 / (Vbpa / 1.18 / 345 ^ 2) + 1 / (Cmp * Sdp ^ 2))
@@ -154,8 +154,7 @@ Public Class Benson
         'standardized leakage time constants
         If Derived.enclosure.Qa < 1 Then
             ' A Qa below 1 is taken as 1000000, which makes every 1/Qa term negligible; Ql gets
-            ' the same treatment below, but Qai and Qli later read the enclosure fields directly
-            ' without it.
+            ' the same treatment below, and Qai and Qli later use these values too.
             Qa = 1000000
         Else
             Qa = Derived.enclosure.Qa
@@ -245,8 +244,8 @@ Public Class Benson
         a_ab = alpha / (alpha + beta)
         b_ab = beta / (alpha + beta)
 
-        Qli = 1 / Derived.enclosure.Ql
-        Qai = 1 / Derived.enclosure.Qa
+        Qli = 1 / Ql
+        Qai = 1 / Qa
         Qpi = 1 / Qmp
         Q_al = Qli * Qai
         Q_lp = Qli * Qpi
@@ -258,8 +257,8 @@ Public Class Benson
         ' B5 and B0 hold no Qts term, so the impedance set copies them; the other BM terms swap
         ' Qts for Qtsz.
         BM5 = B5
-        B4 = h * Qpi + 1 / Qts + a_ab * h * Qai + (h * (Q_lap)) + h * Qli + Q_al / Qts + alpha / (h * Derived.enclosure.Qa)
-        BM4 = h * Qpi + 1 / Qtsz + a_ab * h * Qai + (h * (Q_lap)) + h * Qli + Q_al / Qtsz + alpha / (h * Derived.enclosure.Qa)
+        B4 = h * Qpi + 1 / Qts + a_ab * h * Qai + (h * (Q_lap)) + h * Qli + Q_al / Qts + alpha / (h * Qa)
+        BM4 = h * Qpi + 1 / Qtsz + a_ab * h * Qai + (h * (Q_lap)) + h * Qli + Q_al / Qtsz + alpha / (h * Qa)
         B3 = b_ab * (h ^ 2) + h * Qpi / Qts + 1 + a_ab * h ^ 2 + a_ab * h * Qai / Qts + b_ab * h ^ 2 * Q_al + (h ^ 2 * Q_lp) + (h * Q_lap / Qts) + h * Qli / Qts + Q_al + alpha * Q_ap + alpha
         BM3 = b_ab * (h ^ 2) + h * Qpi / Qtsz + 1 + a_ab * h ^ 2 + a_ab * h * Qai / Qtsz + b_ab * h ^ 2 * Q_al + (h ^ 2 * Q_lp) + (h * Q_lap / Qtsz) + h * Qli / Qtsz + Q_al + alpha * Q_ap + alpha
 
@@ -393,9 +392,9 @@ Public Class Benson
 
             Box_model.System_Impedance(j) = Mag(toComplex(0, ((w * 6 * Le / 1000) ^ 0.56)) + toComplex(Re, 0) _
                 + toComplex(0, -Re / (Qes * Normalized_f)) * (gain_Eg_Eb_Denom / toComplex(BM4 * (Normalized_f4) - BM2 * (Normalized_f2) + BM0, BM5 * Normalized_f5 + BM1 * Normalized_f - BM3 * Normalized_f3)))
-            ' The phase uses its own System_Z, whose inductive term differs from the one in the
-            ' magnitude above, so edits to one do not carry to the other.
-            System_Z = toComplex(0, ((w * Le / 1000) ^ 0.56) * 0.4) + toComplex(Re, 0) _
+            ' The phase uses its own System_Z, whose terms match those of the magnitude above, so
+            ' edits to one must be carried to the other.
+            System_Z = toComplex(0, ((w * 6 * Le / 1000) ^ 0.56)) + toComplex(Re, 0) _
                 + toComplex(0, -Re / (Qes * Normalized_f)) * (gain_Eg_Eb_Denom / toComplex(BM4 * (Normalized_f4) - BM2 * (Normalized_f2) + BM0, BM5 * Normalized_f5 + BM1 * Normalized_f - BM3 * Normalized_f3))
             Box_model.System_Phase(j) = 180 / PI * Atan2(System_Z.Im, System_Z.Re)
             If Box_model.System_Impedance(j) < Box_model.Min_Imp Then
