@@ -227,6 +227,7 @@ Partial Public Class Box_and_Baffle_draw
         ' plot a partial result.
         Thread1_done_flag = True
         If Thread1_done_flag = True And Thread2_done_flag = True And Thread3_done_flag = True And Thread4_done_flag = True Then
+            Calculations_in_progress = False
             Plot_SPL()
             If PCD_window_open_flag = True Then
                 ' The crossover is refreshed only for the driver just computed, and only when its
@@ -242,6 +243,7 @@ Partial Public Class Box_and_Baffle_draw
 
         Thread2_done_flag = True
         If Thread1_done_flag = True And Thread2_done_flag = True And Thread3_done_flag = True And Thread4_done_flag = True Then
+            Calculations_in_progress = False
             Plot_SPL()
             If PCD_window_open_flag = True Then
                 If driver_number = 0 And BCD.Spkr.driver1.measured_on_baffle = False Then Update_Crossover_SPL()
@@ -255,6 +257,7 @@ Partial Public Class Box_and_Baffle_draw
 
         Thread3_done_flag = True
         If Thread1_done_flag = True And Thread2_done_flag = True And Thread3_done_flag = True And Thread4_done_flag = True Then
+            Calculations_in_progress = False
             Plot_SPL()
             If PCD_window_open_flag = True Then
                 If driver_number = 0 And BCD.Spkr.driver1.measured_on_baffle = False Then Update_Crossover_SPL()
