@@ -146,6 +146,24 @@ Partial Public Class Box_and_Baffle_draw
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then
+                thickblackPen.Dispose()
+                mediumblackPen.Dispose()
+                thinblackPen.Dispose()
+                bluePen.Dispose()
+                redPen.Dispose()
+                goldPen.Dispose()
+                dottedPen.Dispose()
+                outlinePen.Dispose()
+                myFont.Dispose()
+                myBrush.Dispose()
+                HighlightBrush.Dispose()
+                Poly_fill_color.Dispose()
+                poly_path.Dispose()
+                poly_path_wedge.Dispose()
+                poly_region.Dispose()
+                wedge_region.Dispose()
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try
