@@ -104,6 +104,7 @@ Partial Public Class Box_and_Baffle_draw
 
         poly_path.AddEllipse(rect_inner)
 
+        If poly_region IsNot Nothing Then poly_region.Dispose()
         poly_region = New Region(poly_path)
 
         driver_selected = False
@@ -118,6 +119,7 @@ Partial Public Class Box_and_Baffle_draw
         Else
             poly_path.Reset()
             poly_path.AddEllipse(rect_outer)
+            poly_region.Dispose()
             poly_region = New Region(poly_path)
             If poly_region.IsVisible(x, y) Then
                 box_flag_clear()
@@ -139,6 +141,7 @@ Partial Public Class Box_and_Baffle_draw
 
             Bounding_box = {Box.front_view.corner_box_NW(i), Box.front_view.corner_box_NE(i), Box.front_view.corner_box_SE(i), Box.front_view.corner_box_SW(i)}
             poly_path.AddPolygon(Bounding_box)
+            poly_region.Dispose()
             poly_region = New Region(poly_path)
 
             If poly_region.IsVisible(x, y) Then
@@ -166,6 +169,7 @@ Partial Public Class Box_and_Baffle_draw
 
             Bounding_box = {Box.front_view.seg_box_NW(i), Box.front_view.seg_box_NE(i), Box.front_view.seg_box_SE(i), Box.front_view.seg_box_SW(i)}
             poly_path.AddPolygon(Bounding_box)
+            poly_region.Dispose()
             poly_region = New Region(poly_path)
 
             If poly_region.IsVisible(x, y) Then
@@ -187,6 +191,7 @@ Partial Public Class Box_and_Baffle_draw
 
             Bounding_box = {Box.side_view.corner_box_NW(i), Box.side_view.corner_box_NE(i), Box.side_view.corner_box_SE(i), Box.side_view.corner_box_SW(i)}
             poly_path.AddPolygon(Bounding_box)
+            poly_region.Dispose()
             poly_region = New Region(poly_path)
 
             If poly_region.IsVisible(x, y) Then
@@ -209,6 +214,7 @@ Partial Public Class Box_and_Baffle_draw
 
             Bounding_box = {Box.side_view.seg_box_NW(i), Box.side_view.seg_box_NE(i), Box.side_view.seg_box_SE(i), Box.side_view.seg_box_SW(i)}
             poly_path.AddPolygon(Bounding_box)
+            poly_region.Dispose()
             poly_region = New Region(poly_path)
 
             If poly_region.IsVisible(x, y) Then
@@ -231,6 +237,7 @@ Partial Public Class Box_and_Baffle_draw
 
             Bounding_box = {Box.mid_front_view.seg_box_NW(i), Box.mid_front_view.seg_box_NE(i), Box.mid_front_view.seg_box_SE(i), Box.mid_front_view.seg_box_SW(i)}
             poly_path.AddPolygon(Bounding_box)
+            poly_region.Dispose()
             poly_region = New Region(poly_path)
 
             If poly_region.IsVisible(x, y) Then
@@ -252,6 +259,7 @@ Partial Public Class Box_and_Baffle_draw
 
             Bounding_box = {Box.mid_side_view.seg_box_NW(i), Box.mid_side_view.seg_box_NE(i), Box.mid_side_view.seg_box_SE(i), Box.mid_side_view.seg_box_SW(i)}
             poly_path.AddPolygon(Bounding_box)
+            poly_region.Dispose()
             poly_region = New Region(poly_path)
 
             If poly_region.IsVisible(x, y) Then
