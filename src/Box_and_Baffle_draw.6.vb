@@ -29,6 +29,8 @@ Partial Public Class Box_and_Baffle_draw
         Front_Mid_Inner_PolyPoints = New Point() {P(0), P(1), P(2), P(3)}
 
         P(0) = Box.mid_side_view.corner(0)
+        P(1) = Box.mid_side_view.corner(1)
+        P(3) = Box.mid_side_view.corner(3)
         ' Snaps the front edge of the mid section onto the inner side wall at that corner's
         ' height, so the section follows a sloped baffle.
         P(0).X = find_front_projection(P(0))
@@ -289,6 +291,7 @@ Partial Public Class Box_and_Baffle_draw
             If Box_front.corner(n).Y < y_min Then
                 y_min = Box_front.corner(n).Y
                 y_min_index = n
+                y_min_index_2 = -1
                 ' Only a tie with the next corner is recorded as the second index. A tie between
                 ' the last corner and corner 0 leaves it at -1.
                 If n < Box_front.number_of_corners - 1 Then
@@ -305,6 +308,7 @@ Partial Public Class Box_and_Baffle_draw
             If Box_front.corner(n).Y > y_max Then
                 y_max = Box_front.corner(n).Y
                 y_max_index = n
+                y_max_index_2 = -1
                 If n < Box_front.number_of_corners - 1 Then
                     If y_max = Box_front.corner(n + 1).Y Then
                         y_max_index_2 = n + 1
