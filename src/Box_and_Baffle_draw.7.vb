@@ -264,7 +264,7 @@ Partial Public Class Box_and_Baffle_draw
 
         ' Rounding can push the cosine outside [-1, 1], where Acos returns NaN; fixed angles are
         ' returned instead.
-        If (((a ^ 2 + b ^ 2 - c ^ 2) / (2 * a * b)) < -1) Then Return -Math.PI
+        If (((a ^ 2 + b ^ 2 - c ^ 2) / (2 * a * b)) < -1) Then Return Math.PI
         If (((a ^ 2 + b ^ 2 - c ^ 2) / (2 * a * b)) > 1) Then Return 0
 
         Return (Math.Acos((a ^ 2 + b ^ 2 - c ^ 2) / (2 * a * b)))
@@ -334,6 +334,7 @@ Partial Public Class Box_and_Baffle_draw
 
         poly_path.Reset()
         poly_path.AddPolygon(Front_PolyPoints)
+        If poly_region IsNot Nothing Then poly_region.Dispose()
         poly_region = New Region(poly_path)
 
 
@@ -489,6 +490,7 @@ Partial Public Class Box_and_Baffle_draw
         Dim x_offset As Integer
 
         Volume = 0
+        Box_Front_region.Dispose()
 
         'Get the two sub-volumes (one for each view) and take the product of the two to arrive at the subvolume area, then sum (integrate) ...
         'the areas to arrive at the total volume.  This function returns the value in Liters.
@@ -552,6 +554,7 @@ Partial Public Class Box_and_Baffle_draw
             Volume = Volume + (purported_width * purported_height)
 
         Next
+        Box_Front_path.Dispose()
 
         'These are the conversion factors to get the volume in cubic feet
         Volume = Volume * 1 * inches_per_pixel * inches_per_pixel * inches_per_pixel * Drawing_scale * Drawing_scale * Drawing_scale / 12 / 12 / 12
