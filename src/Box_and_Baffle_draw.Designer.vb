@@ -1144,7 +1144,7 @@ Partial Class Box_and_Baffle_draw
         Series5.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series5.Legend = "Legend1"
         Series5.Name = "Mid Phase"
-        Series5.YAxisType = System.Windows.Forms.DataVisualization.Charting.AxisType.Secondary
+        Series5.YAxisType = System.Windows.Forms.DataVisualization.Charting.AxisType.Primary
         Series6.ChartArea = "ChartArea1"
         Series6.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series6.Legend = "Legend1"
