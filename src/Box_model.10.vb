@@ -91,14 +91,14 @@ Partial Public Class Box_model
         Return Main.Frequency(location)
     End Function
     ''' <summary>
-    ''' Returns the bin just before the first bin above freq. It gives 0 if no bin exceeds freq, and
-    ''' -1 if bin 0 already does.
+    ''' Returns the bin just before the first bin above freq. It gives 499 if no bin exceeds freq, and
+    ''' 0 if bin 0 already does.
     ''' </summary>
     Public Function get_splice_index_from_freq(ByVal freq)
-        Dim index As Integer = 0
+        Dim index As Integer = 499
         For j = 0 To 499
             If Main.Frequency(j) > freq Then
-                index = j - 1
+                index = Math.Max(j - 1, 0)
                 Exit For
             End If
         Next
@@ -169,9 +169,12 @@ Partial Public Class Box_model
     Public Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
+        myGraphics.Dispose()
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
     End Sub
 
     Private Sub Driver_database_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Driver_database_button.Click
