@@ -468,7 +468,7 @@ Partial Public Class Box_model
             Case Selected_Woofer_box.what_if
                 Sealed_Vol_TextBox.Text = Liters_to_units(BCD.Cabinet.Box.Volume_sealed, Cabinet_vol_Units_Flag)
                 Vented_Vol_TextBox.Text = Liters_to_units(BCD.Cabinet.Box.Volume_vented, Cabinet_vol_Units_Flag)
-                PR_Vol_TextBox.Text = Liters_to_units(BCD.Cabinet.Box.Volume_vented, Cabinet_vol_Units_Flag)
+                PR_Vol_TextBox.Text = Liters_to_units(BCD.Cabinet.Box.Volume_PR, Cabinet_vol_Units_Flag)
         End Select
     End Sub
 
