@@ -61,7 +61,7 @@ Partial Public Class Box_model
 
                 Case Selected_Woofer_box.what_if
                     Main.BCD.Cabinet.Box.Volume_sealed = Main.BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume
-                    Me.Sealed_Vol_TextBox.Text = Liters_to_units(Main.BCD.Spkr.driver1.Enclosure.Volume_sealed, Cabinet_vol_Units_Flag)
+                    Me.Sealed_Vol_TextBox.Text = Liters_to_units(Main.BCD.Cabinet.Box.Volume_sealed, Cabinet_vol_Units_Flag)
 
             End Select
             Me.Sealed_Baffle_Vol_button.Checked = True
@@ -127,7 +127,7 @@ Partial Public Class Box_model
                     Me.Vented_Vol_TextBox.Text = Liters_to_units(Main.BCD.Spkr.driver2.Enclosure.Volume_vented, Cabinet_vol_Units_Flag)
                 Case Selected_Woofer_box.what_if
                     Main.BCD.Cabinet.Box.Volume_vented = Main.BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume
-                    Me.Vented_Vol_TextBox.Text = Liters_to_units(Main.BCD.Spkr.driver1.Enclosure.Volume_vented, Cabinet_vol_Units_Flag)
+                    Me.Vented_Vol_TextBox.Text = Liters_to_units(Main.BCD.Cabinet.Box.Volume_vented, Cabinet_vol_Units_Flag)
             End Select
             Vented_Baffle_Vol_button.Checked = True
         End If
