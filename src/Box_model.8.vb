@@ -119,6 +119,7 @@ Partial Public Class Box_model
         ' A flat curve would make the range zero. Halving SPL_min keeps the divisor nonzero when
         ' the level is not zero, e.g. flat at 80 gives a range of 40.
         If SPL_max = SPL_min Then SPL_min = SPL_max / 2
+        If SPL_max = SPL_min Then SPL_max = SPL_min + 1
 
         Vert_scalefactor = Woofer_Splicebox.Height() / (SPL_max - SPL_min)
         ' Data points per pixel column. For example, a width of 250 gives 2.0, so pixel N reads
