@@ -27,6 +27,7 @@ Partial Public Class Box_model
 
         ' trap for divide by zero in display linearity
         If SPL_max = SPL_min Then SPL_min = SPL_max / 2
+        If SPL_max = SPL_min Then SPL_max = SPL_min + 1
 
         ' Pixels per dB. Example: a height of 200 and a span from 60 to 100 dB give 5.
         Vert_scalefactor = (Mid1_Splicebox.Height) / (SPL_max - SPL_min)
