@@ -191,7 +191,7 @@ Public Class chart_options
 
         Dim colorGetter As New ColorDialog()
 
-        colorGetter.ShowDialog()
+        If colorGetter.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Back_color1.BackColor = colorGetter.Color
 
@@ -204,7 +204,7 @@ Public Class chart_options
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Back_color2.Click
         Dim colorGetter As New ColorDialog()
 
-        colorGetter.ShowDialog()
+        If colorGetter.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Back_color2.BackColor = colorGetter.Color
 
@@ -226,7 +226,7 @@ Public Class chart_options
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chart_color1.Click
         Dim colorGetter As New ColorDialog()
 
-        colorGetter.ShowDialog()
+        If colorGetter.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Chart_color1.BackColor = colorGetter.Color
 
@@ -239,7 +239,7 @@ Public Class chart_options
     Private Sub Chart_color2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Chart_color2.Click
         Dim colorGetter As New ColorDialog()
 
-        colorGetter.ShowDialog()
+        If colorGetter.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Chart_color2.BackColor = colorGetter.Color
 
@@ -411,7 +411,7 @@ Public Class chart_options
     Private Sub Maj_XGrid_color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Maj_XGrid_color.Click
         Dim colorGetter As New ColorDialog()
 
-        colorGetter.ShowDialog()
+        If colorGetter.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Maj_XGrid_color.BackColor = colorGetter.Color
 
@@ -426,7 +426,7 @@ Public Class chart_options
     Private Sub Maj_YGrid_color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Maj_YGrid_color.Click
         Dim colorGetter As New ColorDialog()
 
-        colorGetter.ShowDialog()
+        If colorGetter.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Maj_YGrid_color.BackColor = colorGetter.Color
 
@@ -439,7 +439,7 @@ Public Class chart_options
     Private Sub Min_XGrid_color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Min_XGrid_color.Click
         Dim colorGetter As New ColorDialog()
 
-        colorGetter.ShowDialog()
+        If colorGetter.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Min_XGrid_color.BackColor = colorGetter.Color
 
@@ -452,7 +452,7 @@ Public Class chart_options
     Private Sub Min_YGrid_color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Min_YGrid_color.Click
         Dim colorGetter As New ColorDialog()
 
-        colorGetter.ShowDialog()
+        If colorGetter.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Min_YGrid_color.BackColor = colorGetter.Color
 
