@@ -288,12 +288,15 @@ Public Class Compare_Window
 
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
+        myGraphics.Dispose()
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         ' CopyFromScreen grabs live screen pixels starting at the window's outer corner. Me.Size
         ' includes the title bar and borders, and any window lying on top at that moment is
         ' captured as well.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
 
     End Sub
 
