@@ -403,11 +403,14 @@ Public Class DB_Manage
             If openFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 myStream = openFileDialog1.OpenFile()
                 If (myStream IsNot Nothing) Then
+                    Try
                     str_file = openFileDialog1.FileName
                     ' getCSVdata opens the file again by name. myStream only confirms that the
                     ' chosen file could be opened.
                     getCSVdata(str_file)
+                    Finally
                     myStream.Close()
+                    End Try
                 End If
             End If
        
@@ -422,6 +425,7 @@ Public Class DB_Manage
 
         Dim file_reader As System.IO.StreamReader
         file_reader = System.IO.File.OpenText(filename)
+        Try
 
         ' The Drivers table is emptied before reading, so an import replaces the loaded rows
         ' rather than adding to them.
@@ -480,5 +484,8 @@ Public Class DB_Manage
         ' After this every imported row is Unchanged. A data adapter Update that runs next finds
         ' no inserts for them.
         Driver_dataview.Driver_dataDataSet.Drivers.AcceptChanges()
+        Finally
+            file_reader.Close()
+        End Try
     End Sub
 End Class
