@@ -502,7 +502,7 @@ Public Class Driver_displacement
             Main.BCD.Cabinet.Baffle.Driver2.flushmount_offset = 0
         Else
             Main.BCD.Cabinet.Baffle.Driver2.flushmount = False
-            Main.BCD.Cabinet.Baffle.Driver2.flushmount_offset = -Main.BCD.Spkr.driver1.Enclosure.Misc_dimensions.Wall_thickness
+            Main.BCD.Cabinet.Baffle.Driver2.flushmount_offset = -Main.BCD.Spkr.driver2.Enclosure.Misc_dimensions.Wall_thickness
         End If
         If Flushmount2_CheckBox.Focused Then
             Calc_driver_volume()
@@ -692,15 +692,6 @@ Public Class Driver_displacement
     Private Sub face_plate_thickness_textbox_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles face_plate_thickness_textbox.MouseWheel
         local_units = Box_and_Baffle_draw.Cabinet_Dimensions_Units_Flag
         Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness = Get_next_value(e.Delta, "F", Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness)
-        face_plate_thickness_textbox.Text = Str(Math.Round(Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness, 2))
-        Select Case Box_and_Baffle_draw.Cabinet_Dimensions_Units_Flag
-            Case "I"
-                Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness = Convert_to_inches(Get_next_value(e.Delta, "D", Len_to_units_double(Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness, local_units)), local_units)
-            Case "M"
-                Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness = Convert_to_inches(Get_next_value(e.Delta, "DM", Len_to_units_double(Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness, local_units)), local_units)
-            Case "C"
-                Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness = Convert_to_inches(Get_next_value(e.Delta, "DC", Len_to_units_double(Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness, local_units)), local_units)
-        End Select
         face_plate_thickness_textbox.Text = Len_to_units(Main.BCD.Cabinet.Baffle.Driver3.faceplate_thickness, local_units)
     End Sub
 
@@ -963,7 +954,14 @@ Public Class Driver_displacement
     End Sub
 
     Private Sub DomeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Dome.Click
-        Main.BCD.Cabinet.Baffle.Driver1.driver_shape = Driver_Shape_enum.Dome
+        Select Case Box_and_Baffle_draw.driver_number
+            Case 0
+                Main.BCD.Cabinet.Baffle.Driver1.driver_shape = Driver_Shape_enum.Dome
+            Case 1
+                Main.BCD.Cabinet.Baffle.Driver2.driver_shape = Driver_Shape_enum.Dome
+            Case 2
+                Main.BCD.Cabinet.Baffle.Driver3.driver_shape = Driver_Shape_enum.Dome
+        End Select
         ' CheckOnClick checks only the clicked item, so the other style is unchecked here to keep
         ' the two exclusive. Determine_driver_style must run before the calculations and the
         ' repaint, which both read driver_style.
@@ -975,7 +973,14 @@ Public Class Driver_displacement
     End Sub
 
     Private Sub ConeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Cone.Click
-        Main.BCD.Cabinet.Baffle.Driver1.driver_shape = Driver_Shape_enum.Cone
+        Select Case Box_and_Baffle_draw.driver_number
+            Case 0
+                Main.BCD.Cabinet.Baffle.Driver1.driver_shape = Driver_Shape_enum.Cone
+            Case 1
+                Main.BCD.Cabinet.Baffle.Driver2.driver_shape = Driver_Shape_enum.Cone
+            Case 2
+                Main.BCD.Cabinet.Baffle.Driver3.driver_shape = Driver_Shape_enum.Cone
+        End Select
         Dome.Checked = False
         Determine_driver_style()
         Calc_driver_volume()
