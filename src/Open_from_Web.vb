@@ -21,7 +21,13 @@ Public Class Open_from_Web
         'Download the web page.
 
         Dim c As WebClient = New WebClient()
-        Dim content As String = c.DownloadString(FRD_URL_TextBox.Text)
+        Dim content As String = ""
+        Try
+            content = c.DownloadString(FRD_URL_TextBox.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
 
         ' The file name is fixed, so each download overwrites the previous FRD file in My
@@ -48,7 +54,13 @@ Public Class Open_from_Web
     Private Sub ZMA_URL_button_Click(sender As Object, e As EventArgs) Handles ZMA_URL_button.Click
         Dim Home_Dir As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         Dim c As WebClient = New WebClient()
-        Dim content As String = c.DownloadString(ZMA_URL_TextBox.Text)
+        Dim content As String = ""
+        Try
+            content = c.DownloadString(ZMA_URL_TextBox.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
 
         Using W As StreamWriter = New StreamWriter(Home_Dir + "\ZMA_from_URL")
