@@ -278,7 +278,7 @@ Public Class Optimizer
         If Max_Freq_TrackBar.Focused Then  'Workaround for problem that arises with previous version
             If Max_Freq_TrackBar.Value > Min_Freq_TrackBar.Value Then
                 Max_Freq_N = Max_Freq_TrackBar.Value
-            ElseIf Min_Freq_TrackBar.Value > 1 Then
+            ElseIf Max_Freq_TrackBar.Value > 0 Then
                 Max_Freq_N = Max_Freq_TrackBar.Value
                 Min_Freq_TrackBar.Value = Max_Freq_N - 1
                 Min_Freq_N = Min_Freq_TrackBar.Value
@@ -362,6 +362,8 @@ Public Class Optimizer
                         RumbleC2 = Opt_Cap_values(M4) / 10 ^ 6
                         For M5 As Integer = 0 To number_of_resistor_values - 1
                             MFBPR1 = Opt_Res_values(M5)
+                            Application.DoEvents()
+                            If Abort_flag Then Exit Sub
                             For M6 As Integer = 0 To number_of_resistor_values - 1
                                 MFBPR2 = Opt_Res_values(M6)
                                 For M7 As Integer = 0 To number_of_resistor_values - 1
@@ -395,6 +397,8 @@ Public Class Optimizer
                     RumbleC2 = RumbleC1
                     For m4 As Integer = 0 To number_of_resistor_values - 1
                         MFBPR1 = Opt_Res_values(m4)
+                        Application.DoEvents()
+                        If Abort_flag Then Exit Sub
                         For m5 As Integer = 0 To number_of_resistor_values - 1
                             MFBPR2 = Opt_Res_values(m5)
                             For m6 As Integer = 0 To number_of_resistor_values - 1
