@@ -88,8 +88,8 @@ Partial Public Class PCD_form
                 Driver_label2.Left = Schem_H_cnt + Woofer_schematic.Location.X + (0.5 * S)
                 Driver_label2.Top = Schem_V_cnt + Woofer_schematic.Location.Y + (8 * S)
             Case 2
-                Driver_label3.Left = Schem_H_cnt + Woofer_schematic.Location.X + S
-                Driver_label3.Top = Schem_V_cnt + Woofer_schematic.Location.Y + (5 * S)
+                Driver_label3.Left = Schem_H_cnt + Tweeter_schematic.Location.X + S
+                Driver_label3.Top = Schem_V_cnt + Tweeter_schematic.Location.Y + (5 * S)
         End Select
 
         'short wire part C
