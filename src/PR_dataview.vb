@@ -57,10 +57,10 @@ Public Class PR_dataview
         End If
 
         If spec_area.PR.Qms = 0 Then
-            If spec_area.PR.Fs <> 0 And spec_area.PR.Mms <> 0 Then
+            If spec_area.PR.Fs <> 0 And spec_area.PR.Mms <> 0 And spec_area.PR.Rms <> 0 Then
                 spec_area.PR.Qms = 2 * Math.PI * spec_area.PR.Fs * spec_area.PR.Mms / spec_area.PR.Rms
             Else
-                ' Fallback when Fs or Mms is missing.
+                ' Fallback when Fs, Mms or Rms is missing.
                 spec_area.PR.Qms = 100
             End If
         End If
