@@ -9,6 +9,7 @@ Public Class PR_spec
         ' Each click creates a new modal browser. This form waits until the browser closes.
         Dim dview As PR_dataview = New PR_dataview
         dview.ShowDialog()
+        dview.Dispose()
 
     End Sub
 
@@ -26,11 +27,13 @@ Public Class PR_spec
     ''' values unless this is called.
     ''' </summary>
     Public Sub Form_init()
+        PR_Vas_units_Button.Text = Units.Liters_conv_text(Box_model.PR_vol_Units_Flag)
+        PR_Sd_units_Button.Text = Units.SD_conv_text(Box_model.PR_SD_Units_Flag)
         Name_TextBox.Text = Derived.enclosure.PR.Name
         Fs_TextBox.Text = Str(Derived.enclosure.PR.Fs)
-        PR_Vas_TextBox.Text = Str(Derived.enclosure.PR.Vas)
+        PR_Vas_TextBox.Text = Units.Liters_to_units(Derived.enclosure.PR.Vas, Box_model.PR_vol_Units_Flag)
         Rms_TextBox.Text = Str(Derived.enclosure.PR.Rms)
-        PR_Sd_TextBox.Text = Str(Derived.enclosure.PR.Sd)
+        PR_Sd_TextBox.Text = Units.SD_to_units(Derived.enclosure.PR.Sd, Box_model.PR_SD_Units_Flag)
         Mms_TextBox.Text = Str(Derived.enclosure.PR.Mms)
         Cms_TextBox.Text = Str(Derived.enclosure.PR.Cms)
         Qms_TextBox.Text = Str(Derived.enclosure.PR.Qms)
