@@ -81,7 +81,7 @@ Module Phase
         For s = 0 To 60
             Dim distance = (s / 10) + location - 3
             Dim SV_1 As Double = 0
-            For x = 0 To 498
+            For x = 0 To 499
                 Dim omega_1 As Double = Frequency(x) * 2 * Math.PI
                 Dim meter_exp_1 As ComplexMath.Complex = ComplexMath.Exp(ComplexMath.toComplex(0, omega_1 * distance / 13560))
                 Dim complex_2 As ComplexMath.Complex = Arrays.Driver_response.SPL_complex_no_offset(driver, x) * meter_exp_1
