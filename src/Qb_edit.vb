@@ -22,6 +22,7 @@ Public Class Qb_edit
             Else
                 Ql_TrackBar.Value = enclosure.Ql
             End If
+            Update_Qb()
         End If
     End Sub
 
@@ -41,6 +42,7 @@ Public Class Qb_edit
             Else
                 Qa_TrackBar.Value = enclosure.Qa
             End If
+            Update_Qb()
         End If
 
     End Sub
@@ -61,6 +63,7 @@ Public Class Qb_edit
             Else
                 Qp_Trackbar.Value = enclosure.Qp
             End If
+            Update_Qb()
         End If
     End Sub
 
@@ -92,7 +95,7 @@ Public Class Qb_edit
             Qa_TrackBar.Value = enclosure.Qa
         End If
 
-        Qp_textBox2.Text = enclosure.Qp
+        If enclosure.Box_Type <> "PR" Then Qp_textBox2.Text = enclosure.Qp
         If enclosure.Qp > Qp_Trackbar.Maximum Then
             Qp_Trackbar.Value = Qp_Trackbar.Maximum
         ElseIf enclosure.Qp < Qp_Trackbar.Minimum Then
