@@ -21,6 +21,7 @@ Public Class Qts_calc
             Dim i As Double = Val(Qes.Text) * Val(Qms.Text) / (Val(Qes.Text) + Val(Qms.Text))
             Select_drivers.speaker.Qts = Math.Round(i, 3)
             Select_drivers.speaker.Qes = Val(Qes.Text)
+            Select_drivers.speaker.Qms = Val(Qms.Text)
             Qts.Text = Str(Math.Round(i, 3))
         End If
     End Sub
@@ -29,6 +30,7 @@ Public Class Qts_calc
         If Val(Qes.Text) > 0 And Val(Qms.Text) > 0 Then
             Dim i As Double = Val(Qes.Text) * Val(Qms.Text) / (Val(Qes.Text) + Val(Qms.Text))
             Select_drivers.speaker.Qts = Math.Round(i, 3)
+            Select_drivers.speaker.Qes = Val(Qes.Text)
             Select_drivers.speaker.Qms = Val(Qms.Text)
             Qts.Text = Str(Math.Round(i, 3))
         End If
