@@ -134,8 +134,17 @@ Partial Public Class Response_Editor
     End Sub
 
     Public Sub Form_init()
-        Offset_applied_CheckBox.Checked = Main.BCD.Spkr.driver1.min_phase
-        Offset_Text.Text = Str(Math.Round(Main.BCD.Spkr.driver1.measurement_distance, 1))
+        Select Case Select_drivers.driver_index
+            Case 1
+                Offset_applied_CheckBox.Checked = Main.BCD.Spkr.driver2.min_phase
+                Offset_Text.Text = Str(Math.Round(Main.BCD.Spkr.driver2.measurement_distance, 1))
+            Case 2
+                Offset_applied_CheckBox.Checked = Main.BCD.Spkr.driver3.min_phase
+                Offset_Text.Text = Str(Math.Round(Main.BCD.Spkr.driver3.measurement_distance, 1))
+            Case Else
+                Offset_applied_CheckBox.Checked = Main.BCD.Spkr.driver1.min_phase
+                Offset_Text.Text = Str(Math.Round(Main.BCD.Spkr.driver1.measurement_distance, 1))
+        End Select
         Total_added_delay_textbox.Text = Str(0)
         ' The SPL offset starts at zero on every open and is not restored from the driver.
         SPL_offset = 0
