@@ -31,10 +31,10 @@ Partial Public Class Response_Editor
         Dim i
 
         For i = 0 To FFT_samples - 1
-            ' A magnitude under 1e-6 is replaced by 1e-6 itself, not by its logarithm, so Ln never
+            ' A magnitude under 1e-6 is replaced by the logarithm of 1e-6, so Ln never
             ' receives zero.
             If Mag(FFT_array(i)) < CutOff.Re Then
-                complex_result = CutOff
+                complex_result = Ln(CutOff)
             Else
                 complex_result = Ln(CType(FFT_array(i), Complex))
             End If
@@ -126,7 +126,7 @@ Partial Public Class Response_Editor
                 End Select
             End If
             If step_count = 756 Then
-                For i = Interpolation_low To FFT_samples - 1  'special end case for FRD data where hole cubic_interpolate routine cant be used for last 3 data points
+                For i = Interpolation_low + 1 To FFT_samples - 1  'special end case for FRD data where hole cubic_interpolate routine cant be used for last 3 data points
                     FFT_in_complex(i) = FFT_in_complex(i - 1)
                 Next i
             End If
@@ -148,8 +148,12 @@ Partial Public Class Response_Editor
                 Next i
             Case Smooth_type.Hann3
                 ' The weights are 1/4, 1/2 and 1/4. The first and last points stay unchanged.
+                Dim prev As Complex, cur As Complex
                 For i = 1 To array_size - 2
-                    data_to_smooth(i) = CType(data_to_smooth(i - 1), Complex) / div_4 + CType(data_to_smooth(i), Complex) / div_2 + CType(data_to_smooth(i + 1), Complex) / div_4
+                    If i = 1 Then prev = CType(data_to_smooth(0), Complex)
+                    cur = CType(data_to_smooth(i), Complex)
+                    data_to_smooth(i) = prev / div_4 + cur / div_2 + CType(data_to_smooth(i + 1), Complex) / div_4
+                    prev = cur
                 Next i
         End Select
     End Sub
