@@ -159,8 +159,8 @@ Partial Public Class Response_Editor
                         Case 2
                             cubic_interpolate(start_index, i, index_of_last_copy, 500, True)
                     End Select
-                    delta_step_size = 0
                 End If
+                delta_step_size = 0
             End If
             previous_shifted_index = index_of_last_copy
         Next
