@@ -84,7 +84,7 @@ Partial Public Class Response_Editor
     End Sub
     Private Sub P1_TextBox_TextChanged(sender As Object, e As EventArgs) Handles P1_TextBox.TextChanged
         If P1_TextBox.Focused Then
-            If Val(P1_TextBox.Text) > 0 Then
+            If IsNumeric(P1_TextBox.Text) Then
                 P1_TextBox.BackColor = Color.White
                 ' Edits only column 0 (wrapped phase). Column 1 changes only when Unwrap_FRD runs.
                 FRD_Phase_local(Window_start, 0) = Val(P1_TextBox.Text)
@@ -109,7 +109,7 @@ Partial Public Class Response_Editor
     End Sub
     Private Sub P2_TextBox_TextChanged(sender As Object, e As EventArgs) Handles P2_TextBox.TextChanged
         If P2_TextBox.Focused Then
-            If Val(P2_TextBox.Text) > 0 Then
+            If IsNumeric(P2_TextBox.Text) Then
                 P2_TextBox.BackColor = Color.White
                 FRD_Phase_local(Window_start + 1, 0) = Val(P2_TextBox.Text)
                 FRD_local_vector_changed_flag = True
@@ -131,7 +131,7 @@ Partial Public Class Response_Editor
     End Sub
     Private Sub P3_TextBox_TextChanged(sender As Object, e As EventArgs) Handles P3_TextBox.TextChanged
         If P3_TextBox.Focused Then
-            If Val(P3_TextBox.Text) > 0 Then
+            If IsNumeric(P3_TextBox.Text) Then
                 P3_TextBox.BackColor = Color.White
                 FRD_Phase_local(Window_start + 2, 0) = Val(P3_TextBox.Text)
                 FRD_local_vector_changed_flag = True
@@ -153,7 +153,7 @@ Partial Public Class Response_Editor
     End Sub
     Private Sub P4_TextBox_TextChanged(sender As Object, e As EventArgs) Handles P4_TextBox.TextChanged
         If P4_TextBox.Focused Then
-            If Val(P4_TextBox.Text) > 0 Then
+            If IsNumeric(P4_TextBox.Text) Then
                 P4_TextBox.BackColor = Color.White
                 FRD_Phase_local(Window_start + 3, 0) = Val(P4_TextBox.Text)
                 FRD_local_vector_changed_flag = True
@@ -175,7 +175,7 @@ Partial Public Class Response_Editor
     End Sub
     Private Sub P5_TextBox_TextChanged(sender As Object, e As EventArgs) Handles P5_TextBox.TextChanged
         If P5_TextBox.Focused Then
-            If Val(P5_TextBox.Text) > 0 Then
+            If IsNumeric(P5_TextBox.Text) Then
                 P5_TextBox.BackColor = Color.White
                 FRD_Phase_local(Window_start + 4, 0) = Val(P5_TextBox.Text)
                 FRD_local_vector_changed_flag = True
