@@ -175,6 +175,7 @@ Partial Public Class Select_drivers
             FRD_file = OpenFrdFileDiag.OpenFile()
             If (FRD_file IsNot Nothing) Then
                 FRD_filename = OpenFrdFileDiag.FileName
+                FRD_file.Close()
                 FRD_streamreader = IO.File.OpenText(FRD_filename)
                 getFRDdata(drivername, FRD_streamreader)
                 Select Case driver_index
@@ -213,6 +214,7 @@ Partial Public Class Select_drivers
             ZMA_file = OpenZMAFileDiag.OpenFile()
             If (ZMA_file IsNot Nothing) Then
                 ZMA_filename = OpenZMAFileDiag.FileName
+                ZMA_file.Close()
                 ZMA_streamreader = IO.File.OpenText(ZMA_filename)
                 getZMAdata(drivername, ZMA_streamreader)
                 Select Case driver_index
@@ -315,6 +317,7 @@ Partial Public Class Select_drivers
                 FRD_file = OpenFrdFileDiag.OpenFile()
                 If (FRD_file IsNot Nothing) Then
                     FRD_filename = OpenFrdFileDiag.FileName
+                    FRD_file.Close()
                     FRD_streamreader = IO.File.OpenText(FRD_filename)
                     getFRDdata(drivername, FRD_streamreader)
                     Main.BCD.Spkr.driver1.FRD_file = FRD_filename
@@ -344,6 +347,7 @@ Partial Public Class Select_drivers
                 ZMA_file = OpenZMAFileDiag.OpenFile()
                 If (ZMA_file IsNot Nothing) Then
                     ZMA_filename = OpenZMAFileDiag.FileName
+                    ZMA_file.Close()
                     ZMA_streamreader = IO.File.OpenText(ZMA_filename)
                     getZMAdata(drivername, ZMA_streamreader)
                     Main.BCD.Spkr.driver1.ZMA_file = ZMA_filename
@@ -372,6 +376,7 @@ Partial Public Class Select_drivers
                 FRD_file = OpenFrdFileDiag.OpenFile()
                 If (FRD_file IsNot Nothing) Then
                     FRD_filename = OpenFrdFileDiag.FileName
+                    FRD_file.Close()
                     FRD_streamreader = IO.File.OpenText(FRD_filename)
                     getFRDdata(drivername, FRD_streamreader)
                     Main.BCD.Spkr.driver2.FRD_file = FRD_filename
@@ -400,6 +405,7 @@ Partial Public Class Select_drivers
                 ZMA_file = OpenZMAFileDiag.OpenFile()
                 If (ZMA_file IsNot Nothing) Then
                     ZMA_filename = OpenZMAFileDiag.FileName
+                    ZMA_file.Close()
                     ZMA_streamreader = IO.File.OpenText(ZMA_filename)
                     getZMAdata(drivername, ZMA_streamreader)
                     Main.BCD.Spkr.driver2.ZMA_file = ZMA_filename
@@ -429,6 +435,7 @@ Partial Public Class Select_drivers
                 FRD_file = OpenFrdFileDiag.OpenFile()
                 If (FRD_file IsNot Nothing) Then
                     FRD_filename = OpenFrdFileDiag.FileName
+                    FRD_file.Close()
                     FRD_streamreader = IO.File.OpenText(FRD_filename)
                     getFRDdata(drivername, FRD_streamreader)
                     Main.BCD.Spkr.driver3.FRD_file = FRD_filename
@@ -457,6 +464,7 @@ Partial Public Class Select_drivers
                 ZMA_file = OpenZMAFileDiag.OpenFile()
                 If (ZMA_file IsNot Nothing) Then
                     ZMA_filename = OpenZMAFileDiag.FileName
+                    ZMA_file.Close()
                     ZMA_streamreader = IO.File.OpenText(ZMA_filename)
                     getZMAdata(drivername, ZMA_streamreader)
                     Main.BCD.Spkr.driver3.ZMA_file = ZMA_filename
