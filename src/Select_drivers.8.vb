@@ -292,8 +292,8 @@ Partial Public Class Select_drivers
 
     Private Sub Qts_TextBox_tab1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Qts_TextBox_tab1.TextChanged
 
-        ' On tab 1 Qts is stored only while the box has focus, so text set from code leaves the
-        ' stored Qts as it is. The tab 2 handler stores on every change.
+        ' Qts is stored only while the box has focus, so text set from code leaves the stored
+        ' Qts as it is.
         If Qts_TextBox_tab1.Focused Then
             BCD.Spkr.driver1.TS_Parameters.Qts = Val(Qts_TextBox_tab1.Text)
             'Qes and Qms is estimated....
@@ -317,6 +317,7 @@ Partial Public Class Select_drivers
         speaker = BCD.Spkr.driver1.TS_Parameters
 
         Qts_calc.ShowDialog()
+        Qts_calc.Dispose()
 
         BCD.Spkr.driver1.TS_Parameters = speaker
 
@@ -426,18 +427,14 @@ Partial Public Class Select_drivers
         End If
     End Sub
 
-    ''' <summary>
-    ''' No focus guard here, so text set from code (including the rounded value from the Qts
-    ''' calculator) also overwrites Qts and re-derives Qes and Qms.
-    ''' </summary>
     Private Sub Qts_TextBox_tab2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Qts_TextBox_tab2.TextChanged
 
-        BCD.Spkr.driver2.TS_Parameters.Qts = Val(Qts_TextBox_tab2.Text)
-        ' Same split as tab 1: Qts 0.50 gives Qes 0.525 and Qms ≈ 10.5.
-        BCD.Spkr.driver2.TS_Parameters.Qes = 1.05 * BCD.Spkr.driver2.TS_Parameters.Qts
-        BCD.Spkr.driver2.TS_Parameters.Qms = BCD.Spkr.driver2.TS_Parameters.Qts / 0.047619
-
         If Qts_TextBox_tab2.Focused Then
+            BCD.Spkr.driver2.TS_Parameters.Qts = Val(Qts_TextBox_tab2.Text)
+            ' Same split as tab 1: Qts 0.50 gives Qes 0.525 and Qms ≈ 10.5.
+            BCD.Spkr.driver2.TS_Parameters.Qes = 1.05 * BCD.Spkr.driver2.TS_Parameters.Qts
+            BCD.Spkr.driver2.TS_Parameters.Qms = BCD.Spkr.driver2.TS_Parameters.Qts / 0.047619
+
             Update_Box_Model()
             Qts_TextBox_tab2.Focus()
         End If
@@ -448,12 +445,10 @@ Partial Public Class Select_drivers
         speaker = BCD.Spkr.driver2.TS_Parameters
 
         Qts_calc.ShowDialog()
+        Qts_calc.Dispose()
 
         BCD.Spkr.driver2.TS_Parameters = speaker
 
-        ' Setting the text fires the unguarded tab 2 handler. The stored Qts becomes the value
-        ' rounded to 2 decimals, and Qes and Qms are re-derived from it, replacing what the
-        ' calculator produced.
         Qts_TextBox_tab2.Text = Str(Math.Round(speaker.Qts, 2))
 
         Update_Box_Model()
@@ -710,6 +705,7 @@ Partial Public Class Select_drivers
     Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As System.Drawing.Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         ' The new bitmap takes its resolution from the form's Graphics, so it matches the screen
         ' it is copied from.
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
@@ -717,6 +713,8 @@ Partial Public Class Select_drivers
         ' For a top-level form Location is in screen coordinates, which is what CopyFromScreen
         ' expects.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     Private Sub WooferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WooferToolStripMenuItem.Click
@@ -900,6 +898,7 @@ Partial Public Class Select_drivers
         Who_Called_the_Database = Caller_enum.Driver1
 
         Driver.ShowDialog()
+        Driver.Dispose()
     End Sub
 
     Private Sub Browse_Button_tab2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse_Button_tab2.Click
@@ -911,6 +910,7 @@ Partial Public Class Select_drivers
         Who_Called_the_Database = Caller_enum.Driver2
 
         Driver.ShowDialog()
+        Driver.Dispose()
     End Sub
 
     Private Sub ResponseEditor_MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResponseEditor_MenuItem.Click
