@@ -179,7 +179,7 @@ Public Module ComplexMath
             Return 20 * Math.Log10(Mag(complex_data))
         Else
             ''ideally this should return 0, but using log base 10, makes 0 undefined. so setting it to an infintesimal non zero value
-            Return 0.01
+            Return 20 * Math.Log10(Double.Epsilon)
         End If
 
     End Function
