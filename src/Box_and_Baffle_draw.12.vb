@@ -188,8 +188,10 @@ Partial Public Class Box_and_Baffle_draw
         Dim s As Size = Me.Size
         If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
+        myGraphics.Dispose()
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
     End Sub
 
     Private Sub User_Manual_MenuItem_Click(sender As System.Object, e As System.EventArgs) Handles User_Manual_MenuItem.Click

@@ -338,11 +338,14 @@ Partial Public Class PCD_form
     Public Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
+        myGraphics.Dispose()
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         ' Copies whatever is on screen over the window's outer bounds, so the capture includes the
         ' borders and any window lying on top.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
     End Sub
 
     Private Sub AmplitudeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AmplitudeToolStripMenuItem.Click
