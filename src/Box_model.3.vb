@@ -125,9 +125,9 @@ Partial Public Class Box_model
         'Init PR Dialog
         PR_form.Name_TextBox.Text = Radiator.PR.Name
         PR_form.Fs_TextBox.Text = Str(Radiator.PR.Fs)
-        PR_form.PR_Vas_TextBox.Text = Str(Radiator.PR.Vas)
+        PR_form.PR_Vas_TextBox.Text = Liters_to_units(Radiator.PR.Vas, PR_vol_Units_Flag)
         PR_form.Rms_TextBox.Text = Str(Radiator.PR.Rms)
-        PR_form.PR_Sd_TextBox.Text = Str(Radiator.PR.Sd)
+        PR_form.PR_Sd_TextBox.Text = SD_to_units(Radiator.PR.Sd, PR_SD_Units_Flag)
         PR_form.Mms_TextBox.Text = Str(Radiator.PR.Mms)
         PR_form.Cms_TextBox.Text = Str(Radiator.PR.Cms)
         PR_form.Qms_TextBox.Text = Str(Radiator.PR.Qms)

@@ -66,7 +66,7 @@ Public Class PR_dataview
         End If
 
         '****Update the form display
-        PR_spec.PR_Vas_units_Button.Text = Liters_conv_text(Box_model.Cabinet_vol_Units_Flag)
+        PR_spec.PR_Vas_units_Button.Text = Liters_conv_text(Box_model.PR_vol_Units_Flag)
         ' The flag must be set before the button text is built from it.
         Box_model.PR_SD_Units_Flag = "C"
         PR_spec.PR_Sd_units_Button.Text = SD_conv_text(Box_model.PR_SD_Units_Flag)
