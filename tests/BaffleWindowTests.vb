@@ -302,6 +302,10 @@ Public Class BaffleWindowTests
             Assert.Equal(500, tweeter.Count)
             Assert.NotEqual(woofer_1k, tweeter(350).YValues(0))
             Assert.Equal(tweeter(350).YValues(0), 20 * Math.Log10(Mag(Arrays.Baffle.Baffle_Response(2, 350))), 6)
+            ' Cone in the tweeter's displacement dialog shapes the tweeter, not the woofer.
+            On_dialog(Function(f) TypeOf f Is Driver_displacement, Sub(f) DirectCast(f, Driver_displacement).Cone.PerformClick())
+            baffle.Edit_Tweeter_disp_button.PerformClick()
+            Assert.Equal(Driver_Shape_enum.Cone, BCD.Cabinet.Baffle.Driver3.driver_shape)
         Finally
             Close_all()
         End Try

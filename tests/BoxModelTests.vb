@@ -76,6 +76,12 @@ Public Class BoxModelTests
             Type(box.Sealed_Vol_TextBox, "")
             Assert.Equal(0.0, BCD.Spkr.driver1.Enclosure.Volume_sealed)
             Type(box.Sealed_Vol_TextBox, "40")                                  ' a zero box gives NaN levels
+            ' The what-if box takes the baffle's net volume too, not the woofer's box.
+            box.Woofer_Tab_Control.SelectedTab = box.What_if_Box_Tab
+            BCD.Spkr.driver1.Enclosure.Misc_dimensions.Net_volume = 30
+            box.Sealed_Baffle_Vol_button.Checked = False
+            Pick(box.Sealed_Baffle_Vol_button)
+            Assert.Equal(30.0, BCD.Cabinet.Box.Volume_sealed, 3)
         Finally
             Close_all()
         End Try

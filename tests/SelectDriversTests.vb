@@ -168,6 +168,16 @@ Public Class SelectDriversTests
                        ' The woofer box's recalculation reads Rs back from the same dialog
                        Global.PSD_Lite.My.MyProject.Forms.Derived.Calc_derived()
                        Assert.Equal(0.4, BCD.Spkr.driver1.TS_Parameters.Rs)
+                       ' Tab 2 keeps what the calculator stored, whichever box was typed last.
+                       Select_tab(sd, 1)
+                       Answer("Qts_calc", Sub(f)
+                                              Dim q = CType(f, Qts_calc)
+                                              q.Qes.Text = "" : q.Qms.Text = "6" : q.Qes.Text = "0.5"
+                                              q.Button1.PerformClick()
+                                          End Sub)
+                       sd.Qts_edit_Button_tab2.PerformClick()
+                       Assert.Equal(0.5, BCD.Spkr.driver2.TS_Parameters.Qes)
+                       Assert.Equal(6.0, BCD.Spkr.driver2.TS_Parameters.Qms)
                    End Sub)
     End Sub
 
@@ -183,6 +193,14 @@ Public Class SelectDriversTests
                                                End Sub)
                        sd.Open_from_URL_menuitem.PerformClick()
                        Assert.InRange(impedance_data(1, 0, 0), 5.19, 5.21)
+                       ' An empty address shows the error and leaves the dialog open.
+                       Answer("Open_from_Web", Sub(f)
+                                                   Answer("MessageBox", Sub(m) m.Close())
+                                                   CType(f, Open_from_Web).ZMA_URL_TextBox.Text = ""
+                                                   CType(f, Open_from_Web).ZMA_URL_button.PerformClick()
+                                                   f.Close()
+                                               End Sub)
+                       sd.Open_from_URL_menuitem.PerformClick()
                        ' Closed without Get, the dialog loads nothing
                        Answer("Open_from_Web", Sub(f) f.Close())
                        sd.Open_from_URL_menuitem.PerformClick()
