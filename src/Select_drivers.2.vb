@@ -1,4 +1,0 @@
-Partial Public Class Select_drivers
-    Inherits System.Windows.Forms.Form
-
-End Class
