@@ -286,7 +286,7 @@ Partial Public Class Box_and_Baffle_draw
     Public Sub Max_Height_Width_Depth(ByVal Box_front, ByVal Box_side)
         'find y_min and indexes so segment can be moved - quite possibly this could be improved.
         y_min_index_2 = -1
-        y_min = PictureBox1.Height                     'changed #1 Height was Width
+        y_min = PictureBox1.Height
         For n = 0 To Box_front.number_of_corners - 1
             If Box_front.corner(n).Y < y_min Then
                 y_min = Box_front.corner(n).Y

@@ -269,9 +269,9 @@ Partial Public Class Box_and_Baffle_draw
 
     Private Sub Edit_mid1_disp_Click(sender As System.Object, e As System.EventArgs) Handles Edit_mid1_disp_button.Click, Mid1_AC_center_button.Click
 
-        Dim Edit_woofer_disp As New Driver_displacement
+        Dim Edit_mid1_disp As New Driver_displacement
 
-        Edit_woofer_disp.ShowDialog()
+        Edit_mid1_disp.ShowDialog()
 
         Driver_Heights_and_Offsets()
         Update_driver_offset_textbox()
@@ -281,9 +281,9 @@ Partial Public Class Box_and_Baffle_draw
 
     Private Sub Edit_Tweeter_disp_Click(sender As System.Object, e As System.EventArgs) Handles Edit_Tweeter_disp_button.Click, Tweeter_AC_center_button.Click
 
-        Dim Edit_woofer_disp As New Driver_displacement
+        Dim Edit_tweeter_disp As New Driver_displacement
 
-        Edit_woofer_disp.ShowDialog()
+        Edit_tweeter_disp.ShowDialog()
 
         Driver_Heights_and_Offsets()
         Update_driver_volume_textbox()
