@@ -18,7 +18,7 @@ Partial Public Class Amp_EQ
         Color_Chooser.Color_set(Me)
 
         'Set the back color for the checkbox here
-        Me.EQ_CheckBox.BackColor = CType(Color_Chooser.get_color_from_XML(BCD.Project.Color_options.table_color_back_HTML), Color)
+        Me.EQ_CheckBox.BackColor = Color_Chooser.get_color_from_XML(BCD.Project.Color_options.table_color_back_HTML)
 
         'Set the backcolor for disabled textbox
         Me.Re_TextBox.BackColor = SystemColors.Control

@@ -104,7 +104,7 @@ Partial Public Class Box_and_Baffle_draw
 
         poly_path.AddEllipse(rect_inner)
 
-        If poly_region IsNot Nothing Then poly_region.Dispose()
+        poly_region.Dispose()
         poly_region = New Region(poly_path)
 
         driver_selected = False

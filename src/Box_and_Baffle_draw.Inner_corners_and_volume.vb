@@ -334,7 +334,7 @@ Partial Public Class Box_and_Baffle_draw
 
         poly_path.Reset()
         poly_path.AddPolygon(Front_PolyPoints)
-        If poly_region IsNot Nothing Then poly_region.Dispose()
+        poly_region.Dispose()
         poly_region = New Region(poly_path)
 
 
