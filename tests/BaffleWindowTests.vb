@@ -200,7 +200,9 @@ Public Class BaffleWindowTests
                       Sub(f)
                           Dim d = DirectCast(f, Driver_displacement)
                           shown = d.Total_Volume_TextBox.Text.Trim() & "|" & d.Acoustic_Offset_TextBox.Text.Trim()
-                          ' A paint leaves the fields as they are (hiding them queued paint after paint).
+                          ' A paint leaves the fields as they are (hiding them queued paint after paint); the
+                          ' first paint, which shows the fields Load hid, may not have come yet.
+                          d.Driver_PictureBox.Refresh()
                           AddHandler d.woofer_magnet_diameter_textbox.VisibleChanged, Sub() toggles += 1
                           d.Driver_PictureBox.Refresh()
                           Dim sketch As New Bitmap(d.Driver_PictureBox.Width, d.Driver_PictureBox.Height)
