@@ -148,9 +148,8 @@ Partial Public Class Response_Editor
                 Next i
             Case Smooth_type.Hann3
                 ' The weights are 1/4, 1/2 and 1/4. The first and last points stay unchanged.
-                Dim prev As Complex, cur As Complex
+                Dim prev As Complex = CType(data_to_smooth(0), Complex), cur As Complex
                 For i = 1 To array_size - 2
-                    If i = 1 Then prev = CType(data_to_smooth(0), Complex)
                     cur = CType(data_to_smooth(i), Complex)
                     data_to_smooth(i) = prev / div_4 + cur / div_2 + CType(data_to_smooth(i + 1), Complex) / div_4
                     prev = cur
