@@ -28,7 +28,7 @@ Partial Public Class Box_and_Baffle_draw
         'Clear the existing data points
         Phase_Chart.Series(0).Points.Clear()
         For index = 0 To 499
-            Phase_Chart.Series(0).Points.AddXY(Frequency(index), Total_SPL(index))
+            Phase_Chart.Series(0).Points.AddXY(Frequency(index), Total_Phase(index))
         Next index
 
         ' The 500 chart points are split into four blocks of 125: 0-124, 125-249, 250-374 and

@@ -155,8 +155,8 @@ Partial Public Class Box_and_Baffle_draw
         ' Offsetting by half a step centers the samples within the circle. With radius 10, offsets
         ' 2.5 and step 5, the offsets are -7.5, -2.5, 2.5 and 7.5. The four (±7.5, ±7.5) corners
         ' lie 10.6 from center and are dropped, so 12 of 16 points are kept.
-        For i = -driver_radius + half_step_size To driver_radius - half_step_size Step driver_resolution_in_pixels
-            For j = -driver_radius + half_step_size To driver_radius - half_step_size Step driver_resolution_in_pixels
+        For i = -driver_radius + half_step_size To driver_radius - half_step_size Step driver_step_size
+            For j = -driver_radius + half_step_size To driver_radius - half_step_size Step driver_step_size
                 ' When driver_point_source_flag is set, no points are added, and the count ends at
                 ' -1 unless the small-driver case below replaces it.
                 If driver_point_source_flag = False And Math.Sqrt((i ^ 2) + (j ^ 2)) < driver_radius Then

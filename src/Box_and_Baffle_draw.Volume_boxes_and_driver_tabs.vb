@@ -37,7 +37,7 @@ Partial Public Class Box_and_Baffle_draw
             ' Same rule as bracing. Values up to 50 are stored as typed, larger ones only turn the
             ' box to the error color.
             If Val(Mid_Port_vol_textbox.Text) <= 50 Then
-                BCD.Spkr.driver2.Enclosure.Misc_dimensions.Port_volume = Val(Mid_Port_vol_textbox.Text)
+                BCD.Spkr.driver2.Enclosure.Misc_dimensions.Port_volume = Units.Convert_to_Liters(Val(Mid_Port_vol_textbox.Text), Internal_vol_Units_Flag)
 
                 Mid_Port_vol_textbox.BackColor = Color_Chooser.get_color_from_XML(BCD.Project.Color_options.textbox_color_back_HTML)
 

@@ -145,7 +145,7 @@ Partial Public Class Box_and_Baffle_draw
     Private test_y As Integer
     Private Drawing_scale As Integer
     Public Shared measurement_distance As Double
-    Private driver_step_size As Integer
+    Private driver_step_size As Double
     Public Shared driver_point_count As Integer
     Public Shared driver_center As Point
     Public Shared driver_height As Double

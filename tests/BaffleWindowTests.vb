@@ -92,13 +92,26 @@ Public Class BaffleWindowTests
             baffle.Baffle_enable_checkbox.Checked = True
             Assert.True(Main.Baffle_response_enabled)
             Assert.Equal(plain + spl(0).YValues(0), PCD_form.Crossover_magnitude(0, 0), 6)
+            Dim phase = baffle.Phase_Chart.Series(0).Points.Select(Function(p) p.YValues(0)).ToArray()
+            Dim points = Box_and_Baffle_draw.driver_point_count
             baffle.Close()
             Forms.Main.Design_Baffle_Button.PerformClick()
             baffle = Application.OpenForms.OfType(Of Box_and_Baffle_draw)().Single()
+            ' Before its own run ends, the reopened phase chart holds the last phase, not the level.
+            Assert.Equal(phase, baffle.Phase_Chart.Series(0).Points.Select(Function(p) p.YValues(0)).ToArray())
             Settle(baffle)
             Assert.True(baffle.Baffle_enable_checkbox.Checked)                  ' reopened, it shows the setting
             baffle.Baffle_enable_checkbox.Checked = False
             Assert.Equal(plain, PCD_form.Crossover_magnitude(0, 0), 6)
+            ' A woofer that nearly fills the view is sampled on the same grid, one tenth of its
+            ' radius apart, as the default 100 pixel one.
+            baffle.Close()
+            BCD.Cabinet.Baffle.Driver1.center = New Point(136, 170)
+            BCD.Cabinet.Baffle.Driver1.height = 260
+            BCD.Cabinet.Baffle.Driver1.width = 260
+            Forms.Main.Design_Baffle_Button.PerformClick()
+            Settle(Application.OpenForms.OfType(Of Box_and_Baffle_draw)().Single())
+            Assert.Equal(points, Box_and_Baffle_draw.driver_point_count)
         Finally
             BCD.Project.Chart_options.X_Minor_Grid = True
             Close_all()
@@ -185,8 +198,12 @@ Public Class BaffleWindowTests
             baffle.Driver_select_tab.SelectedIndex = 1
             Type(baffle.Mid_Driver_Vol_textbox, ".05")
             Assert.Equal(1.416, BCD.Spkr.driver2.Driver_Volume, 3)
+            ' And its port volume: 0.01 cuft = 0.283 L.
+            Type(baffle.Mid_Port_vol_textbox, ".01")
+            Assert.Equal(0.283, BCD.Spkr.driver2.Enclosure.Misc_dimensions.Port_volume, 3)
         Finally
             BCD.Spkr.driver1.Enclosure.Misc_dimensions.Port_volume = 0
+            BCD.Spkr.driver2.Enclosure.Misc_dimensions.Port_volume = 0
             Close_all()
         End Try
     End Sub
