@@ -78,9 +78,7 @@ Partial Public Class Box_model
             ' TextChanged handler would skip the update or untick this box.
             Referral_flag = True
             Me.PR_Fb_TextBox.Focus()
-            ' Assigning a Double to Text relies on implicit conversion, so the digits follow the
-            ' current culture, unlike Str.
-            PR_Fb_TextBox.Text = Math.Round(Calc_Vented_Fb, 1)
+            PR_Fb_TextBox.Text = Str(Math.Round(Calc_Vented_Fb, 1))
         End If
 
     End Sub
@@ -151,7 +149,7 @@ Partial Public Class Box_model
             ' checkbox.
             Referral_flag = True
             Me.PR_AddedMass_TextBox.Focus()
-            PR_AddedMass_TextBox.Text = Math.Round(Mass_to_add, 1)
+            PR_AddedMass_TextBox.Text = Str(Math.Round(Mass_to_add, 1))
         End If
     End Sub
     ''' <summary>

@@ -217,7 +217,7 @@ Partial Public Class Box_model
                 Me.Vented_Fb_TextBox.Focus()
                 ' Setting the text while the Fb box is focused makes its handler store Val of this
                 ' text. Target_Fb ends up rounded to one decimal: 34.27 becomes 34.3.
-                Me.Vented_Fb_TextBox.Text = Math.Round(Calc_Vented_Fb, 1)
+                Me.Vented_Fb_TextBox.Text = Str(Math.Round(Calc_Vented_Fb, 1))
 
             End If
         End If
@@ -311,7 +311,7 @@ Partial Public Class Box_model
                 Derived.Update_Fb_from_Lv(s, f)
                 ' The length box has focus, so the Fb box's TextChanged body does not run here.
                 ' This value is only shown and is not written to Target_Fb.
-                Me.Vented_Fb_TextBox.Text = Math.Round(f, 2)
+                Me.Vented_Fb_TextBox.Text = Str(Math.Round(f, 2))
             End If
             ' Updates L for both L and Fb calculations.
             Select Case Selected_Driver

@@ -34,6 +34,17 @@ Public Class BoxModelTests
         WindowActions.On_dialog(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
     End Sub
 
+    ' Runs act where the decimal mark is a comma.
+    Private Shared Sub With_comma_decimals(ByVal act As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            act()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     Private Shared Sub Mouse(ByVal target As Control, ByVal button As MouseButtons, ByVal x As Integer, ByVal y As Integer)
         GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {New MouseEventArgs(button, 0, x, y, 0)})
     End Sub
@@ -95,6 +106,9 @@ Public Class BoxModelTests
             Assert.Equal("vented", BCD.Spkr.driver1.Enclosure.Box_Type)
             Type(box.Vented_Fb_TextBox, "35")
             Assert.Equal(35.0, BCD.Spkr.driver1.Enclosure.Target_Fb)
+            ' Where the decimal mark is a comma, the calculated Fb keeps its decimal.
+            With_comma_decimals(Sub() Pick(box.Vented_Calc_Fb_button))
+            Assert.Equal(Math.Round(Calc_Vented_Fb, 1), BCD.Spkr.driver1.Enclosure.Target_Fb, 3)
             Type(box.Qty_Vents_TextBox, "2")
             Dim lv_two = BCD.Spkr.driver1.Enclosure.Vent.Lv
             Type(box.Qty_Vents_TextBox, "0")                           ' refused: stays 2, shown in the error colour
@@ -162,6 +176,14 @@ Public Class BoxModelTests
             Dim ticked = BCD.Spkr.driver1.Enclosure.PR.Mass_added
             Forms.Derived.Calc_derived()
             Assert.Equal(Math.Round(Mass_to_add, 1), ticked, 3)
+            ' Where the decimal mark is a comma, the calculated Fb and mass keep their decimals.
+            With_comma_decimals(Sub()
+                                    Pick(box.PR_Calc_Fb_button)
+                                    Assert.Equal(Math.Round(Calc_Vented_Fb, 1), BCD.Spkr.driver1.Enclosure.Target_Fb, 3)
+                                    box.PR_Calc_Mass_checkbox.Checked = False
+                                    Pick(box.PR_Calc_Mass_checkbox)
+                                    Assert.Equal(Math.Round(Mass_to_add, 1), BCD.Spkr.driver1.Enclosure.PR.Mass_added, 3)
+                                End Sub)
         Finally
             Close_all()
         End Try
