@@ -397,9 +397,8 @@ Public Class Main
                     BCD.Crossover.Tweeter.Init_HP.Target_type = "None"
                     BCD.Crossover.Tweeter.Init_HP.Textbook_freq = 3000
                     BCD.Crossover.Tweeter.Init_HP.Textbook_type = "Second Order Butterworth"
+                    BCD.Spkr.driver3.normal_polarity = True
                 End If
-                BCD.Spkr.driver2.normal_polarity = True
-                BCD.Spkr.driver3.normal_polarity = True
 
                 PCD_form.Load_LP_Textbook(driver_enum.Driver1, BCD.Crossover.Woofer.Init_LP.Textbook_freq, BCD.Crossover.Woofer.Init_LP.Textbook_type)
                 PCD_form.Load_BP1_LP_Textbook(driver_enum.Driver2, BCD.Crossover.Mid1.Init_LP.Textbook_freq, BCD.Crossover.Mid1.Init_LP.Textbook_type)
@@ -410,8 +409,7 @@ Public Class Main
     End Sub
     ''' <summary>
     ''' Checking a configuration button that was not already checked raises its CheckedChanged
-    ''' handler. That handler reruns Array_init, Baffle_Defaults and Init_PCD_defaults on the design
-    ''' that was just loaded.
+    ''' handler. That handler reruns Array_init, Baffle_Defaults and Init_PCD_defaults on BCD.
     ''' </summary>
     Public Sub XML_Load()
         Select Case BCD.Spkr.Configuration
@@ -578,10 +576,21 @@ Public Class Main
             Dim serializer As _
               New System.Xml.Serialization.XmlSerializer(GetType(Project_XML))
             Dim reader As IO.StreamReader = New IO.StreamReader(myfilename)
-            ' BCD is replaced before XML_Load, so the configuration handlers that XML_Load can
-            ' trigger act on the loaded design.
-            BCD = CType(serializer.Deserialize(reader), Project_XML)
-            reader.Close()
+            Dim loaded As Project_XML
+            Try
+                loaded = CType(serializer.Deserialize(reader), Project_XML)
+            Catch ex As InvalidOperationException
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            Finally
+                reader.Close()
+            End Try
+            ' The configuration handlers that XML_Load can trigger reset the arrays, the baffle and
+            ' the crossover to defaults, so they run on the design being replaced. The second
+            ' XML_Load sets the loaded design's units.
+            BCD.Spkr.Configuration = loaded.Spkr.Configuration
+            XML_Load()
+            BCD = loaded
             XML_Load()
             ' The colour scheme is reapplied after the new BCD is in place.
             Color_Chooser.Color_set(Me)

@@ -117,19 +117,14 @@ Partial Public Class PCD_form
 
             Next
 
-            If Main.Woofer_box_window_open_flag Then
-            Else
-                For i = 0 To 499
+            ' The woofer box window splices only the woofer and the midrange, so the tweeter's
+            ' offset response is always copied into the splice array.
+            For i = 0 To 499
 
-                    ' The copy is made only while Splice_array_is_valid is False, so a valid
-                    ' splice is kept.
-                    If Not Main.Splice_array_is_valid Then
-                        Main.Arrays.Driver_response.With_AC_offset_and_splice(CInt(driver_number), i) = _
-                         Main.Arrays.Driver_response.With_AC_offset(CInt(driver_number), i)
-                    End If
+                Main.Arrays.Driver_response.With_AC_offset_and_splice(CInt(driver_number), i) = _
+                 Main.Arrays.Driver_response.With_AC_offset(CInt(driver_number), i)
 
-                Next
-            End If
+            Next
             Update_Passive_Response(Main.driver_enum.Driver3)
             HP_offset_textbox.Focus()
         End If

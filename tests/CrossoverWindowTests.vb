@@ -87,7 +87,14 @@ Public Class CrossoverWindowTests
             window.Tweeter_polarity_minus_Button.Checked = True
             Assert.False(BCD.Spkr.driver3.normal_polarity)
             Assert.InRange(PCD_form.Crossover_magnitude(3, i), 92, 94)
+            ' A typed tweeter offset moves the sum, with the woofer box window open as well.
+            main_form.Design_Woofer_Box_Button.PerformClick()
+            window.Activate()
+            Dim summed = PCD_form.Crossover_magnitude(3, i)
+            Type(window.HP_offset_textbox, "2")
+            Assert.NotEqual(summed, PCD_form.Crossover_magnitude(3, i))
         Finally
+            Global.PSD_Lite.My.MyProject.Forms.Box_model.Close()
             Close(window)
         End Try
     End Sub
@@ -172,11 +179,13 @@ Public Class CrossoverWindowTests
             ' The 140 lines parse_CSP reads: the woofer's textbook frequency, then mid1's HP and LP.
             Dim lines = Enumerable.Repeat("0", 140).ToArray()
             lines(35) = "1500" : lines(53) = "400" : lines(54) = "4000"
+            lines(78) = "True"                                              ' the tweeter inverted
             File.WriteAllLines(csp, lines)
             Answer_file_dialog(csp)
             window.LoadCSPFileToolStripMenuItem.PerformClick()
             main_form.Config_3_way_Button.Checked = True
             Assert.Equal(0.2251 * 8 / 1500 * 1000, BCD.Crossover.Woofer.LR1.L, 6)
+            Assert.False(BCD.Spkr.driver3.normal_polarity)
         Finally
             loaded_from_CSP_file = False
             Close(window)

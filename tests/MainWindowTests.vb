@@ -45,6 +45,8 @@ Public Class MainWindowTests
 
         main_form.Config_3_way_Button.Checked = True
         Assert.Equal(3, BCD.Spkr.number_of_drivers)
+        Assert.False(BCD.Spkr.driver2.normal_polarity)                 ' the mid starts inverted
+        Assert.True(BCD.Spkr.driver3.normal_polarity)
         Assert.True(BCD.Spkr.driver2.active)
         Assert.Equal("Midrange", BCD.Spkr.driver2.driver_name)
         Assert.Equal(300.0, BCD.Crossover.Mid1.Init_HP.Textbook_freq)
@@ -56,19 +58,37 @@ Public Class MainWindowTests
         main_form.Config_2_way_Button.Checked = True
         BCD.Project.Project_name = "saved 2-way"
         BCD.Project.Units_default = "M"
-        Dim serializer As New System.Xml.Serialization.XmlSerializer(GetType(Project_XML))
-        Dim saved As New StringWriter()
-        serializer.Serialize(saved, BCD)
+        BCD.Crossover.Woofer.Init_LP.Target_freq = 1800
+        BCD.Cabinet.Box.Front_Dimensions.corners(1) = New Point(210, 40)
+        BCD.Spkr.driver3.normal_polarity = False
+        Dim saved = Path.Combine(Path.GetTempPath(), "design_" & Guid.NewGuid().ToString("N") & ".xml")
+        Try
+            Answer_file_dialog(saved)
+            main_form.SaveDesignToolStripMenuItem.PerformClick()
 
-        main_form.Config_3_way_Button.Checked = True
-        BCD = CType(serializer.Deserialize(New StringReader(saved.ToString())), Project_XML)
-        main_form.XML_Load()
+            main_form.Config_3_way_Button.Checked = True
+            Answer_file_dialog(saved)
+            main_form.LoadDesignToolStripMenuItem.PerformClick()
 
-        Assert.True(main_form.Config_2_way_Button.Checked)
-        Assert.Equal(Sys_config_type.Sys_2_way, BCD.Spkr.Configuration)
-        Assert.Equal("saved 2-way", BCD.Project.Project_name)
-        Assert.True(main_form.Metric_units_MenuItem.Checked)
-        main_form.English_units_MenuItem.PerformClick()
+            Assert.True(main_form.Config_2_way_Button.Checked)
+            Assert.Equal(Sys_config_type.Sys_2_way, BCD.Spkr.Configuration)
+            Assert.Equal("saved 2-way", BCD.Project.Project_name)
+            Assert.True(main_form.Metric_units_MenuItem.Checked)
+            ' The layout switch leaves the loaded crossover, baffle and polarity as saved.
+            Assert.Equal(1800.0, BCD.Crossover.Woofer.Init_LP.Target_freq)
+            Assert.Equal(New Point(210, 40), BCD.Cabinet.Box.Front_Dimensions.corners(1))
+            Assert.False(BCD.Spkr.driver3.normal_polarity)
+
+            ' A file that is no design shows the error and keeps the loaded one.
+            File.WriteAllText(saved, "no design")
+            On_dialog(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f) f.Close())
+            Answer_file_dialog(saved)
+            main_form.LoadDesignToolStripMenuItem.PerformClick()
+            Assert.Equal("saved 2-way", BCD.Project.Project_name)
+        Finally
+            File.Delete(saved)
+            main_form.English_units_MenuItem.PerformClick()
+        End Try
     End Sub
 
     <Fact>
