@@ -144,6 +144,8 @@ Partial Public Class Box_and_Baffle_draw
             Else
                 driver_point_source_flag = False
             End If
+            ' A drag made while the box was ticked left no face points, so they are taken again.
+            get_driver_points()
             PictureBox1_mouseup(Nothing, Nothing)
 
             Draw_boxes()

@@ -385,6 +385,9 @@ Partial Public Class Box_and_Baffle_draw
     End Sub
 
     Public Sub Driver_select_tab_Click(sender As Object, e As EventArgs) Handles Driver_select_tab.SelectedIndexChanged
+        ' The workers read driver_number and the driver's points as they go, so a run still going
+        ' is finished before they change.
+        Wait_for_response()
         ' The tab index maps straight to driver_number, except that a 2-way's second tab is the
         ' Tweeter page, driver3. Any other index leaves driver_number unchanged.
         Select Case Driver_select_tab.SelectedIndex

@@ -139,6 +139,16 @@ Public Class BaffleWindowTests
             Settle(baffle)
             Assert.Equal(New Point(125, 210), BCD.Cabinet.Baffle.Driver1.center)
             Assert.NotEqual(low_before, baffle.SPL_Chart.Series(0).Points(300).YValues(0))
+            ' Dragged while Driver Point Source is ticked, then unticked: the face is sampled again.
+            Dim point_source = baffle.Driver_point_source_CheckBox
+            point_source.Focus()
+            point_source.Checked = True
+            Drag(baffle.PictureBox1, New Point(125, 210), New Point(125, 200))
+            Settle(baffle)
+            point_source.Focus()
+            point_source.Checked = False
+            Settle(baffle)
+            Assert.False(Double.IsNaN(baffle.SPL_Chart.Series(0).Points(300).YValues(0)))
         Finally
             Close_all()
         End Try
@@ -301,6 +311,16 @@ Public Class BaffleWindowTests
             Raise(baffle.PictureBox1, "OnMouseUp", Mouse(Windows.Forms.MouseButtons.Left, New Point(10, 10)))
             Settle(baffle)
             Assert.Equal(after_woofer, mid.Select(Function(p) p.YValues(0)).ToArray())
+            ' A tab clicked while the run after a drag still goes waits for it, so the woofer's
+            ' response is the one a fresh run gives.
+            Click_tabs({0})
+            Dim at = BCD.Cabinet.Baffle.Driver1.center
+            Drag(baffle.PictureBox1, at, New Point(at.X, at.Y - 10))
+            Click_tabs({1})
+            Dim Woofer_row = Function() Enumerable.Range(0, 500).Select(Function(n) Arrays.Baffle.Baffle_Response(0, n).Re).ToArray()
+            Dim dragged = Woofer_row()
+            Click_tabs({0})
+            Assert.Equal(dragged, Woofer_row())
         Finally
             Close_all()
         End Try
