@@ -95,12 +95,15 @@ Partial Public Class Box_model
         ' track bar has been synced.
         load_flag = True 'Now we have loaded in the initial values
 
-        ' Selected_Driver is set before each Refresh, and Refresh repaints at once. The woofer
-        ' goes last so the method exits with the woofer selected.
+        ' Selected_Driver is set before each splice and Refresh. Refresh repaints only a box on the
+        ' shown tab, so the splice is made here as well. The woofer goes last so the method exits
+        ' with the woofer selected.
         Selected_Driver = Selected_Woofer_box.mid1
+        Splice(Selected_Driver)
         Mid1_Splicebox.Refresh()
 
         Selected_Driver = Selected_Woofer_box.woofer
+        Splice(Selected_Driver)
         Woofer_Splicebox.Refresh()
 
         If BCD.Project.Program_name = Program_type.PSD_Lite Then 'set in PSD_Lite main, sets parameters for Vba vs PSD Lite versions

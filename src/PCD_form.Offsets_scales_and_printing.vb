@@ -165,17 +165,17 @@ Partial Public Class PCD_form
             ' frequency, with C given in microfarads. Example: DF 0.05, 2000 Hz, 10 µF gives a
             ' reactance of 7.96 ohms and R ≈ 0.398 ohms. A zero C or frequency divides by zero,
             ' which gives Infinity, or NaN when NPE_DF is also 0.
-            Main.BCD.Crossover.Tweeter.RC1.R = NPE_DF / (2 * Math.PI * Textbook_HP_Freq * (Main.BCD.Crossover.Tweeter.RC1.C / (1000.0# * 1000.0#)))
-            Main.BCD.Crossover.Tweeter.RC2.R = NPE_DF / (2 * Math.PI * Textbook_HP_Freq * (Main.BCD.Crossover.Tweeter.RC2.C / (1000.0# * 1000.0#)))
+            Main.BCD.Crossover.Tweeter.RC1.R = NPE_DF / (2 * Math.PI * Main.BCD.Crossover.Tweeter.Init_HP.Textbook_freq * (Main.BCD.Crossover.Tweeter.RC1.C / (1000.0# * 1000.0#)))
+            Main.BCD.Crossover.Tweeter.RC2.R = NPE_DF / (2 * Math.PI * Main.BCD.Crossover.Tweeter.Init_HP.Textbook_freq * (Main.BCD.Crossover.Tweeter.RC2.C / (1000.0# * 1000.0#)))
 
-            Main.BCD.Crossover.Woofer.RC1.R = NPE_DF / (2 * Math.PI * Textbook_LP_Freq * (Main.BCD.Crossover.Woofer.RC1.C / (1000.0# * 1000.0#)))
-            Main.BCD.Crossover.Woofer.RC2.R = NPE_DF / (2 * Math.PI * Textbook_LP_Freq * (Main.BCD.Crossover.Woofer.RC2.C / (1000.0# * 1000.0#)))
+            Main.BCD.Crossover.Woofer.RC1.R = NPE_DF / (2 * Math.PI * Main.BCD.Crossover.Woofer.Init_LP.Textbook_freq * (Main.BCD.Crossover.Woofer.RC1.C / (1000.0# * 1000.0#)))
+            Main.BCD.Crossover.Woofer.RC2.R = NPE_DF / (2 * Math.PI * Main.BCD.Crossover.Woofer.Init_LP.Textbook_freq * (Main.BCD.Crossover.Woofer.RC2.C / (1000.0# * 1000.0#)))
 
-            Main.BCD.Crossover.Mid1.RC1.R = NPE_DF / (2 * Math.PI * Textbook_BP1_HP_Freq * (Main.BCD.Crossover.Mid1.RC1.C / (1000.0# * 1000.0#)))
-            Main.BCD.Crossover.Mid1.RC2.R = NPE_DF / (2 * Math.PI * Textbook_BP1_HP_Freq * (Main.BCD.Crossover.Mid1.RC2.C / (1000.0# * 1000.0#)))
+            Main.BCD.Crossover.Mid1.RC1.R = NPE_DF / (2 * Math.PI * Main.BCD.Crossover.Mid1.Init_HP.Textbook_freq * (Main.BCD.Crossover.Mid1.RC1.C / (1000.0# * 1000.0#)))
+            Main.BCD.Crossover.Mid1.RC2.R = NPE_DF / (2 * Math.PI * Main.BCD.Crossover.Mid1.Init_HP.Textbook_freq * (Main.BCD.Crossover.Mid1.RC2.C / (1000.0# * 1000.0#)))
 
-            Main.BCD.Crossover.Mid1.RC3.R = NPE_DF / (2 * Math.PI * Textbook_BP1_LP_Freq * (Main.BCD.Crossover.Mid1.RC3.C / (1000.0# * 1000.0#)))
-            Main.BCD.Crossover.Mid1.RC4.R = NPE_DF / (2 * Math.PI * Textbook_BP1_LP_Freq * (Main.BCD.Crossover.Mid1.RC4.C / (1000.0# * 1000.0#)))
+            Main.BCD.Crossover.Mid1.RC3.R = NPE_DF / (2 * Math.PI * Main.BCD.Crossover.Mid1.Init_LP.Textbook_freq * (Main.BCD.Crossover.Mid1.RC3.C / (1000.0# * 1000.0#)))
+            Main.BCD.Crossover.Mid1.RC4.R = NPE_DF / (2 * Math.PI * Main.BCD.Crossover.Mid1.Init_LP.Textbook_freq * (Main.BCD.Crossover.Mid1.RC4.C / (1000.0# * 1000.0#)))
 
         Else
             ' Unchecking sets all eight series resistances to 0.
@@ -484,8 +484,6 @@ Partial Public Class PCD_form
         If openFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim filename As String
             filename = openFileDialog1.FileName
-            ' Set before the error check and left True even when the file fails the check.
-            loaded_from_CSP_file = True
             Dim objReader As New IO.StreamReader(filename)
 
             ' The file is checked in full before anything is parsed. Parsing runs only if
@@ -494,6 +492,7 @@ Partial Public Class PCD_form
             objReader.Close()
 
             If (Not error_found) Then
+                loaded_from_CSP_file = True
 
                 ' A new reader is opened because the check consumed the first one, so parsing
                 ' starts again at the top of the file.

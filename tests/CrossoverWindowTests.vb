@@ -115,7 +115,16 @@ Public Class CrossoverWindowTests
             Assert.True(PCD_form.Crossover_magnitude(0, Index_of(1200)) > before + 5)
             window.Woofer_Filter_Order_Combobox.SelectedIndex = 0
             Assert.InRange(PCD_form.Crossover_magnitude(0, Index_of(5000)), 89.9, 90.1)
+            ' A typed mid offset moves the sum, with the woofer box window open as well.
+            main_form.Design_Woofer_Box_Button.PerformClick()
+            window.Show()
+            window.Activate()
+            window.Crossover_Tab_Control.SelectedTab = window.Midrange
+            Dim summed = PCD_form.Crossover_magnitude(3, Index_of(950))
+            Type(window.BP1_offset_textbox, "5")
+            Assert.NotEqual(summed, PCD_form.Crossover_magnitude(3, Index_of(950)))
         Finally
+            Global.PSD_Lite.My.MyProject.Forms.Box_model.Close()
             Close(window)
         End Try
     End Sub
@@ -150,12 +159,14 @@ Public Class CrossoverWindowTests
 
     <Fact>
     Public Sub DF_percent_sets_the_filter_capacitors_R_while_ESR_is_on()
-        Dim window = Open_window(False)
+        Dim window = Open_window(True)
         Try
-            ' The first DF typed turns ESR on; a second one, with ESR on, scales R with it.
+            ' The first DF typed turns ESR on; a second one, with ESR on, scales R with it. R is the
+            ' DF of the capacitor's reactance at the woofer's 300 Hz.
             window.CapacitorESRNPEToolStripMenuItem.ShowDropDown()
             Type(window.DF_percent_textbox.TextBox, "5")
             Dim R_at_5 As Double = BCD.Crossover.Woofer.RC1.R
+            Assert.Equal(0.05 / (2 * Math.PI * 300 * BCD.Crossover.Woofer.RC1.C / 1000000.0), R_at_5, 6)
             Type(window.DF_percent_textbox.TextBox, "10")
             Assert.True(window.NPE_Enable_checkbox.Checked)
             Assert.Equal(2 * R_at_5, BCD.Crossover.Woofer.RC1.R, 6)
@@ -177,6 +188,14 @@ Public Class CrossoverWindowTests
         Dim csp = Path.Combine(Path.GetTempPath(), "crossover_" & Guid.NewGuid().ToString("N") & ".csp")
         Try
             ' The 140 lines parse_CSP reads: the woofer's textbook frequency, then mid1's HP and LP.
+            ' A file that fails the check loads nothing, and a layout change then takes its defaults.
+            File.WriteAllText(csp, "no crossover")
+            On_dialog(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f) f.Close())
+            Answer_file_dialog(csp)
+            window.LoadCSPFileToolStripMenuItem.PerformClick()
+            main_form.Config_3_way_Button.Checked = True
+            Assert.Equal(300.0, BCD.Crossover.Woofer.Init_LP.Textbook_freq)
+            main_form.Config_2_way_Button.Checked = True
             Dim lines = Enumerable.Repeat("0", 140).ToArray()
             lines(35) = "1500" : lines(53) = "400" : lines(54) = "4000"
             lines(78) = "True"                                              ' the tweeter inverted
