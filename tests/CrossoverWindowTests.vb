@@ -187,7 +187,6 @@ Public Class CrossoverWindowTests
         Dim window = Open_window(False)
         Dim csp = Path.Combine(Path.GetTempPath(), "crossover_" & Guid.NewGuid().ToString("N") & ".csp")
         Try
-            ' The 140 lines parse_CSP reads: the woofer's textbook frequency, then mid1's HP and LP.
             ' A file that fails the check loads nothing, and a layout change then takes its defaults.
             File.WriteAllText(csp, "no crossover")
             On_dialog(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f) f.Close())
@@ -196,6 +195,7 @@ Public Class CrossoverWindowTests
             main_form.Config_3_way_Button.Checked = True
             Assert.Equal(300.0, BCD.Crossover.Woofer.Init_LP.Textbook_freq)
             main_form.Config_2_way_Button.Checked = True
+            ' The 140 lines parse_CSP reads: the woofer's textbook frequency, then mid1's HP and LP.
             Dim lines = Enumerable.Repeat("0", 140).ToArray()
             lines(35) = "1500" : lines(53) = "400" : lines(54) = "4000"
             lines(78) = "True"                                              ' the tweeter inverted
